@@ -1,0 +1,65 @@
+Partial Class frmMain
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents btnExit As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents khAppMenu As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents bmAppMenu As DevExpress.XtraBars.PopupControlContainer
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl15 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl16 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents bmamlist As DevExpress.XtraEditors.ListBoxControl
+    Friend WithEvents PanelControl17 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents bmamGo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents tmpbmamRef As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SuraList As DevExpress.XtraEditors.ImageListBoxControl
+    Friend WithEvents DockPanel1 As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents DockPanel1_Container As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DefaQir As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cbHistory As System.Windows.Forms.ComboBox
+    Friend WithEvents DefaAF As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnBrowse As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents AFPath As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents btnDownload As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents bdownArabic As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bdownArWords As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bdownTText As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bdownUTW As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bdownUTWo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bdownURWords As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bdownEText As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bdownKIText As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NewsPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Timer1News As System.Windows.Forms.Timer
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PanelControl18 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents FQ_TotalOther As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl30 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalNumber As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalAlamat As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl33 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl34 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalTM As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalAerab As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl40 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl41 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalChar As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalWord As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl48 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl49 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalRukoo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalAyat As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl54 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl58 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalSura As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalPara As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FQ_TotalManzil As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl63 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl66 As DevExpress.XtraEditors.LabelControl
+
+End Class
