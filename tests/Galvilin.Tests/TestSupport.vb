@@ -1,0 +1,63 @@
+' Helpers shared by the tests: a fresh copy of the sample database for each test, and an answerer
+' for the program's message boxes (a modal box would wait for a user under Xvfb).
+Imports System.Reflection
+
+Public Module TestSupport
+
+    ' Copies the built sample database into a new folder, points the program there (CurDirPath,
+    ' as Application.StartupPath is under the program) and opens the shared connection.
+    Public Function FreshDatabase() As String
+        Dim Dir As String = Path.Combine(Path.GetTempPath(), "galvilin-" & Guid.NewGuid().ToString("N"))
+        Dim Source As String = Path.GetDirectoryName(GetType(TestSupport).Assembly.Location)
+        CopyFolder(Source, Dir)
+        Galvilin.DataCon.Con.Close()
+        Galvilin.DataCon.CurDirPath = Dir
+        Galvilin.DataCon.Make_Con()
+        Galvilin.DataCon.Con.Open()
+        Return Dir
+    End Function
+
+    Private Sub CopyFolder(ByVal Source As String, ByVal Target As String)
+        Directory.CreateDirectory(Target)
+        For Each F As String In Directory.GetFiles(Source)
+            If Not F.EndsWith(".dll") AndAlso Not F.EndsWith(".pdb") Then File.Copy(F, Path.Combine(Target, Path.GetFileName(F)))
+        Next
+        For Each D As String In Directory.GetDirectories(Source)
+            CopyFolder(D, Path.Combine(Target, Path.GetFileName(D)))
+        Next
+    End Sub
+
+    ' Runs Action; every message box it shows is answered with Answer and its text recorded.
+    Public Function MessagesOf(ByVal Action As Action, Optional ByVal Answer As DialogResult = DialogResult.OK) As List(Of String)
+        Dim Shown As New List(Of String)
+        Dim T As New Timer With {.Interval = 30}
+        AddHandler T.Tick, Sub()
+                               For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If F.GetType().Name = "MessageBoxForm" AndAlso F.Visible Then
+                                       Dim Field As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       Shown.Add(CStr(Field.GetValue(F)))
+                                       F.DialogResult = Answer
+                                       F.Close()
+                                   End If
+                               Next
+                           End Sub
+        T.Start()
+        Try
+            Action()
+        Finally
+            T.Stop()
+            T.Dispose()
+        End Try
+        Return Shown
+    End Function
+
+    ' Lets the forms handle their pending messages (loads, paints, timers).
+    Public Sub Pump(Optional ByVal Milliseconds As Integer = 50)
+        Dim Until As Date = Now.AddMilliseconds(Milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While Now < Until
+    End Sub
+
+End Module
