@@ -44,7 +44,7 @@ Partial Class frmMain
         Me.DefaQir.ToolTip = "This is best for Range Playing"
         Me.DefaQir.ToolTipIconType = DevExpress.Utils.ToolTipIconType.Hand
         Me.DefaQir.ToolTipTitle = "Qir'at: Qari Abdul Basit Abdul Samad"
-        Me.scrollTimer.Interval = 1000
+        Me.t.Interval = 1000
         Me.Timer1News.Enabled = True
         Me.Timer1News.Interval = 1000
         '
