@@ -17,6 +17,21 @@ Public Module TestSupport
         Return Dir
     End Function
 
+    ' Runs a statement on the current test database (its own SQLite connection: the Jet stand-in's
+    ' OleDb types are ambiguous outside Galvilin) and returns the first column of its first row.
+    Public Function Sql(ByVal Statement As String, ByVal ParamArray Values() As Object) As Object
+        Dim File As String = Path.Combine(Galvilin.DataCon.CurDirPath, "KHQDB.CAD")
+        Using Con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & File)
+            Con.Open()
+            Using Cm As New Mono.Data.Sqlite.SqliteCommand(Statement, Con)
+                For Each V As Object In Values
+                    Cm.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = V})
+                Next
+                Return Cm.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
     Private Sub CopyFolder(ByVal Source As String, ByVal Target As String)
         Directory.CreateDirectory(Target)
         For Each F As String In Directory.GetFiles(Source)
