@@ -13,6 +13,12 @@ Namespace DevExpress.XtraEditors
                 Return _Appearance
             End Get
         End Property
+
+        ' A form opened after a skin was chosen takes that skin as it loads.
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            Global.DevExpress.LookAndFeel.UserLookAndFeel.Default.ActiveSkin.ApplyTo(Me)
+            MyBase.OnLoad(e)
+        End Sub
     End Class
 
 End Namespace
