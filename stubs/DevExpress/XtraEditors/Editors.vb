@@ -261,6 +261,11 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             AutoSize = False
             Properties = New Repository.RepositoryItemZoomTrackBar(Me)
+            ' Mono's TrackBar raises ValueChanged without going through OnValueChanged.
+            AddHandler ValueChanged, Sub(sender, e)
+                                         RaiseEvent EditValueChanging(Me, New Global.DevExpress.XtraEditors.Controls.ChangingEventArgs)
+                                         RaiseEvent EditValueChanged(Me, e)
+                                     End Sub
         End Sub
 
         ' The bar's value; Nothing leaves it as it is.
@@ -273,11 +278,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Protected Overrides Sub OnValueChanged(ByVal e As EventArgs)
-            RaiseEvent EditValueChanging(Me, New Global.DevExpress.XtraEditors.Controls.ChangingEventArgs)
-            MyBase.OnValueChanged(e)
-            RaiseEvent EditValueChanged(Me, e)
-        End Sub
     End Class
 
     Public Class ProgressBarControl
