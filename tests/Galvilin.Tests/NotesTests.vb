@@ -9,6 +9,8 @@ Public Class NotesTests
         Sql("Insert Into Notes (NoteTitle, SortNo, HTMLContents) Values ('A last note', 3, '<html><body><h3>Third</h3></body></html>')")
         Using F As New Notes
             F.Show()
+            Pump(300)
+            Assert.False(F.IsDisposed)
             Assert.Equal({"About this sample", "How to read", "A last note"}, F.NoteTitle.Properties.Items.Cast(Of Object).Select(Function(I) I.ToString))
             Assert.Contains("<h3>About this sample</h3>", F.BrowserTab.DocumentText)
             F.btnPre.PerformClick()

@@ -22,6 +22,19 @@ Namespace DevExpress.XtraEditors
             Set(ByVal value As Utils.ImageCollection)
                 _ImageList = value
                 MyBase.ImageList = If(value Is Nothing, Nothing, value.ImageList)
+                ImageIndex = _ImageIndex
+            End Set
+        End Property
+
+        ' An index past the collection's images draws no image (Mono's Button would throw on paint).
+        Private _ImageIndex As Integer = -1
+        Public Shadows Property ImageIndex As Integer
+            Get
+                Return _ImageIndex
+            End Get
+            Set(ByVal value As Integer)
+                _ImageIndex = value
+                MyBase.ImageIndex = If(MyBase.ImageList IsNot Nothing AndAlso value < MyBase.ImageList.Images.Count, value, -1)
             End Set
         End Property
 
