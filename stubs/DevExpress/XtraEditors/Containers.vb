@@ -79,6 +79,16 @@ Namespace DevExpress.XtraEditors
             Appearance = New Utils.AppearanceObject(Me)
         End Sub
 
+        ' An index past the items selects nothing (frmMain selects item 0 of a list that may be empty).
+        Public Shadows Property SelectedIndex As Integer
+            Get
+                Return MyBase.SelectedIndex
+            End Get
+            Set(ByVal value As Integer)
+                MyBase.SelectedIndex = If(value < Items.Count, value, -1)
+            End Set
+        End Property
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
