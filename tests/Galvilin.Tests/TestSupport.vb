@@ -66,6 +66,24 @@ Public Module TestSupport
         Return Shown
     End Function
 
+    ' Opens the main window as Splash's Continue button does (the default instance, which
+    ' SearchEngine also calls), on a fresh copy of the database.
+    Public Function OpenMain() As Galvilin.frmMain
+        FreshDatabase()
+        Dim F As Galvilin.frmMain = Galvilin.My.MyProject.Forms.frmMain
+        F.Show()
+        Pump(100)
+        Return F
+    End Function
+
+    ' Closes the main window as the user does: its Disposed handler saves the settings into
+    ' SysDef and closes the connection.
+    Public Sub CloseMain()
+        Galvilin.My.MyProject.Forms.frmMain.Close()
+        Galvilin.My.MyProject.Forms.frmMain = Nothing
+        Pump(50)
+    End Sub
+
     ' Lets the forms handle their pending messages (loads, paints, timers).
     Public Sub Pump(Optional ByVal Milliseconds As Integer = 50)
         Dim Until As Date = Now.AddMilliseconds(Milliseconds)
