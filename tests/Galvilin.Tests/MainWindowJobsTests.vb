@@ -1,0 +1,193 @@
+' The main window's jobs as a user runs them: bookmarks, the "More..." counts, audio from the page's
+' links, the settings saved at exit and restored at the next start, and the skins.
+Imports System.Reflection
+Imports Galvilin
+
+Public Class MainWindowJobsTests
+
+    ' The control of that name anywhere under Root.
+    Private Function Find(ByVal Root As Control, ByVal Name As String) As Control
+        Dim Found() As Control = Root.Controls.Find(Name, True)
+        Assert.NotEmpty(Found)
+        Return Found(0)
+    End Function
+
+    ' Clicks the page's link whose address ends in Tail (e.g. "QIR003"), as a user does.
+    Private Sub ClickLink(ByVal F As frmMain, ByVal Tail As String)
+        Dim Links As HtmlElementCollection = F.BrowserTab.Document.Links
+        For i As Integer = 0 To Links.Count - 1
+            If Links(i).GetAttribute("href").EndsWith(Tail) Then
+                CObj(F.BrowserTab.Controls(0)).ClickLink(i)
+                Exit Sub
+            End If
+        Next
+        Throw New Xunit.Sdk.XunitException("No link " & Tail)
+    End Sub
+
+    ' The window's player (a private field of the form).
+    Private Function Player(ByVal F As frmMain) As csMusicLibraryPro.csMusicLibrary
+        Return GetType(frmMain).GetField("csMusic", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)
+    End Function
+
+    Private Sub MakeFile(ByVal ParamArray Parts() As String)
+        Dim F As String = Path.Combine(Parts)
+        Directory.CreateDirectory(Path.GetDirectoryName(F))
+        File.WriteAllBytes(F, New Byte() {})
+    End Sub
+
+    ' Opens the main window again on the same database, as the next start does.
+    Private Function ReopenMain() As frmMain
+        Dim F As frmMain = Galvilin.My.MyProject.Forms.frmMain
+        F.Show()
+        Pump(100)
+        Return F
+    End Function
+
+    ' Clicks the tab of the docked panel of that name (Bookmarks, Statistics, settings...).
+    Private Sub ShowPanel(ByVal F As frmMain, ByVal Name As String)
+        CType(Find(F.panelContainer3.Controls("Tabs"), Name), RadioButton).PerformClick()
+    End Sub
+
+    Private Sub DoubleClick(ByVal C As Control)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, New Object() {EventArgs.Empty})
+    End Sub
+
+    ' ---- 6. Bookmarks ----
+
+    <Fact>
+    Public Sub BookmarkAddedFromThePageIsSavedGoneToAndDeleted()
+        Dim F As frmMain = OpenMain()
+        Try
+            ShowPanel(F, "DPBookmarks")
+            ClickLink(F, "BMA003")
+            Assert.True(F.bmPanel.Visible)
+            Assert.Equal("1.3", F.bmeref.Text)
+            F.bmename.Text = "Mark A"
+            F.bmSave.PerformClick()
+            Assert.False(F.bmPanel.Visible)
+            Assert.Equal("1.3", Sql("Select BRef From bookmarks where BName='Mark A'"))
+
+            ' Add takes the ayat shown; Save puts it in both lists.
+            F.bmAdd.PerformClick()
+            Assert.Equal("1.0", F.bmeref.Text)
+            F.bmename.Text = "Mark B"
+            F.bmeref.Text = "2.9"
+            F.bmSave.PerformClick()
+            Assert.Equal(New String() {"Mark A", "Mark B"}, CType(F.bmList, ListBox).Items.Cast(Of String)().ToArray())
+            Assert.Equal(New String() {"Mark A", "Mark B"}, CType(F.bmamlist, ListBox).Items.Cast(Of String)().ToArray())
+
+            ' Go jumps to the selected one (2:9, rukoo 3); double-click on the other list too.
+            F.bmGo.PerformClick()
+            Assert.Equal("2.9", F.QRFText.Text)
+            Assert.Equal(2, F.ContinueRukooNo.SelectedIndex)
+            F.bmamlist.SelectedIndex = 0
+            DoubleClick(F.bmamlist)
+            Assert.Equal("1.3", F.QRFText.Text)
+            F.bmList.SelectedIndex = 1
+            F.bmamlist.SelectedIndex = 0
+            DoubleClick(F.bmList)
+            Assert.Equal("1.3", F.QRFText.Text)
+
+            ' Delete, answered Yes, removes the selected one from the table and both lists.
+            Dim Shown As List(Of String) = MessagesOf(Sub() F.bmDelete.PerformClick(), DialogResult.Yes)
+            Assert.Equal("Are you sure you want to delete Mark A", Shown.Single())
+            Assert.Equal(0L, Sql("Select count(*) From bookmarks where BName='Mark A'"))
+            Assert.Equal(New String() {"Mark B"}, CType(F.bmamlist, ListBox).Items.Cast(Of String)().ToArray())
+            Assert.Equal("2.9", F.tmpBRef.Text)
+
+            ' Clear all, answered Yes, empties the table, both lists and the references.
+            MessagesOf(Sub() F.bmClear.PerformClick(), DialogResult.Yes)
+            Assert.Equal(0L, Sql("Select count(*) From bookmarks"))
+            Assert.Equal(0, CType(F.bmList, ListBox).Items.Count)
+            Assert.Equal(0, CType(F.bmamlist, ListBox).Items.Count)
+            Assert.Equal("", F.tmpbmamRef.Text)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveRefusesABlankNameOrReferenceAndADuplicateNameAndNoKeepsABookmark()
+        Dim F As frmMain = OpenMain()
+        Try
+            ShowPanel(F, "DPBookmarks")
+            F.bmAdd.PerformClick()
+            F.bmename.Text = "Mark A"
+            F.bmSave.PerformClick()
+
+            F.bmAdd.PerformClick()
+            F.bmename.Text = "  "
+            Assert.Equal("Invalid Name or Reference", MessagesOf(Sub() F.bmSave.PerformClick()).Single())
+            F.bmename.Text = "Mark C"
+            F.bmeref.Text = ""
+            Assert.Equal("Invalid Name or Reference", MessagesOf(Sub() F.bmSave.PerformClick()).Single())
+            F.bmename.Text = "Mark A"
+            F.bmeref.Text = "2.5"
+            Assert.Equal("Bookmark already exist", MessagesOf(Sub() F.bmSave.PerformClick()).Single())
+            Assert.True(F.bmPanel.Visible)
+            Assert.Equal(1L, Sql("Select count(*) From bookmarks"))
+            Assert.Equal(1, CType(F.bmList, ListBox).Items.Count)
+
+            ' A No to either question leaves the bookmark.
+            MessagesOf(Sub() F.bmDelete.PerformClick(), DialogResult.No)
+            MessagesOf(Sub() F.bmClear.PerformClick(), DialogResult.No)
+            Assert.Equal(1L, Sql("Select count(*) From bookmarks"))
+            Assert.Equal(1, CType(F.bmamlist, ListBox).Items.Count)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    ' ---- 7. The "More..." buttons ----
+
+    <Fact>
+    Public Sub EachMoreButtonOpensTheCountsOfItsScope()
+        Dim F As frmMain = OpenMain()
+        Try
+            CallRef(F, "2.9")
+            ' Button, scope, unit number, a part of the heading.
+            Dim Cases = New Object()() {
+                New Object() {F.SimpleButton3, "Quran", 0, "پورے قرآن"},
+                New Object() {F.SimpleButton8, "Sura", 2, "سورہ نمبر 2 "},
+                New Object() {F.SimpleButton7, "Rukoo", 3, "رکوع نمبر 2 "},
+                New Object() {F.SimpleButton6, "Ayat", 18, "آیت نمبر 9 "},
+                New Object() {F.SimpleButton5, "Para", 1, "پارہ نمبر 1 "},
+                New Object() {F.SimpleButton4, "Manzil", 1, "منزل نمبر 1 "}}
+            For Each C As Object() In Cases
+                F.XtraTabControl1.SelectedTab = CType(C(0), Button).Parent
+                CType(C(0), Button).PerformClick()
+                Pump()
+                Assert.Equal(CStr(C(1)), DataCon.DetailCountWhat)
+                Assert.Equal(CInt(C(2)), DataCon.DetailCountNo)
+                Assert.Contains(CStr(C(3)), DataCon.DetailCountHead)
+                Dim Opened As DetailCount = Application.OpenForms.OfType(Of DetailCount)().Single()
+                Opened.Close()
+                Pump()
+            Next
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheAyatsMoreOnAyatZeroOpensNothing()
+        Dim F As frmMain = OpenMain()
+        Try
+            Assert.Equal("0", F.SIAyatsList.Text)
+            F.XtraTabControl1.SelectedTab = F.XtraTabPage3
+            F.SimpleButton6.PerformClick()
+            Pump()
+            Assert.Empty(Application.OpenForms.OfType(Of DetailCount)())
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    Private Sub CallRef(ByVal F As frmMain, ByVal Ref As String)
+        F.QRFText.Text = Ref
+        F.QRFGo.PerformClick()
+        Pump()
+        Assert.Equal(Ref, F.QRFText.Text)
+    End Sub
+
+End Class
