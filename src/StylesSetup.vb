@@ -116,17 +116,17 @@ Public Class StylesSetup
 
         ' The size text is compared with the numbers 1 and 7 by VB's implicit conversion, so "7"
         ' passes and "0" fails.
-        If Not IsNumeric(ArabicFontSize.Text) Or ArabicFontSize.Text < 1 Or ArabicFontSize.Text > 7 Then
+        If Not IsNumeric(ArabicFontSize.Text) OrElse ArabicFontSize.Text < 1 OrElse ArabicFontSize.Text > 7 Then
             MsgBox("Invalid Arabic Font Size")
             Exit Sub
         End If
 
-        If Not IsNumeric(UrduFontSize.Text) Or UrduFontSize.Text < 1 Or UrduFontSize.Text > 7 Then
+        If Not IsNumeric(UrduFontSize.Text) OrElse UrduFontSize.Text < 1 OrElse UrduFontSize.Text > 7 Then
             MsgBox("Invalid Urdu Font Size")
             Exit Sub
         End If
 
-        If Not IsNumeric(EnglishFontSize.Text) Or EnglishFontSize.Text < 1 Or EnglishFontSize.Text > 7 Then
+        If Not IsNumeric(EnglishFontSize.Text) OrElse EnglishFontSize.Text < 1 OrElse EnglishFontSize.Text > 7 Then
             MsgBox("Invalid English Font Size")
             Exit Sub
         End If
