@@ -92,7 +92,7 @@ Public Class SearchEngine
     ''' Rows per page. btnSearch_Click recomputes it from the text box before paging, and
     ''' lbResultPages_SelectedIndexChanged uses it to find row bounds.
     ''' </summary>
-    Private ResultPerPage As Integer = DataCon.S_SearResuPerPage
+    Private ResultPerPage As Integer = Val(DataCon.S_SearResuPerPage)
     ''' <summary>
     ''' Inclusive row indexes into MainDTable for the page being rendered. Both are 0 when there are
     ''' no results.
