@@ -100,6 +100,7 @@ Public Class SearchTests
             Search(S, "", "ALLAH", "merciful")
             Assert.Equal({"ALLAH", "merciful", ""}, {S.SearchString1.Text, S.SearchString2.Text, S.SearchString3.Text})
             Assert.StartsWith("Found " & Count("Select count(*) From EnglishText1 Where EnglTextSrch like '%allah%' and EnglTextSrch like '%merciful%'") & " Lines", S.lblResult.Text)
+            Assert.Contains(">Allah</span>, the Most Gracious, the Most <span style=""background-color: #FFFF00"">Merciful</span>", S.BrowserTab.DocumentText)
             S.SearchNot2.Checked = True
             Search(S, "allah", "merciful")
             Assert.StartsWith("Found " & Count("Select count(*) From EnglishText1 Where EnglTextSrch like '%allah%' and EnglTextSrch not like '%merciful%'") & " Lines", S.lblResult.Text)
@@ -150,18 +151,27 @@ Public Class SearchTests
         End Try
     End Sub
 
-    ' The companion column and the view choice render the page again.
+    ' Each companion choice adds its column with the verse's text from that source (and its play
+    ' link); the view choice renders the page again with its fonts.
     <Fact>
     Public Sub CompanionColumnAndViewRenderThePageAgain()
         Dim F As frmMain = OpenMain()
         Try
+            ProgramSql("Insert Into AddonBooksInfo (BookTitle, BookType, BookLang, BookFont, FontName, Source) Values ('Test Book', 'Al-Quran', 'Arabic', 'System', '', '')")
+            ProgramSql("Insert Into AddonBooksText (BookTitle, AyatID, NormalText, AdvText) Values ('Test Book', 2, 'the book''s text', 'thebookstext')")
             Dim S As SearchEngine = OpenSearch(F)
-            Search(S, "judgement")
-            S.ShowWR.Text = "Urdu Translation"
-            Dim Page As String = S.BrowserTab.DocumentText
-            Assert.Contains(">Urdu Translation</font>", Page)
-            Assert.Contains(Sql("Select UrduTarjuma From UrduTarjuma Where AyatID=4").ToString, Page)
-            Assert.Contains("001003KIP", Page)
+            Search(S, "praise")
+            Dim Companions As New Dictionary(Of String, String) From {
+                {"Arabic Text", Sql("Select ArabicText From ArabicText Where AyatID=2") & "  <a href=""001001QIR"">"},
+                {"Urdu Translation", Sql("Select UrduTarjuma From UrduTarjuma Where AyatID=2") & "  <a href=""001001KIP"">"},
+                {"Tafseer Khazain-ul-Irfan", Sql("Select KITafseerText From KITafseerText Where AyatID=2") & "</font>"},
+                {"English Translation", Sql("Select EnglishText1 From EnglishText1 Where AyatID=2") & "</font>"},
+                {"Add-ons: Test Book", "the book's text  <a href=""001001QIR"">"}}
+            For Each C In Companions
+                S.ShowWR.Text = C.Key
+                Assert.Contains(">" & C.Key & "</font>", S.BrowserTab.DocumentText)
+                Assert.Contains(C.Value, S.BrowserTab.DocumentText)
+            Next
             S.ViewName.Text = "Large Fonts - Proof Reading"
             Assert.Contains("<font size=4 color=""Maroon""", S.BrowserTab.DocumentText)
         Finally
@@ -169,14 +179,20 @@ Public Class SearchTests
         End Try
     End Sub
 
-    ' An add-on book's lines are found under All as "Add-ons: <title>", and alone when the book is chosen.
+    ' One source gives only its lines; All gives an add-on book's lines too, labelled
+    ' "Add-ons: <title>"; a chosen book gives only its own.
     <Fact>
-    Public Sub AddonBookLinesAreFoundAndLabelled()
+    Public Sub SourcesChooseTheLines()
         Dim F As frmMain = OpenMain()
         Try
             ProgramSql("Insert Into AddonBooksInfo (BookTitle, BookType, BookLang, BookFont, FontName, Source) Values ('Test Book', 'Translation', 'English', 'System', '', '')")
             ProgramSql("Insert Into AddonBooksText (BookTitle, AyatID, NormalText, AdvText) Values ('Test Book', 4, 'King of the Day of Recompense', 'kingofthedayofrecompense'), ('Test Book', 5, 'Thee do we serve', 'theedoweserve')")
             Dim S As SearchEngine = OpenSearch(F)
+            S.SearchIn.Text = "Urdu Translation"
+            Search(S, "اللہ")
+            Assert.StartsWith("Found " & Count("Select count(*) From UrduTarjuma Where UrduTarjSrch like '%اللہ%'") & " Lines", S.lblResult.Text)
+            Assert.DoesNotContain(">Arabic Text</font>", S.BrowserTab.DocumentText)
+            S.SearchIn.Text = "All"
             Search(S, "day of")
             Assert.Equal("Found 2 Lines / Showing Line # 1 To 2", S.lblResult.Text)
             Assert.Contains(">Add-ons: Test Book</font>", S.BrowserTab.DocumentText)
