@@ -146,18 +146,20 @@ Public Class MainReadingTests
             Assert.Equal({"Invalid Reference"}, MessagesOf(Sub()
                                                                 F.QRFText.Text = "9.999"
                                                                 F.QRFGo.PerformClick()
+                                                                F.QRFText.Text = " "
+                                                                F.QRFGo.PerformClick()
                                                             End Sub))
             Assert.Equal("14", F.HLID.Text)
-            F.QRFText.Text = "1.3"
+            F.QRFText.Text = "2.7"
             Press(F.QRFText, Keys.Enter)
-            Assert.Equal(New Object() {"4", 0, False}, New Object() {F.HLID.Text, F.SuraList.SelectedIndex, F.btnForward1.Enabled})
+            Assert.Equal(New Object() {"16", 1, False}, New Object() {F.HLID.Text, F.ContinueRukooNo.SelectedIndex, F.btnForward1.Enabled})
             Click(F.RibbonPageGroup1, "btnBack1")
             Click(F.RibbonPageGroup1, "btnBack1")
             Assert.Equal(New Object() {"1", "1.0", False, True}, New Object() {F.HLID.Text, F.QRFText.Text, F.btnBack1.Enabled, F.btnForward1.Enabled})
             Click(F.RibbonPageGroup1, "btnForward1")
             Assert.Equal(New Object() {"14", "2.5", True}, New Object() {F.HLID.Text, F.QRFText.Text, F.btnBack1.Enabled})
             Click(F.RibbonPageGroup1, "btnForward1")
-            Assert.Equal(New Object() {"4", False, 3}, New Object() {F.HLID.Text, F.btnForward1.Enabled, F.cbHistory.Items.Count})
+            Assert.Equal(New Object() {"16", False, 3}, New Object() {F.HLID.Text, F.btnForward1.Enabled, F.cbHistory.Items.Count})
         Finally
             CloseMain()
         End Try
