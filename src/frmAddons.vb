@@ -128,7 +128,7 @@ Public Class frmAddons
             MsgBox("Please check... Some options are blank or invalid")
             Exit Sub
         End If
-        If BookLang.Text.Trim = "System" And FontName.Text.Trim = "" Then
+        If BookFont.Text.Trim = "Custom" And FontName.Text.Trim = "" Then
             MsgBox("Invalid Font Name")
             Exit Sub
         End If
@@ -284,7 +284,7 @@ Public Class frmAddons
             Exit Sub
         End If
 
-        If dataset.Tables(1).Rows.Count <> 1 And dataset.Tables(2).Rows.Count <> 6350 And dataset.Tables(2).Rows.Count <> 6236 Then
+        If dataset.Tables(1).Rows.Count <> 1 Or dataset.Tables(2).Rows.Count <> 6350 And dataset.Tables(2).Rows.Count <> 6236 Then
             MsgBox("Invalid XML File")
             Exit Sub
         End If

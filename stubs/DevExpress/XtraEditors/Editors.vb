@@ -114,6 +114,17 @@ Namespace DevExpress.XtraEditors
             MyBase.OnMouseClick(e)
             If TextLocked AndAlso Not DroppedDown Then DroppedDown = True
         End Sub
+
+        ' No item (-1) leaves no value, also when the text was set without choosing an item.
+        Public Overrides Property SelectedIndex As Integer
+            Get
+                Return MyBase.SelectedIndex
+            End Get
+            Set(ByVal value As Integer)
+                MyBase.SelectedIndex = value
+                If value = -1 Then Text = ""
+            End Set
+        End Property
     End Class
 
     ' Lists the installed font families.
