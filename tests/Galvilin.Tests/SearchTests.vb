@@ -225,15 +225,16 @@ Public Class SearchTests
             Assert.Equal(DataCon.TKIDIR & Sep & "002" & Sep & "002007.mp3", Player.filename)
             Assert.True(Player.isPlaying)
             S.ShowWR.Text = "Arabic Text"
-            DataCon.S_DefaQir = 1
-            ClickLink(S.BrowserTab, "002007QIR")
-            Assert.Equal(DataCon.ASFDIR & Sep & "002" & Sep & "002007.mp3", Player.filename)
             DataCon.S_DefaQir = 0
             ClickLink(S.BrowserTab, "002007QIR")
             Assert.Equal(DataCon.ABFDIR & Sep & "002.mp3", Player.filename)
             Assert.Equal(3, Player.positionInSec)
             Pump(2500)
             Assert.False(Player.isPlaying)
+            DataCon.S_DefaQir = 1
+            ClickLink(S.BrowserTab, "002007QIR")
+            Assert.Equal(DataCon.ASFDIR & Sep & "002" & Sep & "002007.mp3", Player.filename)
+            Assert.True(Player.isPlaying)
         Finally
             CloseAll()
         End Try
