@@ -67,9 +67,9 @@ Namespace Mono.WebKit
 
         ''' <summary>Loads a URL as the document and raises Navigated and DocumentCompleted (and
         ''' DocumentTitleChanged when the title changes).</summary>
-        Private Sub LoadPage(ByVal url As String)
+        Private Sub LoadPage(ByVal url As String, Optional ByVal html As String = Nothing)
             Dim oldTitle As String = page.Title
-            page.SetPage(url, ReadPage(url))
+            page.SetPage(url, If(html, ReadPage(url)))
             ShowPage()
             Try
                 RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(url))
@@ -142,8 +142,12 @@ Namespace Mono.WebKit
         Public Sub Home() Implements INavigation.Home
         End Sub
         Public Sub Reload() Implements INavigation.Reload
+            Reload(ReloadOption.None)
         End Sub
+        ' WebBrowser.Refresh (the program's, and Mono's after a modal dialog) forgets the document
+        ' until the page loads again: the page shown (a written one too) loads again.
         Public Sub Reload(ByVal [option] As ReloadOption) Implements INavigation.Reload
+            LoadPage(page.PageUrl, page.Html)
         End Sub
         Public Sub [Stop]() Implements INavigation.Stop
         End Sub

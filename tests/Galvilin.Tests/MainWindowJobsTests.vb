@@ -183,6 +183,126 @@ Public Class MainWindowJobsTests
         End Try
     End Sub
 
+    ' ---- 8. Audio ----
+
+    <Fact>
+    Public Sub Reciter1PlaysTheAyatsFileTranslationPlaysItsFileStopStopsAndTheSliderSetsTheVolume()
+        Dim F As frmMain = OpenMain()
+        Dim Dir As String = DataCon.CurDirPath
+        Try
+            ShowPanel(F, "DockPanel1")
+            F.DefaQir.SelectedIndex = 0
+            F.DefaQir.SelectedIndex = 1
+            Assert.Equal(1, DataCon.S_DefaQir)
+            Dim P As csMusicLibraryPro.csMusicLibrary = Player(F)
+
+            ' No file there yet: the player is handed the path and does not play.
+            ClickLink(F, "QIR003")
+            Assert.Equal(Dir & "\Audio\ASF\001\001003.mp3", P.filename)
+            Assert.False(P.isPlaying)
+            MakeFile(Dir, "Audio", "ASF", "001", "001003.mp3")
+            ClickLink(F, "QIR003")
+            Assert.True(P.isPlaying)
+            Assert.False(F.t.Enabled)
+
+            MakeFile(Dir, "Audio", "TKI", "001", "001004.mp3")
+            ClickLink(F, "KIP004")
+            Assert.Equal(Dir & "\Audio\TKI\001\001004.mp3", P.filename)
+            Assert.True(P.isPlaying)
+
+            F.PlayVolume.Value = 70
+            Assert.Equal(700, P.volumeLevel)
+
+            F.PlayStop.PerformClick()
+            Assert.False(P.isPlaying)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Reciter0PlaysTheSuraFileFromTheAyatsStartAndTheTimerStopsItPastTheEnd()
+        Dim F As frmMain = OpenMain()
+        Dim Dir As String = DataCon.CurDirPath
+        Try
+            ShowPanel(F, "DockPanel1")
+            F.DefaQir.SelectedIndex = 0
+            Assert.Equal(0, DataCon.S_DefaQir)
+            MakeFile(Dir, "Audio", "ABF", "001.mp3")
+            Dim P As csMusicLibraryPro.csMusicLibrary = Player(F)
+
+            ' Ayat 1:3 runs from second 16 to 20 of the sura's file.
+            ClickLink(F, "QIR003")
+            Assert.Equal(Dir & "\Audio\ABF\001.mp3", P.filename)
+            Assert.True(P.isPlaying)
+            Assert.InRange(P.positionInSec, 16, 17)
+            Assert.True(F.t.Enabled)
+
+            ' Within the ayat a tick lets it play; past its end (plus one second) the tick stops it.
+            Pump(1100)
+            Assert.True(P.isPlaying)
+            P.changePosition(23)
+            Pump(1100)
+            Assert.False(P.isPlaying)
+            Assert.False(F.t.Enabled)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheAudioSourceSetsTheFoldersAndBrowsePicksTheCustomOne()
+        Dim F As frmMain = OpenMain()
+        Dim Dir As String = DataCon.CurDirPath
+        Dim Custom As String = Path.Combine(Dir, "MyAudio")
+        Try
+            ShowPanel(F, "DockPanel1")
+            Assert.False(F.btnBrowse.Enabled)
+
+            F.DefaAF.SelectedIndex = 1
+            Assert.True(F.btnBrowse.Enabled)
+            Directory.CreateDirectory(Custom)
+            F.FolderBrowserDialog1.SelectedPath = Custom
+            AcceptDialog(Sub() F.btnBrowse.PerformClick())
+            Assert.Equal(Custom, F.AFPath.Text)
+            Assert.Equal(Custom, DataCon.S_AFPath)
+            MakeFile(Custom, "ASF", "001", "001002.mp3")
+            ClickLink(F, "QIR002")
+            Assert.Equal(Custom & "\ASF\001\001002.mp3", Player(F).filename)
+            Assert.True(Player(F).isPlaying)
+
+            F.DefaAF.SelectedIndex = 2
+            Assert.False(F.btnBrowse.Enabled)
+            Assert.StartsWith("http://", DataCon.ABFDIR)
+            Assert.Equal("/", DataCon.AudFolSap)
+
+            F.DefaAF.SelectedIndex = 0
+            Assert.Equal(Dir & "\Audio\TKI", DataCon.TKIDIR)
+            Assert.Equal("\", DataCon.AudFolSap)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    ' Runs Action, accepting (OK) the dialog it opens.
+    Private Sub AcceptDialog(ByVal Action As Action)
+        Dim T As New Timer With {.Interval = 50}
+        AddHandler T.Tick, Sub()
+                               For Each D As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If D.Modal AndAlso D.Visible Then
+                                       D.DialogResult = DialogResult.OK
+                                   End If
+                               Next
+                           End Sub
+        T.Start()
+        Try
+            Action()
+        Finally
+            T.Stop()
+            T.Dispose()
+        End Try
+    End Sub
+
     Private Sub CallRef(ByVal F As frmMain, ByVal Ref As String)
         F.QRFText.Text = Ref
         F.QRFGo.PerformClick()
