@@ -28,7 +28,7 @@ Public Class SearchTests
                 Exit Sub
             End If
         Next
-        Throw New Exception("No link " & HrefEnd & ": " & String.Join(" ", Links.Cast(Of HtmlElement).Select(Function(L) L.GetAttribute("href"))) & Browser.DocumentText)
+        Throw New Xunit.Sdk.XunitException("No link " & HrefEnd)
     End Sub
 
     ' Runs a statement through the program's own connection (its open readers lock out another).
