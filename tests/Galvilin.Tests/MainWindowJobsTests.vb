@@ -303,6 +303,97 @@ Public Class MainWindowJobsTests
         End Try
     End Sub
 
+    ' ---- 9. Exit saves the settings, the next start restores them ----
+
+    <Fact>
+    Public Sub ExitSavesTheSettingsIntoSysDefAndTheNextStartRestoresThem()
+        Dim F As frmMain = OpenMain()
+        Try
+            CType(Find(F.RibbonPageGroup6, "GalleryItems").Controls("Coffee"), Button).PerformClick()
+            F.PlayVolume.Value = 30
+            CallRef(F, "2.9")
+            F.ViewName.SelectedItem = "Large Fonts - Proof Reading"
+            F.ContentTitle.SelectedIndex = 0
+            ShowPanel(F, "DockPanel1")
+            F.DefaQir.SelectedIndex = 0
+            F.DefaAF.SelectedIndex = 1
+            F.FolderBrowserDialog1.SelectedPath = DataCon.CurDirPath
+            AcceptDialog(Sub() F.btnBrowse.PerformClick())
+            DataCon.S_SearResuPerPage = 25
+
+            CType(Find(F.RibbonPageGroup10, "btnExit"), Button).PerformClick()
+            Pump()
+            Assert.True(F.IsDisposed)
+            Assert.Equal("Coffee", Sql("Select LSkinName From SysDef where SDNo=1"))
+            Assert.Equal(30L, Sql("Select LVolume From SysDef where SDNo=1"))
+            Assert.Equal(2L, Sql("Select LSuraNo From SysDef where SDNo=1"))
+            Assert.Equal(9L, Sql("Select LAyatNo From SysDef where SDNo=1"))
+            Assert.Equal("Large Fonts - Proof Reading", Sql("Select ViewName From SysDef where SDNo=1"))
+            Assert.Equal("Al-Quran Only - Paragraph View", Sql("Select ContentTitle From SysDef where SDNo=1"))
+            Assert.Equal(25L, Sql("Select SearResuPerPage From SysDef where SDNo=1"))
+            Assert.Equal(0L, Sql("Select DefaQir From SysDef where SDNo=1"))
+            Assert.Equal(1L, Sql("Select DefaAF From SysDef where SDNo=1"))
+            Assert.Equal(DataCon.CurDirPath, Sql("Select AFPath From SysDef where SDNo=1"))
+
+            ' The next start, in a program whose skin is the first one again.
+            F.DefaultLookAndFeel1.LookAndFeel.SkinName = "Caramel"
+            F = ReopenMain()
+            Assert.Equal("Coffee", F.DefaultLookAndFeel1.LookAndFeel.SkinName)
+            Assert.Equal(30, F.PlayVolume.Value)
+            Assert.Equal(1, F.SuraList.SelectedIndex)
+            Assert.Equal("9", F.SIAyatsList.Text)
+            Assert.Equal(2, F.ContinueRukooNo.SelectedIndex)
+            Assert.Equal("Large Fonts - Proof Reading", F.ViewName.Text)
+            Assert.Equal("Al-Quran Only - Paragraph View", F.ContentTitle.Text)
+            Assert.Equal(0, F.DefaQir.SelectedIndex)
+            Assert.Equal(1, F.DefaAF.SelectedIndex)
+            Assert.Equal(DataCon.CurDirPath, F.AFPath.Text)
+            Assert.Equal(DataCon.CurDirPath & "\ASF", DataCon.ASFDIR)
+            Assert.Equal(25, DataCon.S_SearResuPerPage)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    ' ---- 10. Skins ----
+
+    <Fact>
+    Public Sub TheThemesGalleryAndTheSkinMenuApplyTheSkinAndTheMenuChecksTheActiveOne()
+        Dim F As frmMain = OpenMain()
+        Try
+            CType(Find(F.RibbonPageGroup6, "GalleryItems").Controls("Office Black"), Button).PerformClick()
+            Assert.Equal("Office Black", F.DefaultLookAndFeel1.LookAndFeel.SkinName)
+            Assert.Equal(System.Drawing.Color.FromArgb(83, 83, 83).ToArgb(), F.BackColor.ToArgb())
+
+            ' The skin menu checks the active skin only, and its items apply theirs.
+            Dim Skins As ToolStripItemCollection = OpenSkinMenu(F)
+            Assert.Equal(New String() {"Office Black"}, Skins.OfType(Of ToolStripMenuItem)().Where(Function(M) M.Checked).Select(Function(M) M.Text).ToArray())
+            Skins.OfType(Of ToolStripMenuItem)().Single(Function(M) M.Text = "Lilac").PerformClick()
+            Assert.Equal("Lilac", F.DefaultLookAndFeel1.LookAndFeel.SkinName)
+            Assert.Equal("Lilac", OpenSkinMenu(F).OfType(Of ToolStripMenuItem)().Single(Function(M) M.Checked).Text)
+
+            ' The gallery's drop-down lists every skin too.
+            Dim Arrow As Button = Find(F.RibbonPageGroup6, "rgbiThemesDropDown")
+            Arrow.PerformClick()
+            Pump()
+            Dim Gallery As Control = CType(Arrow.ContextMenuStrip.Items(0), ToolStripControlHost).Control
+            CType(Find(Gallery, "DropDownGallery").Controls("Sea Green"), Button).PerformClick()
+            Assert.Equal("Sea Green", F.DefaultLookAndFeel1.LookAndFeel.SkinName)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    Private Function OpenSkinMenu(ByVal F As frmMain) As ToolStripItemCollection
+        Dim B As Button = Find(F.RibbonControl.Controls.Find("Toolbar", True)(0), "iSkins")
+        B.PerformClick()
+        Pump()
+        Dim Menu As ContextMenuStrip = B.ContextMenuStrip
+        Dim Items As ToolStripItemCollection = Menu.Items
+        Menu.Close()
+        Return Items
+    End Function
+
     Private Sub CallRef(ByVal F As frmMain, ByVal Ref As String)
         F.QRFText.Text = Ref
         F.QRFGo.PerformClick()
