@@ -111,9 +111,8 @@ Public Class AddonsTests
                        A.BookFont.SelectedIndex = 1
                        A.FontName.Text = ""
                        Assert.Equal({"Invalid Font Name"}, MessagesOf(Sub() A.btnSave.PerformClick()))
+                       ' Only the font can be changed (type, language and source are disabled).
                        A.FontName.Text = "DejaVu Sans"
-                       A.BookLang.SelectedIndex = 2
-                       A.BookType.Text = "Tafseer"
                        Assert.Equal({"Saved Changes"}, MessagesOf(Sub() A.btnSave.PerformClick()))
                        A.btnNext.PerformClick()
                        Assert.Equal("Beta Book", A.BookTitle.Text)
@@ -122,7 +121,7 @@ Public Class AddonsTests
                        AddBook("Alpha Book", "Arabic", "System", "")
                        AddBook("Beta Book", "Urdu", "Custom", "Arial")
                    End Sub)
-        Assert.Equal("English|Tafseer|Custom|DejaVu Sans", Sql("Select BookLang || '|' || BookType || '|' || BookFont || '|' || FontName From AddonBooksInfo Where BookTitle='Alpha Book'"))
+        Assert.Equal("Arabic|Translation|Custom|DejaVu Sans", Sql("Select BookLang || '|' || BookType || '|' || BookFont || '|' || FontName From AddonBooksInfo Where BookTitle='Alpha Book'"))
         Assert.Equal("Urdu", Sql("Select BookLang From AddonBooksInfo Where BookTitle='Beta Book'"))
     End Sub
 
