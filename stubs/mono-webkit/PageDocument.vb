@@ -5,6 +5,7 @@
 Namespace Mono.WebKit
 
     Public Class PageDocument
+        Inherits PageNode
         Implements IDocument
 
         Friend Engine As PageEngine
@@ -19,6 +20,10 @@ Namespace Mono.WebKit
         Private Shared ReadOnly TagPattern As New Regex("<!--[\s\S]*?-->|<(/?)([a-zA-Z][a-zA-Z0-9]*)([^>]*)>|[^<]+|<")
         Private Shared ReadOnly AttrPattern As New Regex("([a-zA-Z_:][-a-zA-Z0-9_:.]*)\s*(?:=\s*(?:""([^""]*)""|'([^']*)'|([^\s>]+)))?")
         Private Shared ReadOnly BlockTags As String() = {"p", "div", "tr", "table", "li", "ul", "ol", "h1", "h2", "h3", "h4", "h5", "h6", "hr", "blockquote", "center", "body"}
+
+        Public Sub New()
+            MyBase.New("#document", NodeType.Document)
+        End Sub
 
         ''' <summary>Replaces the page: a new URL and HTML, from which title, links and text are read.</summary>
         Friend Sub SetPage(ByVal url As String, ByVal newHtml As String)
@@ -185,12 +190,8 @@ Namespace Mono.WebKit
             End Get
         End Property
 
-        Public Overrides Function GetHashCode() As Integer Implements IDocument.GetHashCode, INode.GetHashCode
+        Public Overrides Function GetHashCode() As Integer Implements IDocument.GetHashCode
             Return MyBase.GetHashCode()
-        End Function
-
-        Public Overrides Function Equals(ByVal obj As Object) As Boolean Implements INode.Equals
-            Return MyBase.Equals(obj)
         End Function
 
         ' Unused by the callers.
@@ -231,54 +232,6 @@ Namespace Mono.WebKit
         Public ReadOnly Property Stylesheets As IStylesheetList Implements IDocument.Stylesheets
         Public ReadOnly Property Window As IWindow Implements IDocument.Window
         Public Event LoadStopped As EventHandler Implements IDocument.LoadStopped
-
-        Public Function AppendChild(ByVal child As INode) As INode Implements INode.AppendChild
-            Return Nothing
-        End Function
-        Public Sub AttachEventHandler(ByVal eventName As String, ByVal handler As [Delegate]) Implements INode.AttachEventHandler
-        End Sub
-        Public Sub AttachEventHandler(ByVal eventName As String, ByVal handler As EventHandler) Implements INode.AttachEventHandler
-        End Sub
-        Public Sub DetachEventHandler(ByVal eventName As String, ByVal handler As [Delegate]) Implements INode.DetachEventHandler
-        End Sub
-        Public Sub DetachEventHandler(ByVal eventName As String, ByVal handler As EventHandler) Implements INode.DetachEventHandler
-        End Sub
-        Public Sub FireEvent(ByVal eventName As String) Implements INode.FireEvent
-        End Sub
-        Public Function InsertBefore(ByVal newChild As INode, ByVal refChild As INode) As INode Implements INode.InsertBefore
-            Return Nothing
-        End Function
-        Public Function RemoveChild(ByVal child As INode) As INode Implements INode.RemoveChild
-            Return Nothing
-        End Function
-        Public Function ReplaceChild(ByVal newChild As INode, ByVal oldChild As INode) As INode Implements INode.ReplaceChild
-            Return Nothing
-        End Function
-        Public ReadOnly Property AccessibleObject As IntPtr Implements INode.AccessibleObject
-        Public ReadOnly Property Attributes As IAttributeCollection Implements INode.Attributes
-        Public ReadOnly Property ChildNodes As INodeList Implements INode.ChildNodes
-        Public ReadOnly Property FirstChild As INode Implements INode.FirstChild
-        Public ReadOnly Property LastChild As INode Implements INode.LastChild
-        Public ReadOnly Property LocalName As String = "#document" Implements INode.LocalName
-        Public ReadOnly Property [Next] As INode Implements INode.Next
-        Public ReadOnly Property Owner As IDocument Implements INode.Owner
-        Public ReadOnly Property Parent As INode Implements INode.Parent
-        Public ReadOnly Property Previous As INode Implements INode.Previous
-        Public ReadOnly Property Type As NodeType = NodeType.Document Implements INode.Type
-        Public Property Value As String = "" Implements INode.Value
-        Public Event Click As NodeEventHandler Implements INode.Click
-        Public Event DoubleClick As NodeEventHandler Implements INode.DoubleClick
-        Public Event KeyDown As NodeEventHandler Implements INode.KeyDown
-        Public Event KeyPress As NodeEventHandler Implements INode.KeyPress
-        Public Event KeyUp As NodeEventHandler Implements INode.KeyUp
-        Public Event MouseDown As NodeEventHandler Implements INode.MouseDown
-        Public Event MouseEnter As NodeEventHandler Implements INode.MouseEnter
-        Public Event MouseLeave As NodeEventHandler Implements INode.MouseLeave
-        Public Event MouseMove As NodeEventHandler Implements INode.MouseMove
-        Public Event MouseOver As NodeEventHandler Implements INode.MouseOver
-        Public Event MouseUp As NodeEventHandler Implements INode.MouseUp
-        Public Event OnBlur As NodeEventHandler Implements INode.OnBlur
-        Public Event OnFocus As NodeEventHandler Implements INode.OnFocus
     End Class
 
 End Namespace

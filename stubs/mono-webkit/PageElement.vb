@@ -7,6 +7,7 @@
 Namespace Mono.WebKit
 
     Public Class PageElement
+        Inherits PageNode
         Implements IElement
 
         Friend ReadOnly Attrs As Dictionary(Of String, String)
@@ -19,6 +20,7 @@ Namespace Mono.WebKit
         Private ReadOnly tag As String
 
         Friend Sub New(ByVal tagName As String, ByVal attributes As Dictionary(Of String, String))
+            MyBase.New(Nothing, NodeType.Element)
             tag = tagName
             Attrs = attributes
         End Sub
@@ -66,32 +68,28 @@ Namespace Mono.WebKit
             End Get
         End Property
 
-        Public Sub AttachEventHandler(ByVal eventName As String, ByVal handler As [Delegate]) Implements INode.AttachEventHandler
+        Public Overrides Sub AttachEventHandler(ByVal eventName As String, ByVal handler As [Delegate])
             If eventName.ToLowerInvariant().EndsWith("click") AndAlso Not eventName.ToLowerInvariant().EndsWith("dblclick") Then handlers.Add(handler)
         End Sub
 
-        Public Sub AttachEventHandler(ByVal eventName As String, ByVal handler As EventHandler) Implements INode.AttachEventHandler
+        Public Overrides Sub AttachEventHandler(ByVal eventName As String, ByVal handler As EventHandler)
             AttachEventHandler(eventName, CType(handler, [Delegate]))
         End Sub
 
-        Public Sub DetachEventHandler(ByVal eventName As String, ByVal handler As [Delegate]) Implements INode.DetachEventHandler
+        Public Overrides Sub DetachEventHandler(ByVal eventName As String, ByVal handler As [Delegate])
             handlers.Remove(handler)
         End Sub
 
-        Public Sub DetachEventHandler(ByVal eventName As String, ByVal handler As EventHandler) Implements INode.DetachEventHandler
+        Public Overrides Sub DetachEventHandler(ByVal eventName As String, ByVal handler As EventHandler)
             handlers.Remove(handler)
         End Sub
 
-        Public Overrides Function GetHashCode() As Integer Implements IElement.GetHashCode, INode.GetHashCode
+        Public Overrides Function GetHashCode() As Integer Implements IElement.GetHashCode
             Return MyBase.GetHashCode()
         End Function
 
-        Public Overrides Function Equals(ByVal obj As Object) As Boolean Implements INode.Equals
-            Return MyBase.Equals(obj)
-        End Function
-
         ' Unused by the callers.
-        Public Function AppendChild(ByVal child As IElement) As IElement Implements IElement.AppendChild
+        Public Overloads Function AppendChild(ByVal child As IElement) As IElement Implements IElement.AppendChild
             Return Nothing
         End Function
         Public Sub Blur() Implements IElement.Blur
@@ -123,46 +121,6 @@ Namespace Mono.WebKit
         Public ReadOnly Property ScrollWidth As Integer Implements IElement.ScrollWidth
         Public Property Style As String = "" Implements IElement.Style
         Public Property TabIndex As Integer Implements IElement.TabIndex
-
-        Public Function AppendChild(ByVal child As INode) As INode Implements INode.AppendChild
-            Return Nothing
-        End Function
-        Public Sub FireEvent(ByVal eventName As String) Implements INode.FireEvent
-        End Sub
-        Public Function InsertBefore(ByVal newChild As INode, ByVal refChild As INode) As INode Implements INode.InsertBefore
-            Return Nothing
-        End Function
-        Public Function RemoveChild(ByVal child As INode) As INode Implements INode.RemoveChild
-            Return Nothing
-        End Function
-        Public Function ReplaceChild(ByVal newChild As INode, ByVal oldChild As INode) As INode Implements INode.ReplaceChild
-            Return Nothing
-        End Function
-        Public ReadOnly Property AccessibleObject As IntPtr Implements INode.AccessibleObject
-        Public ReadOnly Property Attributes As IAttributeCollection Implements INode.Attributes
-        Public ReadOnly Property ChildNodes As INodeList Implements INode.ChildNodes
-        Public ReadOnly Property FirstChild As INode Implements INode.FirstChild
-        Public ReadOnly Property LastChild As INode Implements INode.LastChild
-        Public ReadOnly Property LocalName As String Implements INode.LocalName
-        Public ReadOnly Property [Next] As INode Implements INode.Next
-        Public ReadOnly Property Owner As IDocument Implements INode.Owner
-        Public ReadOnly Property Parent As INode Implements INode.Parent
-        Public ReadOnly Property Previous As INode Implements INode.Previous
-        Public ReadOnly Property Type As NodeType = NodeType.Element Implements INode.Type
-        Public Property Value As String = "" Implements INode.Value
-        Public Event Click As NodeEventHandler Implements INode.Click
-        Public Event DoubleClick As NodeEventHandler Implements INode.DoubleClick
-        Public Event KeyDown As NodeEventHandler Implements INode.KeyDown
-        Public Event KeyPress As NodeEventHandler Implements INode.KeyPress
-        Public Event KeyUp As NodeEventHandler Implements INode.KeyUp
-        Public Event MouseDown As NodeEventHandler Implements INode.MouseDown
-        Public Event MouseEnter As NodeEventHandler Implements INode.MouseEnter
-        Public Event MouseLeave As NodeEventHandler Implements INode.MouseLeave
-        Public Event MouseMove As NodeEventHandler Implements INode.MouseMove
-        Public Event MouseOver As NodeEventHandler Implements INode.MouseOver
-        Public Event MouseUp As NodeEventHandler Implements INode.MouseUp
-        Public Event OnBlur As NodeEventHandler Implements INode.OnBlur
-        Public Event OnFocus As NodeEventHandler Implements INode.OnFocus
     End Class
 
     ''' <summary>A list of links, enumerated by Mono's HtmlElementCollection.</summary>
