@@ -389,7 +389,7 @@ Namespace DevExpress.XtraBars
 
     ' Each LinkPersistInfo added becomes a link of the sub item.
     Public Class LinkPersistInfoCollection
-        Inherits ObjectModel.Collection(Of LinkPersistInfo)
+        Inherits RangeCollection(Of LinkPersistInfo)
 
         Private ReadOnly Links As BarItemLinkCollection
 
@@ -397,15 +397,20 @@ Namespace DevExpress.XtraBars
             Me.Links = links
         End Sub
 
-        Public Sub AddRange(ByVal infos As LinkPersistInfo())
-            For Each info As LinkPersistInfo In infos
-                Add(info)
-            Next
-        End Sub
-
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As LinkPersistInfo)
             MyBase.InsertItem(index, item)
             Links.Add(item.Item, item.BeginGroup)
+        End Sub
+    End Class
+
+    ' A collection the designer fills with AddRange, one Add an item.
+    Public Class RangeCollection(Of T)
+        Inherits ObjectModel.Collection(Of T)
+
+        Public Sub AddRange(ByVal items As T())
+            For Each item As T In items
+                Add(item)
+            Next
         End Sub
     End Class
 

@@ -225,18 +225,12 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
 
     Public Class GalleryItemGroupCollection
-        Inherits ObjectModel.Collection(Of GalleryItemGroup)
+        Inherits RangeCollection(Of GalleryItemGroup)
 
         Private ReadOnly Gallery As RibbonGallery
 
         Friend Sub New(ByVal gallery As RibbonGallery)
             Me.Gallery = gallery
-        End Sub
-
-        Public Sub AddRange(ByVal groups As GalleryItemGroup())
-            For Each group As GalleryItemGroup In groups
-                Add(group)
-            Next
         End Sub
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As GalleryItemGroup)

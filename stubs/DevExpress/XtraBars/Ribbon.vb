@@ -136,18 +136,12 @@ Namespace DevExpress.XtraBars.Ribbon
 
     ' The ribbon's items: each item takes its pictures from the ribbon's image collections.
     Public Class RibbonBarItems
-        Inherits ObjectModel.Collection(Of BarItem)
+        Inherits RangeCollection(Of BarItem)
 
         Private ReadOnly Owner As RibbonControl
 
         Friend Sub New(ByVal owner As RibbonControl)
             Me.Owner = owner
-        End Sub
-
-        Public Sub AddRange(ByVal items As BarItem())
-            For Each item As BarItem In items
-                Add(item)
-            Next
         End Sub
 
         Public Function CreateCheckItem(ByVal caption As String, ByVal check As Boolean) As BarCheckItem
@@ -165,18 +159,12 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
 
     Public Class RibbonPageCollection
-        Inherits ObjectModel.Collection(Of RibbonPage)
+        Inherits RangeCollection(Of RibbonPage)
 
         Private ReadOnly Tabs As TabControl
 
         Friend Sub New(ByVal tabs As TabControl)
             Me.Tabs = tabs
-        End Sub
-
-        Public Sub AddRange(ByVal pages As RibbonPage())
-            For Each page As RibbonPage In pages
-                Add(page)
-            Next
         End Sub
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As RibbonPage)
@@ -207,18 +195,12 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
 
     Public Class RibbonPageGroupCollection
-        Inherits ObjectModel.Collection(Of RibbonPageGroup)
+        Inherits RangeCollection(Of RibbonPageGroup)
 
         Private ReadOnly Panel As Control
 
         Friend Sub New(ByVal panel As Control)
             Me.Panel = panel
-        End Sub
-
-        Public Sub AddRange(ByVal groups As RibbonPageGroup())
-            For Each group As RibbonPageGroup In groups
-                Add(group)
-            Next
         End Sub
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As RibbonPageGroup)
