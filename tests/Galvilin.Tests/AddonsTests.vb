@@ -27,20 +27,9 @@ Public Class AddonsTests
         Sql("Insert Into AddonBooksText (BookTitle, AyatID, NormalText, AdvText) Select ?, ID, ? || ' text ' || ID, '' From AyatsFile", Title, Title)
     End Sub
 
-    ' OpenMain, with Before run on the fresh database before the main window opens (its open
-    ' readers keep another connection from writing).
-    Private Function OpenMainAfter(ByVal Before As Action) As frmMain
-        FreshDatabase()
-        If Before IsNot Nothing Then Before()
-        Dim F As frmMain = Galvilin.My.MyProject.Forms.frmMain
-        F.Show()
-        Pump(100)
-        Return F
-    End Function
-
     ' Opens the main window and the Add-ons window from its ribbon, works on it and closes both.
     Private Sub WithAddons(ByVal Work As Action(Of frmAddons), Optional ByVal Before As Action = Nothing)
-        Dim F As frmMain = OpenMainAfter(Before)
+        Dim F As frmMain = OpenMain(Before)
         Try
             ClickRibbon(F.RibbonPageGroup5, "btnAddOn")
             Dim A As frmAddons = Application.OpenForms.OfType(Of frmAddons)().Single()
@@ -142,7 +131,7 @@ Public Class AddonsTests
     <Fact>
     Public Sub ABookIsAContentInContentsSetupAndItsTextShowsInTheMainPage()
         Const Title As String = "Arabic, Urdu, English, Transliteration & Urdu Tafseer"
-        Dim F As frmMain = OpenMainAfter(Sub() AddBook("Alpha Book", "English", "System", ""))
+        Dim F As frmMain = OpenMain(Sub() AddBook("Alpha Book", "English", "System", ""))
         Try
             WhileShown(Of ContentsSetup)(Sub() ClickRibbon(F.RibbonPageGroup5, "btnContents"),
                                          Sub(C)

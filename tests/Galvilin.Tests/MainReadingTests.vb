@@ -8,14 +8,11 @@ Public Class MainReadingTests
 
     ' Opens the main window on a fresh copy of the database changed first by Statements.
     Private Function OpenMainWith(ByVal ParamArray Statements() As String) As frmMain
-        FreshDatabase()
-        For Each S As String In Statements
-            Sql(S)
-        Next
-        Dim F As frmMain = Galvilin.My.MyProject.Forms.frmMain
-        F.Show()
-        Pump(100)
-        Return F
+        Return OpenMain(Sub()
+                            For Each S As String In Statements
+                                Sql(S)
+                            Next
+                        End Sub)
     End Function
 
     Private Function Page() As String

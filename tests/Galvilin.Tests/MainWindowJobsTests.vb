@@ -35,14 +35,6 @@ Public Class MainWindowJobsTests
         File.WriteAllBytes(F, New Byte() {})
     End Sub
 
-    ' Opens the main window again on the same database, as the next start does.
-    Private Function ReopenMain() As frmMain
-        Dim F As frmMain = Galvilin.My.MyProject.Forms.frmMain
-        F.Show()
-        Pump(100)
-        Return F
-    End Function
-
     ' Clicks the tab of the docked panel of that name (Bookmarks, Statistics, settings...).
     Private Sub ShowPanel(ByVal F As frmMain, ByVal Name As String)
         CType(Find(F.panelContainer3.Controls("Tabs"), Name), RadioButton).PerformClick()
@@ -337,7 +329,7 @@ Public Class MainWindowJobsTests
 
             ' The next start, in a program whose skin is the first one again.
             F.DefaultLookAndFeel1.LookAndFeel.SkinName = "Caramel"
-            F = ReopenMain()
+            F = ShowMain()
             Assert.Equal("Coffee", F.DefaultLookAndFeel1.LookAndFeel.SkinName)
             Assert.Equal(30, F.PlayVolume.Value)
             Assert.Equal(1, F.SuraList.SelectedIndex)

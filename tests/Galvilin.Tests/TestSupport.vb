@@ -67,9 +67,16 @@ Public Module TestSupport
     End Function
 
     ' Opens the main window as Splash's Continue button does (the default instance, which
-    ' SearchEngine also calls), on a fresh copy of the database.
-    Public Function OpenMain() As Galvilin.frmMain
+    ' SearchEngine also calls), on a fresh copy of the database; Before, when given, runs on that
+    ' database before the window opens (the window's open readers keep another connection from writing).
+    Public Function OpenMain(Optional ByVal Before As Action = Nothing) As Galvilin.frmMain
         FreshDatabase()
+        If Before IsNot Nothing Then Before()
+        Return ShowMain()
+    End Function
+
+    ' Opens the main window on the database in use, as the program's next start does.
+    Public Function ShowMain() As Galvilin.frmMain
         Dim F As Galvilin.frmMain = Galvilin.My.MyProject.Forms.frmMain
         F.Show()
         Pump(100)
