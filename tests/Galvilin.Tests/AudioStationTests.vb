@@ -22,12 +22,6 @@ Public Class AudioStationTests
         Return Dir
     End Function
 
-    Private Sub MakeFile(ByVal ParamArray Parts() As String)
-        Dim F As String = Path.Combine(Parts)
-        Directory.CreateDirectory(Path.GetDirectoryName(F))
-        File.WriteAllBytes(F, New Byte() {})
-    End Sub
-
     Private Function OpenOnSura2Ayat5() As AudioStation
         Dim F As New AudioStation
         F.Show()

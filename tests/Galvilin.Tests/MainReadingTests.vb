@@ -15,10 +15,6 @@ Public Class MainReadingTests
                         End Sub)
     End Function
 
-    Private Function Page() As String
-        Return File.ReadAllText(Path.Combine(DataCon.CurDirPath, "qview.html"))
-    End Function
-
     ' The user clicks into a list or picker and picks an entry (the handlers act on focused ones).
     Private Sub Pick(ByVal Box As ListControl, ByVal Index As Integer)
         Box.Focus()
@@ -47,14 +43,14 @@ Public Class MainReadingTests
     Public Sub EachContentTitleLaysOutThePage()
         Dim F As frmMain = OpenMain()
         Try
-            Assert.Contains("<a name=""2""></a>", Page())
-            Assert.Contains("(ف۱)  -  </font><font size=4 color=""Navy"" face=""Nafees Web Naskh"">حمد کا مطلب", Page())
+            Assert.Contains("<a name=""2""></a>", MainPage())
+            Assert.Contains("(ف۱)  -  </font><font size=4 color=""Navy"" face=""Nafees Web Naskh"">حمد کا مطلب", MainPage())
             Choose(F.ContentTitle, "Al-Quran Only - Paragraph View")
-            Assert.Contains("<a href=""QIR001"">اَلْحَمْدُ", Page())
-            Assert.DoesNotContain("<a name=", Page())
+            Assert.Contains("<a href=""QIR001"">اَلْحَمْدُ", MainPage())
+            Assert.DoesNotContain("<a name=", MainPage())
             Assert.DoesNotContain("حمد کا مطلب", F.BrowserTab.DocumentText)
             Choose(F.ContentTitle, "Arabic & Urdu, Transliteration & English - Two Columns")
-            Assert.Contains("<td width=""50%"" dir=""ltr"" valign=""top""><p style=""line-height:1.5; margin-top: 0; margin-bottom: 0"" align=""justify""><font size=3 color=""Black"" face=""Arial"">Alhamdu", Page())
+            Assert.Contains("<td width=""50%"" dir=""ltr"" valign=""top""><p style=""line-height:1.5; margin-top: 0; margin-bottom: 0"" align=""justify""><font size=3 color=""Black"" face=""Arial"">Alhamdu", MainPage())
             Assert.Contains("<td width=""100%"" dir=""rtl"" valign=""top"" colspan = ""2"" >", F.BrowserTab.DocumentText)
         Finally
             CloseMain()
@@ -65,11 +61,11 @@ Public Class MainReadingTests
     Public Sub AnotherViewRebuildsThePageWithItsFontsSpacingAndCorners()
         Dim F As frmMain = OpenMain()
         Try
-            Assert.Contains("<font size=5 color=""Black"" face=""Al Qalam Quran 2"">اَلْحَمْدُ لِلّٰهِ", Page())
+            Assert.Contains("<font size=5 color=""Black"" face=""Al Qalam Quran 2"">اَلْحَمْدُ لِلّٰهِ", MainPage())
             Choose(F.ViewName, "Large Fonts - Proof Reading")
-            Assert.Contains("<font size=7 color=""Black"" face=""Al Qalam Quran 2"">اَلْحَمْدُ – لِلّٰهِ", Page())
-            Assert.Contains("<font size=5 color=""Navy"" face=""Nafees Web Naskh"">سب تعریفیں", Page())
-            Assert.Contains("<hr color=""Red"" size=""1"">", Page())
+            Assert.Contains("<font size=7 color=""Black"" face=""Al Qalam Quran 2"">اَلْحَمْدُ – لِلّٰهِ", MainPage())
+            Assert.Contains("<font size=5 color=""Navy"" face=""Nafees Web Naskh"">سب تعریفیں", MainPage())
+            Assert.Contains("<hr color=""Red"" size=""1"">", MainPage())
             Assert.Contains("corner2.jpg", F.BrowserTab.DocumentText)
         Finally
             CloseMain()
@@ -83,7 +79,7 @@ Public Class MainReadingTests
             Assert.Equal({"This is first Rukoo"}, MessagesOf(Sub() Click(F.RibbonStatusBar, "PrevRuk")))
             Click(F.RibbonStatusBar, "NextRuk")
             Assert.Equal(New Object() {"9", 1, 0, 0, "20", "2.0"}, New Object() {F.HLID.Text, F.SuraList.SelectedIndex, F.SIAyatsList.SelectedIndex, F.N_RukooNo.SelectedIndex, F.NS_TotalAyat.Text, F.QRFText.Text})
-            Assert.Contains("الٓمّٓ ۝۱", Page())
+            Assert.Contains("الٓمّٓ ۝۱", MainPage())
             Click(F.RibbonStatusBar, "NextRuk")
             Assert.Equal(New Object() {"17", 8, 1, "13"}, New Object() {F.HLID.Text, F.SIAyatsList.SelectedIndex, F.N_RukooNo.SelectedIndex, F.NR_TotalAyat.Text})
             Assert.Equal({"This is last Rukoo"}, MessagesOf(Sub() Click(F.RibbonStatusBar, "NextRuk")))
@@ -172,7 +168,7 @@ Public Class MainReadingTests
             F.SimpleButton1.PerformClick()
             Pump(30)
             Assert.Equal(New Object() {"14", 1, 5, "2.5"}, New Object() {F.HLID.Text, F.SuraList.SelectedIndex, F.SIAyatsList.SelectedIndex, F.QRFText.Text})
-            Assert.Contains("bgcolor=""#CCFFCC""><p style=""line-height:1.5 ; margin-top: 0; margin-bottom: 0"" align=""center""><u><b><font size=3 color=""Red"" face=""Arial"">Sajda of recitation", Page())
+            Assert.Contains("bgcolor=""#CCFFCC""><p style=""line-height:1.5 ; margin-top: 0; margin-bottom: 0"" align=""center""><u><b><font size=3 color=""Red"" face=""Arial"">Sajda of recitation", MainPage())
         Finally
             CloseMain()
         End Try

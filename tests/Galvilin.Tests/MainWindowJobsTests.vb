@@ -12,28 +12,10 @@ Public Class MainWindowJobsTests
         Return Found(0)
     End Function
 
-    ' Clicks the page's link whose address ends in Tail (e.g. "QIR003"), as a user does.
-    Private Sub ClickLink(ByVal F As frmMain, ByVal Tail As String)
-        Dim Links As HtmlElementCollection = F.BrowserTab.Document.Links
-        For i As Integer = 0 To Links.Count - 1
-            If Links(i).GetAttribute("href").EndsWith(Tail) Then
-                CObj(F.BrowserTab.Controls(0)).ClickLink(i)
-                Exit Sub
-            End If
-        Next
-        Throw New Xunit.Sdk.XunitException("No link " & Tail)
-    End Sub
-
     ' The window's player (a private field of the form).
     Private Function Player(ByVal F As frmMain) As csMusicLibraryPro.csMusicLibrary
         Return GetType(frmMain).GetField("csMusic", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)
     End Function
-
-    Private Sub MakeFile(ByVal ParamArray Parts() As String)
-        Dim F As String = Path.Combine(Parts)
-        Directory.CreateDirectory(Path.GetDirectoryName(F))
-        File.WriteAllBytes(F, New Byte() {})
-    End Sub
 
     ' Clicks the tab of the docked panel of that name (Bookmarks, Statistics, settings...).
     Private Sub ShowPanel(ByVal F As frmMain, ByVal Name As String)
@@ -51,7 +33,7 @@ Public Class MainWindowJobsTests
         Dim F As frmMain = OpenMain()
         Try
             ShowPanel(F, "DPBookmarks")
-            ClickLink(F, "BMA003")
+            ClickLink(F.BrowserTab, "BMA003")
             Assert.True(F.bmPanel.Visible)
             Assert.Equal("1.3", F.bmeref.Text)
             F.bmename.Text = "Mark A"
@@ -189,16 +171,16 @@ Public Class MainWindowJobsTests
             Dim P As csMusicLibraryPro.csMusicLibrary = Player(F)
 
             ' No file there yet: the player is handed the path and does not play.
-            ClickLink(F, "QIR003")
+            ClickLink(F.BrowserTab, "QIR003")
             Assert.Equal(Dir & "\Audio\ASF\001\001003.mp3", P.filename)
             Assert.False(P.isPlaying)
             MakeFile(Dir, "Audio", "ASF", "001", "001003.mp3")
-            ClickLink(F, "QIR003")
+            ClickLink(F.BrowserTab, "QIR003")
             Assert.True(P.isPlaying)
             Assert.False(F.t.Enabled)
 
             MakeFile(Dir, "Audio", "TKI", "001", "001004.mp3")
-            ClickLink(F, "KIP004")
+            ClickLink(F.BrowserTab, "KIP004")
             Assert.Equal(Dir & "\Audio\TKI\001\001004.mp3", P.filename)
             Assert.True(P.isPlaying)
 
@@ -224,7 +206,7 @@ Public Class MainWindowJobsTests
             Dim P As csMusicLibraryPro.csMusicLibrary = Player(F)
 
             ' Ayat 1:3 runs from second 16 to 20 of the sura's file.
-            ClickLink(F, "QIR003")
+            ClickLink(F.BrowserTab, "QIR003")
             Assert.Equal(Dir & "\Audio\ABF\001.mp3", P.filename)
             Assert.True(P.isPlaying)
             Assert.InRange(P.positionInSec, 16, 17)
@@ -259,7 +241,7 @@ Public Class MainWindowJobsTests
             Assert.Equal(Custom, F.AFPath.Text)
             Assert.Equal(Custom, DataCon.S_AFPath)
             MakeFile(Custom, "ASF", "001", "001002.mp3")
-            ClickLink(F, "QIR002")
+            ClickLink(F.BrowserTab, "QIR002")
             Assert.Equal(Custom & "\ASF\001\001002.mp3", Player(F).filename)
             Assert.True(Player(F).isPlaying)
 

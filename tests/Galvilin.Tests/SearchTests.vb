@@ -19,18 +19,6 @@ Public Class SearchTests
         S.btnSearch.PerformClick()
     End Sub
 
-    ' Clicks the result page's link whose href ends so.
-    Private Sub ClickLink(ByVal Browser As WebBrowser, ByVal HrefEnd As String)
-        Dim Links As HtmlElementCollection = Browser.Document.Links
-        For i As Integer = 0 To Links.Count - 1
-            If Links(i).GetAttribute("href").EndsWith(HrefEnd) Then
-                CObj(Browser.Controls(0)).ClickLink(i)
-                Exit Sub
-            End If
-        Next
-        Throw New Xunit.Sdk.XunitException("No link " & HrefEnd)
-    End Sub
-
     ' Runs a statement through the program's own connection (its open readers lock out another).
     Private Sub ProgramSql(ByVal Statement As String)
         Dim Cm As Object = Activator.CreateInstance(GetType(DataCon).Assembly.GetType("System.Data.OleDb.OleDbCommand"), Statement, DataCon.Con)

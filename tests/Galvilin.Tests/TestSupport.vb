@@ -91,6 +91,25 @@ Public Module TestSupport
         Pump(50)
     End Sub
 
+    ' Clicks the page's link whose href ends in HrefEnd (e.g. "QIR003"), as a user does.
+    Public Sub ClickLink(ByVal Browser As WebBrowser, ByVal HrefEnd As String)
+        Dim Links As HtmlElementCollection = Browser.Document.Links
+        For i As Integer = 0 To Links.Count - 1
+            If Links(i).GetAttribute("href").EndsWith(HrefEnd) Then
+                CObj(Browser.Controls(0)).ClickLink(i)
+                Exit Sub
+            End If
+        Next
+        Throw New Xunit.Sdk.XunitException("No link " & HrefEnd)
+    End Sub
+
+    ' Makes an empty file at the path of those parts, with its folders.
+    Public Sub MakeFile(ByVal ParamArray Parts() As String)
+        Dim F As String = Path.Combine(Parts)
+        Directory.CreateDirectory(Path.GetDirectoryName(F))
+        File.WriteAllBytes(F, New Byte() {})
+    End Sub
+
     ' Lets the forms handle their pending messages (loads, paints, timers).
     Public Sub Pump(Optional ByVal Milliseconds As Integer = 50)
         Dim Until As Date = Now.AddMilliseconds(Milliseconds)
