@@ -16,27 +16,21 @@ Public Class DownloadsAndPagesTests
     ' offered) and every message box; returns the messages.
     Private Function Saving(ByVal Action As Action, ByVal Target As String, ByRef Suggested As String) As List(Of String)
         Dim Offered As String = Nothing
-        Dim T As New Timer With {.Interval = 30}
-        AddHandler T.Tick, Sub()
-                               For Each D As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If D.GetType().Name = "DialogForm" AndAlso D.Visible Then
-                                       Dim Dialog As Object = D.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(D)
-                                       Dim Field = Function(N As String) GetType(FileDialog).GetField(N, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)
-                                       Dim Name As ComboBox = Field("fileNameComboBox")
-                                       Offered = Name.Text
-                                       Name.Text = Target
-                                       CType(Field("openSaveButton"), Button).PerformClick()
-                                   End If
-                               Next
-                           End Sub
-        T.Start()
-        Try
-            Return MessagesOf(Action)
-        Finally
-            T.Stop()
-            T.Dispose()
-            Suggested = Offered
-        End Try
+        Dim Shown As List(Of String) = Nothing
+        WhileTicking(Sub()
+                         For Each D As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                             If D.GetType().Name = "DialogForm" AndAlso D.Visible Then
+                                 Dim Dialog As Object = D.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(D)
+                                 Dim Field = Function(N As String) GetType(FileDialog).GetField(N, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)
+                                 Dim Name As ComboBox = Field("fileNameComboBox")
+                                 Offered = Name.Text
+                                 Name.Text = Target
+                                 CType(Field("openSaveButton"), Button).PerformClick()
+                             End If
+                         Next
+                     End Sub, Sub() Shown = MessagesOf(Action))
+        Suggested = Offered
+        Return Shown
     End Function
 
     <Fact>

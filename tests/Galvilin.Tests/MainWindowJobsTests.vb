@@ -260,21 +260,13 @@ Public Class MainWindowJobsTests
 
     ' Runs Action, accepting (OK) the dialog it opens.
     Private Sub AcceptDialog(ByVal Action As Action)
-        Dim T As New Timer With {.Interval = 50}
-        AddHandler T.Tick, Sub()
-                               For Each D As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If D.Modal AndAlso D.Visible Then
-                                       D.DialogResult = DialogResult.OK
-                                   End If
-                               Next
-                           End Sub
-        T.Start()
-        Try
-            Action()
-        Finally
-            T.Stop()
-            T.Dispose()
-        End Try
+        WhileTicking(Sub()
+                         For Each D As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                             If D.Modal AndAlso D.Visible Then
+                                 D.DialogResult = DialogResult.OK
+                             End If
+                         Next
+                     End Sub, Action)
     End Sub
 
     ' ---- 9. Exit saves the settings, the next start restores them ----

@@ -38,25 +38,18 @@ Public Module SetupWindowSupport
     ' Runs Action; the file dialog it opens is answered with FileName, or cancelled when FileName
     ' is Nothing. Mono's dialog window holds the file name in its one editable plain ComboBox.
     Public Sub AnswerFileDialog(ByVal Action As Action, ByVal FileName As String)
-        Dim Ticker As New Timer With {.Interval = 30}
-        AddHandler Ticker.Tick, Sub()
-                                    For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                        If F.GetType().Name = "DialogForm" AndAlso F.Visible AndAlso F.AcceptButton IsNot Nothing Then
-                                            If FileName Is Nothing Then
-                                                CType(F.CancelButton, Button).PerformClick()
-                                            Else
-                                                F.Controls.OfType(Of ComboBox)().First(Function(C) C.GetType() Is GetType(ComboBox) AndAlso C.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
-                                                CType(F.AcceptButton, Button).PerformClick()
-                                            End If
-                                        End If
-                                    Next
-                                End Sub
-        Ticker.Start()
-        Try
-            Action()
-        Finally
-            Ticker.Dispose()
-        End Try
+        WhileTicking(Sub()
+                         For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                             If F.GetType().Name = "DialogForm" AndAlso F.Visible AndAlso F.AcceptButton IsNot Nothing Then
+                                 If FileName Is Nothing Then
+                                     CType(F.CancelButton, Button).PerformClick()
+                                 Else
+                                     F.Controls.OfType(Of ComboBox)().First(Function(C) C.GetType() Is GetType(ComboBox) AndAlso C.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                                     CType(F.AcceptButton, Button).PerformClick()
+                                 End If
+                             End If
+                         Next
+                     End Sub, Action)
     End Sub
 
     ' The page the main window wrote last.

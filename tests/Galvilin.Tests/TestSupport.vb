@@ -45,17 +45,24 @@ Public Module TestSupport
     ' Runs Action; every message box it shows is answered with Answer and its text recorded.
     Public Function MessagesOf(ByVal Action As Action, Optional ByVal Answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim Shown As New List(Of String)
+        WhileTicking(Sub()
+                         For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                             If F.GetType().Name = "MessageBoxForm" AndAlso F.Visible Then
+                                 Dim Field As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                 Shown.Add(CStr(Field.GetValue(F)))
+                                 F.DialogResult = Answer
+                                 F.Close()
+                             End If
+                         Next
+                     End Sub, Action)
+        Return Shown
+    End Function
+
+    ' Runs Action while Tick runs every 30 ms: the timer ticks on inside the modal loop of a dialog
+    ' or message box that Action opens, so Tick can answer it.
+    Public Sub WhileTicking(ByVal Tick As Action, ByVal Action As Action)
         Dim T As New Timer With {.Interval = 30}
-        AddHandler T.Tick, Sub()
-                               For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If F.GetType().Name = "MessageBoxForm" AndAlso F.Visible Then
-                                       Dim Field As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                       Shown.Add(CStr(Field.GetValue(F)))
-                                       F.DialogResult = Answer
-                                       F.Close()
-                                   End If
-                               Next
-                           End Sub
+        AddHandler T.Tick, Sub() Tick()
         T.Start()
         Try
             Action()
@@ -63,8 +70,7 @@ Public Module TestSupport
             T.Stop()
             T.Dispose()
         End Try
-        Return Shown
-    End Function
+    End Sub
 
     ' Opens the main window as Splash's Continue button does (the default instance, which
     ' SearchEngine also calls), on a fresh copy of the database; Before, when given, runs on that
