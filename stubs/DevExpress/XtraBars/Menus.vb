@@ -50,16 +50,20 @@ Namespace DevExpress.XtraBars
         Public Property Name As String = ""
         Public Property Ribbon As Ribbon.RibbonControl
 
-        ' The menu shown; refilled from ItemLinks each time it opens.
+        ' The menu shown, made when first asked for.
         Friend ReadOnly Property Menu As ContextMenuStrip
             Get
-                If _Menu Is Nothing Then
-                    _Menu = New ContextMenuStrip
-                    AddHandler _Menu.Opening, Sub() BarViews.Fill(_Menu.Items, ItemLinks, MenuDrawMode = MenuDrawMode.LargeImagesTextDescription)
-                End If
+                If _Menu Is Nothing Then _Menu = CreateMenu()
                 Return _Menu
             End Get
         End Property
+
+        ' A menu refilled from ItemLinks each time it opens.
+        Friend Overridable Function CreateMenu() As ContextMenuStrip
+            Dim m As New ContextMenuStrip
+            AddHandler m.Opening, Sub() BarViews.Fill(m.Items, ItemLinks, MenuDrawMode = MenuDrawMode.LargeImagesTextDescription)
+            Return m
+        End Function
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -285,11 +285,8 @@ Namespace DevExpress.XtraBars.Ribbon
     ' The application button's menu: a drop-down with its links as a menu on the left (sub items
     ' open beside it) and the right pane beside them.
     Public Class ApplicationMenu
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits PopupMenu
 
-        Private ReadOnly _ItemLinks As New BarItemLinkCollection
-        Private _Menu As ContextMenuStrip
         Private Links As MenuStrip
         Private Body As Panel
 
@@ -297,45 +294,32 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Public Sub New(ByVal container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
+            MyBase.New(container)
         End Sub
 
         Public Property BottomPaneControlContainer As PopupControlContainer
-
-        Public ReadOnly Property ItemLinks As BarItemLinkCollection
-            Get
-                Return _ItemLinks
-            End Get
-        End Property
-
-        Public Property Name As String = ""
-        Public Property Ribbon As RibbonControl
         Public Property RightPaneControlContainer As PopupControlContainer
         Public Property RightPaneWidth As Integer = 200
         Public Property ShowRightPane As Boolean
 
         ' The drop-down; its links are refilled each time it opens. The panes' controls move into it.
-        Friend ReadOnly Property Menu As ContextMenuStrip
-            Get
-                If _Menu Is Nothing Then
-                    Links = New MenuStrip With {.Name = "ApplicationMenuLinks", .Dock = DockStyle.Left, .LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow, .AutoSize = False, .Width = 220}
-                    Body = New Panel With {.Size = New Size(220, 200)}
-                    Body.Controls.Add(Links)
-                    _Menu = New ContextMenuStrip With {.ShowImageMargin = False}
-                    _Menu.Items.Add(New ToolStripControlHost(Body) With {.AutoSize = False, .Margin = Padding.Empty})
-                    AddHandler _Menu.Opening, Sub() FillMenu()
-                    AddHandler _Menu.Closed, Sub()
-                                                 For Each item As ToolStripItem In Links.Items
-                                                     If TypeOf item Is ToolStripMenuItem Then CType(item, ToolStripMenuItem).HideDropDown()
-                                                 Next
-                                             End Sub
-                    AddHandler Links.ItemClicked, Sub(s, e)
-                                                      If Not TypeOf e.ClickedItem Is ToolStripMenuItem OrElse Not CType(e.ClickedItem, ToolStripMenuItem).HasDropDownItems Then _Menu.Close()
-                                                  End Sub
-                End If
-                Return _Menu
-            End Get
-        End Property
+        Friend Overrides Function CreateMenu() As ContextMenuStrip
+            Links = New MenuStrip With {.Name = "ApplicationMenuLinks", .Dock = DockStyle.Left, .LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow, .AutoSize = False, .Width = 220}
+            Body = New Panel With {.Size = New Size(220, 200)}
+            Body.Controls.Add(Links)
+            Dim m As New ContextMenuStrip With {.ShowImageMargin = False}
+            m.Items.Add(New ToolStripControlHost(Body) With {.AutoSize = False, .Margin = Padding.Empty})
+            AddHandler m.Opening, Sub() FillMenu()
+            AddHandler m.Closed, Sub()
+                                     For Each item As ToolStripItem In Links.Items
+                                         If TypeOf item Is ToolStripMenuItem Then CType(item, ToolStripMenuItem).HideDropDown()
+                                     Next
+                                 End Sub
+            AddHandler Links.ItemClicked, Sub(s, e)
+                                              If Not TypeOf e.ClickedItem Is ToolStripMenuItem OrElse Not CType(e.ClickedItem, ToolStripMenuItem).HasDropDownItems Then m.Close()
+                                          End Sub
+            Return m
+        End Function
 
         Private Sub FillMenu()
             BarViews.Fill(Links.Items, ItemLinks, True)
@@ -358,18 +342,7 @@ Namespace DevExpress.XtraBars.Ribbon
             End If
             Links.Height = height
             Body.Size = New Size(width, height)
-            _Menu.Items(0).Size = Body.Size
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
-
-        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-            If disposing AndAlso _Menu IsNot Nothing Then _Menu.Dispose()
-            MyBase.Dispose(disposing)
+            Menu.Items(0).Size = Body.Size
         End Sub
     End Class
 
