@@ -99,10 +99,11 @@ Public Class DownloadsAndPagesTests
     ' The news box tries the web page; unable to, it shows the offline page on the timer's tick.
     <Fact>
     Public Sub NewsFallsBackToTheOfflinePage()
-        Dim F As frmMain = OpenMain()
+        ' The news timer's first tick is put off past the window's opening, however long that takes.
+        Dim F As frmMain = OpenMain(Sub() Galvilin.My.MyProject.Forms.frmMain.Timer1News.Interval = 4000)
         Try
             Assert.Equal("Cannot open the page", F.WebBrowser1.DocumentTitle)
-            Pump(1500)
+            Pump(4500)
             Assert.Equal("News", F.WebBrowser1.DocumentTitle)
             Assert.False(F.Timer1News.Enabled)
         Finally
