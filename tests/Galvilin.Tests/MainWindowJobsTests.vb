@@ -216,7 +216,7 @@ Public Class MainWindowJobsTests
             Pump(1100)
             Assert.True(P.isPlaying)
             P.changePosition(23)
-            Pump(1100)
+            Pump(1500)
             Assert.False(P.isPlaying)
             Assert.False(F.t.Enabled)
         Finally

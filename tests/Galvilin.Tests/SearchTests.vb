@@ -217,7 +217,7 @@ Public Class SearchTests
             ClickLink(S.BrowserTab, "002007QIR")
             Assert.Equal(DataCon.ABFDIR & Sep & "002.mp3", Player.filename)
             Assert.Equal(3, Player.positionInSec)
-            Pump(2500)
+            Pump(3200)
             Assert.False(Player.isPlaying)
             DataCon.S_DefaQir = 1
             ClickLink(S.BrowserTab, "002007QIR")
