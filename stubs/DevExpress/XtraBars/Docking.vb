@@ -254,12 +254,14 @@ Namespace DevExpress.XtraBars.Docking
         End Sub
     End Class
 
-    ' The panel inside a DockPanel that holds its controls; it fills the dock panel.
+    ' The panel inside a DockPanel that holds its controls; it fills the dock panel and scrolls to
+    ' controls that lie past its edges.
     Public Class ControlContainer
         Inherits Panel
 
         Public Sub New()
             MyBase.Dock = DockStyle.Fill
+            AutoScroll = True
         End Sub
     End Class
 
