@@ -66,6 +66,7 @@ Public Class ContentsSetup
         Do While Dr.Read
             ContentTitle.Properties.Items.Add(Dr("ContentTitle").ToString)
         Loop
+        Dr.Close()
         ' The first title is chosen as a default, but the main form's current title takes priority
         ' when it is not blank.
         If ContentTitle.Properties.Items.Count > 0 Then ContentTitle.SelectedIndex = 0
@@ -98,6 +99,7 @@ Public Class ContentsSetup
                 EntryNo.Text = Dr("MaxEntryNo").ToString + 1
             End If
         End If
+        Dr.Close()
 
         Column1Content.Text = "None"
         Column1ShowRef.Checked = False
@@ -120,6 +122,7 @@ Public Class ContentsSetup
         Do While Dr.Read
             ContentTitle.Properties.Items.Add(Dr("ContentTitle").ToString)
         Loop
+        Dr.Close()
 
         ' The title saved in T is written back after the list is rebuilt, so the title being
         ' edited stays selected. This also holds for a new title that has no rows yet.
@@ -198,6 +201,7 @@ Public Class ContentsSetup
                 EntryNo.Enabled = False
 
             End If
+            Dr.Close()
         End If
     End Sub
     ''' <summary>

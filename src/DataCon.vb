@@ -282,11 +282,12 @@ Module DataCon
                     calcArabicWithoutAerab = calcArabicWithoutAerab & TempChar
                 ElseIf (IsUDHamza(TempChar)) Then
                     ' A hamza mark adds a conjunct when either of the two characters before it is
-                    ' و or ى. Both checks can add, so a single hamza can add two conjuncts.
-                    If TextForNoWords(Lopi - 2) = "و" Or TextForNoWords(Lopi - 3) = "و" Then
+                    ' و or ى. Both checks can add, so a single hamza can add two conjuncts. Near
+                    ' the start of the text only the characters that exist are looked at.
+                    If Lopi > 1 AndAlso TextForNoWords(Lopi - 2) = "و" OrElse Lopi > 2 AndAlso TextForNoWords(Lopi - 3) = "و" Then
                         TotalNoConjuct = TotalNoConjuct + 1
                     End If
-                    If TextForNoWords(Lopi - 2) = "ى" Or TextForNoWords(Lopi - 3) = "ى" Then
+                    If Lopi > 1 AndAlso TextForNoWords(Lopi - 2) = "ى" OrElse Lopi > 2 AndAlso TextForNoWords(Lopi - 3) = "ى" Then
                         TotalNoConjuct = TotalNoConjuct + 1
                     End If
                     TotalNoUDHamza = TotalNoUDHamza + 1

@@ -110,13 +110,11 @@ Public Class DetailCount
         ' footer after the last table.
         GenDetail()
         GenBott()
-        ' Loads an empty page first so the control has a document to write into. The report is
-        ' then supplied from the in-memory string rather than from a file or URL.
-        BrowserTab.Navigate("about:blank")
-        ' The whole page goes in with one Write call, so the buffer is the only source of what is
-        ' displayed. Any change to the report's content goes through the Gen methods.
-        BrowserTab.Document.Write(writelinetext)
-        BrowserTab.Refresh()
+        Dr.Close()
+        ' The report is supplied from the in-memory string rather than from a file or URL: the
+        ' whole page goes in at once, so the buffer is the only source of what is displayed. Any
+        ' change to the report's content goes through the Gen methods.
+        BrowserTab.DocumentText = writelinetext
     End Sub
     ''' <summary>
     ''' Starts the page. It declares UTF-8 so the Urdu and Arabic text is decoded correctly, opens

@@ -12,11 +12,12 @@ Module Find_VU
         Cm.Parameters.AddWithValue("@ContentTitle", If(CheckTitle, ""))
         Dr = Cm.ExecuteReader()
 
-        ' Only the first matching row is read; with no match, the shared settings keep their
-        ' earlier values.
+        ' Only the first matching row is read and True returned; with no match, the shared
+        ' settings keep their earlier values and False is returned.
         If Dr.Read Then
             Mem_AlignmentOrder = CType(Dr.Item("AlignmentOrder"), String)
             Mem_ContentLanguage = CType(Dr.Item("ContentLanguage"), String)
+            CheckContentTitle = True
         End If
         Dr.Close()
     End Function

@@ -19,6 +19,7 @@ Public Class Notes
         While Dr.Read
             NoteTitle.Properties.Items.Add(Dr("NoteTitle").ToString)
         End While
+        Dr.Close()
 
         ' MemDefNot is a 1-based position with -1 meaning none, e.g. 3 selects index 2; resetting
         ' it makes the next opening start at the first title.
@@ -44,10 +45,9 @@ Public Class Notes
         If Dr1.Read Then
             sCurrentBodyHTML = CStr(Dr1("HTMLContents"))
         End If
-        ' The blank page gives the browser a document for the stored HTML to be written into.
-        BrowserTab.Navigate("about:blank")
-        BrowserTab.Document.Write(sCurrentBodyHTML)
-        BrowserTab.Refresh()
+        Dr1.Close()
+        ' The browser loads the stored HTML as its page.
+        BrowserTab.DocumentText = sCurrentBodyHTML
     End Sub
 
     Private Sub btnNex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNex.Click

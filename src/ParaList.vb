@@ -108,16 +108,17 @@ Public Class ParaList
 
         If ParaNoTo < ParaNoFrom Then
             MsgBox("Invalid Parah No. Range")
+            Exit Sub
         End If
 
-        If ParaNoFrom < 0 Or ParaNoTo < 0 Then
+        If ParaNoFrom < 1 Or ParaNoTo < 1 Then
             MsgBox("Invalid Parah No. Range")
+            Exit Sub
         End If
 
         Cm = New OleDb.OleDbCommand
         Cm.Connection = DataCon.Con
-        ' Both bounds are inclusive, so From 3 To 5 returns parts 3, 4 and 5. If To is below From,
-        ' no rows come back, `reportable` stays empty, and the browser is not updated.
+        ' Both bounds are inclusive, so From 3 To 5 returns parts 3, 4 and 5.
         query = "select ParaNo, ArabicName from ParahMasterFile where ParaNo>=" & ParaNoFrom & " and ParaNo<=" & ParaNoTo
 
         Cm.CommandText = query
@@ -141,6 +142,7 @@ Public Class ParaList
             If Dr2.Read Then
                 TotalAyats = Dr2("TotalAyats")
             End If
+            Dr2.Close()
 
             Dim TotalWords As Integer = 0
             Dim TotalLetters As Integer = 0
@@ -153,11 +155,12 @@ Public Class ParaList
             Cm1 = New OleDb.OleDbCommand
             Cm1.Connection = DataCon.Con
             ' Sums the per-verse counts from ArabCount for this part, matching ArabCount.AyatID to
-            ' AyatsFile.ID. The NoTabds sum is the one shown in the "others" column.
+            ' AyatsFile.ID. The NoTabds sum is the one shown in the "others" column. A part
+            ' without count rows sums to NULL and keeps the zeros.
             Cm1.CommandText = "SELECT sum(NoWords) AS NoWords1, sum(NoLetters) AS NoLetters1, sum(NoAerabs) AS NoAerabs1, sum(NoTashMads) AS NoTashMads1, sum(NoAlamats) AS NoAlamats1, sum(NoNumbers) AS NoNumbers1, sum(NoTabds) AS NoTabds1 FROM (SELECT A.AyatID, B.ParaNo, A.NoWords, A.NoLetters, A.NoAerabs, A.NoTashMads, A.NoAlamats, A.NoNumbers, A.NoTabds FROM ArabCount AS A LEFT JOIN AyatsFile AS B ON A.AyatID = B.ID WHERE B.ParaNo = " & ParaNo & " ORDER BY A.AyatID)"
 
             Dr1 = Cm1.ExecuteReader()
-            If Dr1.Read Then
+            If Dr1.Read AndAlso Not IsDBNull(Dr1("NoWords1")) Then
                 TotalWords = Dr1("NoWords1")
                 TotalLetters = Dr1("NoLetters1")
                 TotalAerabs = Dr1("NoAerabs1")
@@ -166,6 +169,7 @@ Public Class ParaList
                 TotalNumbers = Dr1("NoNumbers1")
                 TotalOthers = Dr1("NoTabds1")
             End If
+            Dr1.Close()
 
             ' The index order must match the columns added in Load. The Integer values are stored
             ' into Double columns.
@@ -182,6 +186,7 @@ Public Class ParaList
             rNew(9) = TotalOthers
             reportable.Rows.Add(rNew)
         Loop
+        Dr.Close()
 
         ' The three builders must run in this order: GenTop opens the html and table tags that
         ' GenBott closes, and GenDetail adds the rows in between.
@@ -191,10 +196,8 @@ Public Class ParaList
             GenDetail()
             GenBott()
 
-            ' Loads a blank page first so there is a document to write the generated HTML into.
-            BrowserTab.Navigate("about:blank")
-            BrowserTab.Document.Write(writelinetext)
-            BrowserTab.Refresh()
+            ' The browser loads the generated HTML as its page.
+            BrowserTab.DocumentText = writelinetext
         End If
     End Sub
     ''' <summary>

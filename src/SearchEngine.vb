@@ -189,6 +189,7 @@ Public Class SearchEngine
         Do While Dr.Read
             ViewName.Properties.Items.Add(Dr.Item("ViewName").ToString)
         Loop
+        Dr.Close()
         ViewName.Text = frmMain.ViewName.Text
 
         Cm = New OleDbCommand
@@ -541,7 +542,7 @@ Public Class SearchEngine
         Dim k1 As String = e.Url.ToString
 
         Dim k5 As Integer
-        k5 = BrowserTab.Document.ActiveElement.InnerText.Length + 4
+        k5 = If(BrowserTab.Document?.ActiveElement?.InnerText?.Length, 0) + 4
 
         If Strings.Right(k1, 3) = "QIR" Or Strings.Right(k1, 3) = "SAY" _
         Or Strings.Right(k1, 3) = "KIP" Then
@@ -815,6 +816,7 @@ Public Class SearchEngine
             HLSAyat = CBool(Dr2.Item("HLSAyat"))
             BrdrPath = "file:///" & DataCon.CurDirPath & "\images\corners\" & Dr2.Item("CornerFileName") & ".jpg"
         End If
+        Dr2.Close()
 
         ' Row bounds are shown 1-based, so rows 0 to 24 read as "1 To 25".
         If MainDTable.Rows.Count > 0 Then
@@ -977,15 +979,23 @@ Public Class SearchEngine
                             ' Each inserted pair shifts later positions, and p1 accumulates that
                             ' shift. With highstart at 40 characters and highend at 7, matches at
                             ' 4 and 20 get their opening tags at 4 and 20+47=67. Each closing tag
-                            ' goes after the word's length.
+                            ' goes after the matched text, which takes in the marks the comparison
+                            ' ignored, and the marks that follow its last letter.
                             For l As Integer = 0 To lbSearchResultIndexes.Items.Count - 1
                                 lbSearchResultIndexes.SelectedIndex = l
                                 Dim k3 As Integer
                                 k3 = CDbl(lbSearchResultIndexes.Text) + p1
                                 p1 = p1 + highstart.Length
                                 Try
+                                    Dim mLen As Integer = 1
+                                    Do While k3 + mLen < SourceStr.Length AndAlso ArCulture.CompareInfo.Compare(SourceStr, k3, mLen, InputStr, 0, InputStr.Length, CompareOpt) <> 0
+                                        mLen += 1
+                                    Loop
+                                    Do While k3 + mLen < SourceStr.Length AndAlso Char.GetUnicodeCategory(SourceStr(k3 + mLen)) = UnicodeCategory.NonSpacingMark
+                                        mLen += 1
+                                    Loop
                                     SourceStr = SourceStr.Insert(k3, highstart)
-                                    SourceStr = SourceStr.Insert(k3 + highstart.Length + InputStr.Length, highend)
+                                    SourceStr = SourceStr.Insert(k3 + highstart.Length + mLen, highend)
                                 Catch ex As Exception
                                     Exit For
                                 End Try
@@ -994,11 +1004,12 @@ Public Class SearchEngine
                         End If
                     End If
 
-                    ' Normal mode wraps every exact occurrence. An empty word makes Replace throw,
+                    ' Normal mode wraps every exact occurrence in the text between tags, so spans
+                    ' added for an earlier word are not matched. An empty word makes Replace throw,
                     ' and the Catch leaves the text unchanged.
                     If rbtech.SelectedIndex = 0 Then
                         Try
-                            SourceStr = SourceStr.Replace(InputStr, highstart & InputStr & highend)
+                            SourceStr = System.Text.RegularExpressions.Regex.Replace(SourceStr, "[^<>]+(?=<|$)", Function(m) m.Value.Replace(InputStr, highstart & InputStr & highend))
                         Catch ex As Exception
 
                         End Try
@@ -1122,8 +1133,9 @@ Public Class SearchEngine
                             If Dr.Read Then
                                 t_ContentText = Dr.Item("EnglishText1")
                             End If
-                            connu = "English Transliteration"
+                            connu = "English Translation of Kanz-ul-iman"
                         End If
+                        Dr.Close()
                         Cm = New OleDbCommand
                         Cm = New OleDbCommand
                         Cm.Connection = DataCon.Con
@@ -1201,6 +1213,7 @@ Public Class SearchEngine
                         If Dr.Read Then
                             t_ContentText = Dr.Item("NormalText")
                         End If
+                        Dr.Close()
                     End If
 
                     If t_addqiralink = 1 Then
@@ -1289,7 +1302,7 @@ Public Class SearchEngine
     ''' as Load.
     ''' </summary>
     Private Sub PlayVolume_EditValueChanging(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles PlayVolume.EditValueChanging
-        csMusic.volumeLevel = PlayVolume.Value * 10
+        csMusic.volumeLevel = e.NewValue * 10
     End Sub
 
     ''' <summary>

@@ -43,6 +43,7 @@ Public Class StylesSetup
         While Dr.Read
             ViewName.Properties.Items.Add(Dr("ViewName").ToString)
         End While
+        Dr.Close()
 
         ' A single space, which SaveP's Trim check treats as blank, so a name must be typed or
         ' picked before saving.
@@ -94,6 +95,7 @@ Public Class StylesSetup
                 ShowTableBorders.Focus()
                 ViewName.Enabled = False
             End If
+            Dr.Close()
         End If
     End Sub
 

@@ -117,9 +117,11 @@ Public Class SurahList
         Dim toNo As Integer = ToSuraNo.SelectedIndex + 1
         If (toNo < fromNo) Then
             MsgBox("Invalid Surah No. Range")
+            Exit Sub
         End If
-        If (fromNo < 0 Or toNo < 0) Then
+        If (fromNo < 1 Or toNo < 1) Then
             MsgBox("Invalid Surah No. Range")
+            Exit Sub
         End If
 
 
@@ -165,8 +167,8 @@ Public Class SurahList
             ParaCovered = Dr!ParaCovered
             ManzilNo = Dr!ManzilNo
 
-            ' The counts are reset for each chapter. If the sum query yields no row, this chapter
-            ' gets zeros rather than the previous chapter's values.
+            ' The counts are reset for each chapter. If the sums are NULL (no count rows), this
+            ' chapter gets zeros rather than the previous chapter's values.
             TotalWords = 0
             TotalLetters = 0
             TotalAerabs = 0
@@ -187,7 +189,7 @@ Public Class SurahList
             Cm1.Parameters.AddWithValue("@SuraNo", sNo)
 
             Dr1 = Cm1.ExecuteReader()
-            If (Dr1.Read()) Then
+            If (Dr1.Read() AndAlso Not IsDBNull(Dr1!NoWords1)) Then
                 TotalWords = Dr1!NoWords1
                 TotalLetters = Dr1!NoLetters1
                 TotalAerabs = Dr1!NoAerabs1
@@ -196,6 +198,7 @@ Public Class SurahList
                 TotalNumbers = Dr1!NoNumbers1
                 TotalOthers = Dr1!NoTabds1
             End If
+            Dr1.Close()
 
             ' Indexes 0 to 14 follow the order in which the Load handler adds the columns.
             ' Reordering the columns there means changing these indexes too.
@@ -217,6 +220,7 @@ Public Class SurahList
             surachRow(14) = TotalOthers
             reportable.Rows.Add(surachRow)
         End While
+        Dr.Close()
 
         ' When no chapter falls in the range, no page is built and the browser keeps whatever it
         ' showed before.
@@ -225,11 +229,8 @@ Public Class SurahList
             GenTop()
             GenDetail()
             GenBott()
-            ' The blank page is loaded first so that Document.Write receives the full markup as a
-            ' fresh document.
-            BrowserTab.Navigate("about:blank")
-            BrowserTab.Document.Write(writelinetext)
-            BrowserTab.Refresh()
+            ' The full markup is loaded as a fresh document.
+            BrowserTab.DocumentText = writelinetext
         End If
     End Sub
 

@@ -48,6 +48,7 @@ Public Class frmAddons
         Do While Dr.Read
             BookTitle.Properties.Items.Add(Dr("BookTitle").ToString)
         Loop
+        Dr.Close()
 
         ' Setting the index raises BookTitle_SelectedIndexChanged, which runs ShowRecordP. The
         ' explicit call below also covers the case where the index does not change, so no event
@@ -111,6 +112,7 @@ Public Class frmAddons
             Source.Text = Dr("Source").ToString
             BookType.Text = Dr("BookType").ToString
         End If
+        Dr.Close()
     End Sub
 
     ''' <summary>
@@ -274,12 +276,19 @@ Public Class frmAddons
         ' With no resolver, the reader does not fetch external entities or DTDs named in the file.
         xmltextreader.XmlResolver = Nothing
 
-        dataset.ReadXml(xmltextreader)
-        xmltextreader.Close()
+        ' A file that is not well-formed XML is an invalid file; the file is closed either way.
+        Try
+            dataset.ReadXml(xmltextreader)
+        Catch
+            MsgBox("Invalid XML File")
+            Exit Sub
+        Finally
+            xmltextreader.Close()
+        End Try
 
         ' ReadXml infers the tables from the element structure. The checks expect the book header
-        ' as table 1 and the verse rows as table 2; table 0 is not checked.
-        If dataset.Tables(1).TableName <> "bookinfo" Or dataset.Tables(2).TableName <> "booktext" Then
+        ' as table 1 and the verse rows as table 2; table 0 is not checked, but must be there.
+        If dataset.Tables.Count < 3 OrElse (dataset.Tables(1).TableName <> "bookinfo" Or dataset.Tables(2).TableName <> "booktext") Then
             MsgBox("Invalid XML File")
             Exit Sub
         End If
@@ -312,6 +321,7 @@ Public Class frmAddons
         Dr = Cm.ExecuteReader
         If Dr.HasRows Then
             MsgBox("The book is already exist in database")
+            Dr.Close()
             Exit Sub
         Else
             Dr.Close()
@@ -362,6 +372,7 @@ Public Class frmAddons
             Cm.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Import process failed due to unknown error")
+            Exit Sub
         End Try
 
         MsgBox("Import process has been started, it will take some time to complete")
@@ -447,10 +458,13 @@ Public Class frmAddons
                 Cm.Parameters.AddWithValue("@AdvText", AdvText.ToString)
 
                 Try
-                    ' A failing insert is skipped, and the loop moves on to the next id.
+                    ' A failing insert stops the import with a message.
                     Cm.ExecuteNonQuery()
                 Catch ex As Exception
-
+                    MsgBox("Import process failed due to unknown error")
+                    HTMLProgress.Visible = False
+                    HTMLProgress.UseWaitCursor = False
+                    Exit Sub
                 End Try
 
                 AyahTextLast = AyahTextTemp

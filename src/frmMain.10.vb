@@ -28,6 +28,7 @@ Partial Public Class frmMain
          bmList.Items.Add(dr2("BName").ToString)
          bmamlist.Items.Add(dr2("BName").ToString)
       End While
+      dr2.Close()
       ' Setting bmList's index raises bmList_SelectedIndexChanged, which loads the first
       ' bookmark's reference into tmpBRef and tmpbmamRef.
       bmList.SelectedIndex = 0
@@ -144,9 +145,9 @@ Partial Public Class frmMain
    End Sub
 
    Private Sub PlayVolume_EditValueChanging(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles PlayVolume.EditValueChanging
-      ' The slider position is scaled by 10 for the player, for example slider value 7 gives
-      ' volume level 70.
-      csMusic.volumeLevel = PlayVolume.Value * 10
+      ' The position the slider moves to (Value still holds the old one) is scaled by 10 for the
+      ' player, for example slider value 7 gives volume level 70.
+      csMusic.volumeLevel = e.NewValue * 10
       Exit Sub
    End Sub
 

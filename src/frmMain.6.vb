@@ -16,12 +16,14 @@ Partial Public Class frmMain
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim myCmd As New OleDbCommand
         Try
-            ' A failed connection only shows a message, and the queries further down in this
-            ' method then run against a connection that is not open.
+            ' A failed connection shows a message and closes the window, so no query further
+            ' down in this method runs against a connection that is not open.
             Call Make_Con()
             Con.Open()
         Catch
             MsgBox("There is a Problem in Data Path.")
+            Me.Close()
+            Exit Sub
         End Try
 
         'This Retrives the Configuration File

@@ -136,6 +136,7 @@ Partial Public Class frmMain
 
                 ContinueContentToHTML()
             End While
+            ContentDr.Close()
 
             writelinetext = writelinetext & "</font>"
             writelinetext = writelinetext & "</p>"
@@ -175,7 +176,7 @@ Partial Public Class frmMain
             writelinetext = writelinetext + GenerateTitle()
 
             ' If the title has any two-column setup row, RowsColumns becomes 2, so full-width
-            ' cells span both columns. If there is none, RowsColumns keeps its earlier value.
+            ' cells span both columns. If there is none, it is 1.
             sqlString = "Select * From ContentsSetup where ContentTitle=? and DisplayColumns=2"
 
 
@@ -186,9 +187,11 @@ Partial Public Class frmMain
             sCmd.CommandText = sqlString
             sCmd.Parameters.AddWithValue("@ContentTitle", ContentTitle.Text)
             sDr = sCmd.ExecuteReader
+            RowsColumns = 1
             While sDr.Read()
                 RowsColumns = sDr("DisplayColumns")
             End While
+            sDr.Close()
 
             While ContentDr.Read()
 
@@ -295,6 +298,7 @@ Partial Public Class frmMain
                     writelinetext = writelinetext & "</tr>"
 
                 End While
+                sDr.Close()
 
 
                 If Not sajdatxt.Trim = "" Then
@@ -310,6 +314,7 @@ Partial Public Class frmMain
 
 
             End While
+            ContentDr.Close()
             If ShowSideCorners = True Then
                 writelinetext = writelinetext & "</td><td width=""20"" background=""" & topCdorn & """>&nbsp;</td></tr></table>"
             End If

@@ -54,6 +54,7 @@ Partial Public Class frmMain
             writelinetext = writelinetext & "</td>"
 
         End If
+        Dr1.Close()
 
     End Sub
     ''' <summary>
@@ -76,8 +77,8 @@ Partial Public Class frmMain
     End Sub
     ''' <summary>
     ''' Link URLs are expected to end in six characters: a three-letter action tag and a three-digit
-    ''' number. For example, a URL ending in "QIR007" gives FirstThree "QIR" and LastSix 7. CInt
-    ''' throws if the last three characters are not numeric.
+    ''' number. For example, a URL ending in "QIR007" gives FirstThree "QIR" and LastSix 7. Val
+    ''' gives 0 when the last three characters are not numeric.
     ''' </summary>
     Private Sub BrowserTab_Navigating(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles BrowserTab.Navigating
 
@@ -90,10 +91,10 @@ Partial Public Class frmMain
         Dim LastSix As Integer
         Dim LastFromLast6 As Integer
 
-        ElementTextLen = Me.BrowserTab.Document.ActiveElement.InnerText.Length + 4 ' Here 4 is added due to bug
+        ElementTextLen = If(Me.BrowserTab.Document?.ActiveElement?.InnerText?.Length, 0) + 4 ' Here 4 is added due to bug
         Last6 = Microsoft.VisualBasic.Right(ActiveHref, 6)
         FirstThree = Microsoft.VisualBasic.Left(Last6, 3)
-        LastSix = CInt(Microsoft.VisualBasic.Right(Last6, 3))
+        LastSix = Val(Microsoft.VisualBasic.Right(Last6, 3))
         ' The sura for commentary lookups comes from the CurrentSura field, not from the URL.
         LastFromLast6 = CurrentSura
 
@@ -137,6 +138,7 @@ Partial Public Class frmMain
                 ToAynoo = AyDr1("AyatNo")
 
             End While
+            AyDr1.Close()
 
             DataCon.TFSuraSerialNo = LastFromLast6
             DataCon.TFKITafseerNo = LastSix
@@ -199,7 +201,7 @@ Partial Public Class frmMain
                     PlayTimeFrom = IIf(IsDBNull(Draa1("StartInSec")) = False, Draa1("StartInSec"), 0)
                     ' One second is added to the end, so playback runs past the verse's last
                     ' recorded second.
-                    PlayTimeTo = IIf(IsDBNull(Draa1("EndInSec")) = False, Draa1("EndInSec") + 1, 0)
+                    PlayTimeTo = If(IsDBNull(Draa1("EndInSec")) = False, Draa1("EndInSec") + 1, 0)
                 End If
 
                 Draa1.Close()

@@ -52,6 +52,7 @@ Partial Public Class frmMain
                 NS_TotalNumber.Text = ReadStat("TotalNumbers")
                 NS_TotalOther.Text = ReadStat("TotalTabds")
             End If
+            ReadStat.Close()
         End If
 
         If FCOldPara <> ParaList.SelectedIndex + 1 Then
@@ -82,6 +83,7 @@ Partial Public Class frmMain
                 NP_TotalNumber.Text = ReadStat("TotalNumbers")
                 NP_TotalOther.Text = ReadStat("TotalTabds")
             End If
+            ReadStat.Close()
         End If
 
 
@@ -108,6 +110,7 @@ Partial Public Class frmMain
                 NR_TotalNumber.Text = ReadStat("TotalNumbers")
                 NR_TotalOther.Text = ReadStat("TotalTabds")
             End If
+            ReadStat.Close()
         End If
 
         If FCOldManzil <> N_ManzilNo.SelectedIndex + 1 Then
@@ -135,6 +138,7 @@ Partial Public Class frmMain
                 NM_TotalNumber.Text = ReadStat("TotalNumbers")
                 NM_TotalOther.Text = ReadStat("TotalTabds")
             End If
+            ReadStat.Close()
         End If
 
 
@@ -162,6 +166,7 @@ Partial Public Class frmMain
                 NA_TotalNumber.Text = IIf(IsDBNull(ReadStat("TotalWords")) = True, 0, ReadStat("TotalNumbers"))
                 NA_TotalOther.Text = IIf(IsDBNull(ReadStat("TotalWords")) = True, 0, ReadStat("TotalTabds"))
             End If
+            ReadStat.Close()
         End If
 
         ' The caches are written only after every block has compared against them, and always, so
@@ -386,6 +391,7 @@ Partial Public Class frmMain
             newrow(5) = t_remarks
             dt.Rows.Add(newrow)
         End While
+        rdr.Close()
         SajdaList.Properties.DataSource = dt
         SajdaList.Properties.DisplayMember = "RefNo"
         SajdaList.Properties.ValueMember = "RefNo"
@@ -485,6 +491,7 @@ Partial Public Class frmMain
         If rdr.Read Then
             If Not IsDBNull(rdr("BName")) Then
                 MsgBox("Bookmark already exist")
+                rdr.Close()
                 Exit Sub
             End If
         End If

@@ -180,7 +180,7 @@ Namespace Mono.WebKit
         ''' <summary>The root element; its OuterHTML is the page's HTML (WebBrowser.DocumentText).</summary>
         Public ReadOnly Property DocumentElement As IElement Implements IDocument.DocumentElement
             Get
-                Return New PageElement("HTML", New Dictionary(Of String, String)) With {.OuterHTML = Html}
+                Return New PageElement("HTML", New Dictionary(Of String, String)) With {.OuterHTML = Html, .Owner = Me}
             End Get
         End Property
 

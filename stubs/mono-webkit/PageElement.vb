@@ -1,7 +1,7 @@
 ' Stand-in for a DOM element of Mono's WebKit engine (Mono.WebBrowser.DOM.IElement), only for the
 ' page's <a href> links (tag, attributes, inner text, and the handlers attached with
 ' AttachEventHandler, run when the link is clicked) and the document element (its OuterHTML is the
-' page's HTML, read by WebBrowser.DocumentText). ElementList stands in for
+' page's HTML, read and set by WebBrowser.DocumentText). ElementList stands in for
 ' Mono.WebBrowser.DOM.IElementCollection (Document.Links).
 
 Namespace Mono.WebKit
@@ -113,7 +113,19 @@ Namespace Mono.WebKit
         Public ReadOnly Property OffsetParent As IElement Implements IElement.OffsetParent
         Public ReadOnly Property OffsetTop As Integer Implements IElement.OffsetTop
         Public ReadOnly Property OffsetWidth As Integer Implements IElement.OffsetWidth
-        Public Property OuterHTML As String = "" Implements IElement.OuterHTML
+        ' The document element's page: setting its OuterHTML (WebBrowser.DocumentText) loads the
+        ' HTML as the page about:blank, as the Windows control does.
+        Friend Owner As PageDocument
+        Private outer As String = ""
+        Public Property OuterHTML As String Implements IElement.OuterHTML
+            Get
+                Return outer
+            End Get
+            Set(ByVal value As String)
+                outer = value
+                If Owner IsNot Nothing Then Owner.Engine.Open("about:blank", value)
+            End Set
+        End Property
         Public Property OuterText As String = "" Implements IElement.OuterText
         Public ReadOnly Property ScrollHeight As Integer Implements IElement.ScrollHeight
         Public Property ScrollLeft As Integer Implements IElement.ScrollLeft

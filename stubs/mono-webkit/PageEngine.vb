@@ -32,11 +32,16 @@ Namespace Mono.WebKit
 
         ''' <summary>Programmatic navigation (WebBrowser.Navigate): Navigating, then the load.</summary>
         Public Sub Go(ByVal url As String) Implements INavigation.Go
+            Open(url, Nothing)
+        End Sub
+
+        ''' <summary>Navigating, then the load of the URL, or of the HTML given (DocumentText).</summary>
+        Friend Sub Open(ByVal url As String, ByVal html As String)
             Try
                 RaiseEvent LoadStarted(Me, New LoadStartedEventArgs(url, ""))
             Catch
             End Try
-            LoadPage(url)
+            LoadPage(url, html)
         End Sub
 
         Public Sub Go(ByVal url As String, ByVal flags As LoadFlags) Implements INavigation.Go

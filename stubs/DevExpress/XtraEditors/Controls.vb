@@ -129,8 +129,10 @@ Namespace DevExpress.XtraEditors.Controls
         End Sub
     End Class
 
+    ' The value the editor is changing to (the volume sliders read it).
     Public Class ChangingEventArgs
         Inherits EventArgs
+        Public Property NewValue As Object
     End Class
 
 End Namespace

@@ -274,7 +274,7 @@ Namespace DevExpress.XtraEditors
             Properties = New Repository.RepositoryItemZoomTrackBar(Me)
             ' Mono's TrackBar raises ValueChanged without going through OnValueChanged.
             AddHandler ValueChanged, Sub(sender, e)
-                                         RaiseEvent EditValueChanging(Me, New Global.DevExpress.XtraEditors.Controls.ChangingEventArgs)
+                                         RaiseEvent EditValueChanging(Me, New Global.DevExpress.XtraEditors.Controls.ChangingEventArgs With {.NewValue = Value})
                                          RaiseEvent EditValueChanged(Me, e)
                                      End Sub
         End Sub
