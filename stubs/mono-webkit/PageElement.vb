@@ -53,8 +53,10 @@ Namespace Mono.WebKit
             Attrs(name) = value
         End Sub
 
+        ' An element without text (a link around an image) gives Nothing, as the Windows control's.
         Public Property InnerText As String Implements IElement.InnerText
             Get
+                If InnerTextValue = "" Then Return Nothing
                 Return InnerTextValue
             End Get
             Set(ByVal value As String)

@@ -29,6 +29,14 @@ Public Class DataConTests
     End Sub
 
     <Fact>
+    Public Sub CountArabicWordsTakesAHamzaMarkAtTheStartOfTheText()
+        DataCon.CountArabicWords("ٔب")
+        Assert.Equal({"1", "0"}, {DataCon.TotalNoUDHamza, DataCon.TotalNoConjuct})
+        DataCon.CountArabicWords("ؤ")
+        Assert.Equal({"1", "1"}, {DataCon.TotalNoUDHamza, DataCon.TotalNoConjuct})
+    End Sub
+
+    <Fact>
     Public Sub GnSrStStripsSignsFoldsLetterFormsAndDropsSpaces()
         Assert.Equal("بسماللہ", DataCon.GnSrSt("بِسْمِ اللّٰهِ"))
         Assert.Equal("کتب", DataCon.GnSrSt("كِتٰبٌ"))
@@ -66,9 +74,9 @@ Public Class DataConTests
     <Fact>
     Public Sub CheckContentTitleSetsAlignmentAndLanguageOfAKnownTitleOnly()
         FreshDatabase()
-        Find_VU.CheckContentTitle("English Transliteration")
+        Assert.True(Find_VU.CheckContentTitle("English Transliteration"))
         Assert.Equal({"ltr", "English"}, {DataCon.Mem_AlignmentOrder, DataCon.Mem_ContentLanguage})
-        Find_VU.CheckContentTitle("No such title")
+        Assert.False(Find_VU.CheckContentTitle("No such title"))
         Assert.Equal({"ltr", "English"}, {DataCon.Mem_AlignmentOrder, DataCon.Mem_ContentLanguage})
         Find_VU.CheckContentTitle("urdu translation - kanz-ul-iman")
         Assert.Equal({"rtl", "Urdu"}, {DataCon.Mem_AlignmentOrder, DataCon.Mem_ContentLanguage})

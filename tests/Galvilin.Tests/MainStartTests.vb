@@ -19,4 +19,32 @@ Public Class MainStartTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AMissingDatabaseIsReportedAndTheWindowCloses()
+        FreshDatabase()
+        DataCon.Con.Close()
+        DataCon.CurDirPath = Path.Combine(Path.GetTempPath(), "galvilin-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(DataCon.CurDirPath)
+        Try
+            Dim F As frmMain = Nothing
+            Assert.Equal({"There is a Problem in Data Path."}, MessagesOf(Sub() F = ShowMain()))
+            Assert.True(F.IsDisposed)
+        Finally
+            Galvilin.My.MyProject.Forms.frmMain = Nothing
+        End Try
+    End Sub
+
+    ' The browser's Navigating for a page load to an ayat's anchor (no action, no link clicked).
+    <Fact>
+    Public Sub APageLoadToAnAyatsAnchorIsLeftToTheBrowser()
+        Dim F As frmMain = OpenMain()
+        Try
+            Dim Args As New WebBrowserNavigatingEventArgs(New Uri(Path.Combine(DataCon.CurDirPath, "qview.html") & "#12"), "")
+            GetType(WebBrowser).GetMethod("OnNavigating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.BrowserTab, {Args})
+            Assert.False(Args.Cancel)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
 End Class

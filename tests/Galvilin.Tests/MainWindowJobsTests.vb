@@ -196,7 +196,7 @@ Public Class MainWindowJobsTests
 
     <Fact>
     Public Sub Reciter0PlaysTheSuraFileFromTheAyatsStartAndTheTimerStopsItPastTheEnd()
-        Dim F As frmMain = OpenMain()
+        Dim F As frmMain = OpenMain(Sub() Sql("Delete From QIR_ABF Where suraserialno=1 And AyatNo=4"))
         Dim Dir As String = DataCon.CurDirPath
         Try
             ShowPanel(F, "DockPanel1")
@@ -219,6 +219,11 @@ Public Class MainWindowJobsTests
             Pump(1500)
             Assert.False(P.isPlaying)
             Assert.False(F.t.Enabled)
+
+            ' An ayat without times plays from the file's start.
+            ClickLink(F.BrowserTab, "QIR004")
+            Assert.True(P.isPlaying)
+            Assert.InRange(P.positionInSec, 0, 1)
         Finally
             CloseMain()
         End Try

@@ -48,6 +48,17 @@ Public Class RangeListTests
     End Sub
 
     <Fact>
+    Public Sub SurahListGivesZerosToASuraWithoutCounts()
+        FreshDatabase()
+        Sql("Delete From ArabCount Where SuraNo=2")
+        Using F As New SurahList
+            F.Show()
+            F.btnProceed.PerformClick()
+            Assert.Equal("2|البقرة|2|مدنی|1|1|2|20|0|0|0|0|0|0|0", ReportRows(F.BrowserTab)(1))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SurahListRefusesARangeThatRunsBackwards()
         FreshDatabase()
         Using F As New SurahList

@@ -89,6 +89,11 @@ Public Class SearchTests
             Assert.Equal({"ALLAH", "merciful", ""}, {S.SearchString1.Text, S.SearchString2.Text, S.SearchString3.Text})
             Assert.StartsWith("Found " & Count("Select count(*) From EnglishText1 Where EnglTextSrch like '%allah%' and EnglTextSrch like '%merciful%'") & " Lines", S.lblResult.Text)
             Assert.Contains(">Allah</span>, the Most Gracious, the Most <span style=""background-color: #FFFF00"">Merciful</span>", S.BrowserTab.DocumentText)
+            ' A Normal word found in the markup of an earlier word's highlight leaves it whole.
+            S.rbtech.SelectedIndex = 0
+            Search(S, "Lord", "a")
+            Assert.Contains("<span style=""background-color: #FFFF00"">Lord</span>", S.BrowserTab.DocumentText)
+            S.rbtech.SelectedIndex = 1
             S.SearchNot2.Checked = True
             Search(S, "allah", "merciful")
             Assert.StartsWith("Found " & Count("Select count(*) From EnglishText1 Where EnglTextSrch like '%allah%' and EnglTextSrch not like '%merciful%'") & " Lines", S.lblResult.Text)
