@@ -1,6 +1,6 @@
 ' Stand-in for Mono's WebKit engine of the WebBrowser control (the work behind Mono.WebKit.WebBrowser,
 ' which Mono.WebBrowser.Manager loads when MONO_BROWSER_ENGINE=webkit). A renderer is not rebuilt: file: and
-' about:blank pages load at once, their HTML is kept as the document (PageDocument) and shown as
+' about:blank pages (and HTML set as DocumentText) load at once, their HTML is kept as the document (PageDocument) and shown as
 ' plain text with clickable links (PageView). Exceptions of the program's event handlers stay here.
 ' Members of Mono.WebBrowser.IWebBrowser are reached by name through EngineProxy; those absent do nothing.
 
