@@ -6,7 +6,7 @@ Partial Public Class frmMain
         '
         'LabelControl87
         '
-        Me.LabelControl87.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Far]
+        Me.LabelControl87.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.LabelControl87.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
         Me.LabelControl87.Location = New System.Drawing.Point(51, 7)
         Me.LabelControl87.Name = "LabelControl87"

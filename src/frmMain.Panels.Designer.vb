@@ -422,7 +422,7 @@ Partial Public Class frmMain
         Me.LabelControl14.Appearance.Options.UseFont = True
         Me.LabelControl14.Appearance.Options.UseTextOptions = True
         Me.LabelControl14.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.LabelControl14.AutoSizeMode = CType(3, DevExpress.XtraEditors.LabelAutoSizeMode)
+        Me.LabelControl14.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
         Me.LabelControl14.Location = New System.Drawing.Point(243, 9)
         Me.LabelControl14.Name = "LabelControl14"
         Me.LabelControl14.Size = New System.Drawing.Size(34, 29)
@@ -708,7 +708,7 @@ Partial Public Class frmMain
         '
         Me.N_ParaCovered.Appearance.Options.UseTextOptions = True
         Me.N_ParaCovered.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.N_ParaCovered.AutoSizeMode = CType(3, DevExpress.XtraEditors.LabelAutoSizeMode)
+        Me.N_ParaCovered.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
         Me.N_ParaCovered.Location = New System.Drawing.Point(5, 11)
         Me.N_ParaCovered.Name = "N_ParaCovered"
         Me.N_ParaCovered.Size = New System.Drawing.Size(39, 13)
@@ -721,7 +721,7 @@ Partial Public Class frmMain
         Me.LabelControl7.Appearance.Options.UseFont = True
         Me.LabelControl7.Appearance.Options.UseTextOptions = True
         Me.LabelControl7.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.LabelControl7.AutoSizeMode = CType(3, DevExpress.XtraEditors.LabelAutoSizeMode)
+        Me.LabelControl7.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
         Me.LabelControl7.Location = New System.Drawing.Point(51, 7)
         Me.LabelControl7.Name = "LabelControl7"
         Me.LabelControl7.Size = New System.Drawing.Size(78, 23)
@@ -743,7 +743,7 @@ Partial Public Class frmMain
         Me.N_SuraName.Appearance.Options.UseFont = True
         Me.N_SuraName.Appearance.Options.UseTextOptions = True
         Me.N_SuraName.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.N_SuraName.AutoSizeMode = CType(3, DevExpress.XtraEditors.LabelAutoSizeMode)
+        Me.N_SuraName.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
         Me.N_SuraName.Location = New System.Drawing.Point(5, 7)
         Me.N_SuraName.Name = "N_SuraName"
         Me.N_SuraName.Size = New System.Drawing.Size(124, 23)
@@ -756,7 +756,7 @@ Partial Public Class frmMain
         Me.N_MakMad.Appearance.Options.UseFont = True
         Me.N_MakMad.Appearance.Options.UseTextOptions = True
         Me.N_MakMad.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.N_MakMad.AutoSizeMode = CType(3, DevExpress.XtraEditors.LabelAutoSizeMode)
+        Me.N_MakMad.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
         Me.N_MakMad.Location = New System.Drawing.Point(5, 34)
         Me.N_MakMad.Name = "N_MakMad"
         Me.N_MakMad.Size = New System.Drawing.Size(124, 23)
@@ -792,7 +792,7 @@ Partial Public Class frmMain
         '
         Me.NS_TotalOther.Appearance.Options.UseTextOptions = True
         Me.NS_TotalOther.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.NS_TotalOther.AutoSizeMode = CType(3, DevExpress.XtraEditors.LabelAutoSizeMode)
+        Me.NS_TotalOther.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
         Me.NS_TotalOther.Location = New System.Drawing.Point(5, 225)
         Me.NS_TotalOther.Name = "NS_TotalOther"
         Me.NS_TotalOther.Size = New System.Drawing.Size(39, 13)
@@ -805,7 +805,7 @@ Partial Public Class frmMain
         Me.LabelControl12.Appearance.Options.UseFont = True
         Me.LabelControl12.Appearance.Options.UseTextOptions = True
         Me.LabelControl12.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.LabelControl12.AutoSizeMode = CType(3, DevExpress.XtraEditors.LabelAutoSizeMode)
+        Me.LabelControl12.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
         Me.LabelControl12.Location = New System.Drawing.Point(51, 221)
         Me.LabelControl12.Name = "LabelControl12"
         Me.LabelControl12.Size = New System.Drawing.Size(78, 23)
