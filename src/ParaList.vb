@@ -242,42 +242,42 @@ Public Class ParaList
         ' Each cell is read back as a string. The Double column formats whole numbers without
         ' decimals, so 286 prints as "286".
         For i As Integer = 0 To reportable.Rows.Count - 1
-            Dim I1 As String = reportable.Rows(i)("SuraSerialNo").ToString()
-            Dim I2 As String = reportable.Rows(i)("ArabicName").ToString()
-            Dim I3 As String = reportable.Rows(i)("TotalAyats").ToString()
-            Dim I4 As String = reportable.Rows(i)("TotalWords").ToString()
-            Dim I5 As String = reportable.Rows(i)("TotalLetters").ToString()
-            Dim I6 As String = reportable.Rows(i)("TotalAerabs").ToString()
-            Dim I7 As String = reportable.Rows(i)("TotalTashMad").ToString()
-            Dim I8 As String = reportable.Rows(i)("TotalAlamats").ToString()
-            Dim I9 As String = reportable.Rows(i)("TotalNumbers").ToString()
-            Dim I10 As String = reportable.Rows(i)("TotalOthers").ToString()
+            Dim Col1 As String = reportable.Rows(i)("SuraSerialNo").ToString()
+            Dim Col2 As String = reportable.Rows(i)("ArabicName").ToString()
+            Dim Col3 As String = reportable.Rows(i)("TotalAyats").ToString()
+            Dim Col4 As String = reportable.Rows(i)("TotalWords").ToString()
+            Dim Col5 As String = reportable.Rows(i)("TotalLetters").ToString()
+            Dim Col6 As String = reportable.Rows(i)("TotalAerabs").ToString()
+            Dim Col7 As String = reportable.Rows(i)("TotalTashMad").ToString()
+            Dim Col8 As String = reportable.Rows(i)("TotalAlamats").ToString()
+            Dim Col9 As String = reportable.Rows(i)("TotalNumbers").ToString()
+            Dim Col10 As String = reportable.Rows(i)("TotalOthers").ToString()
 
 
             ' Each string is converted implicitly to a number before it is added. If C3Total is 0
-            ' and I3 is "286", the sum becomes 286.
-            C3Total = C3Total + I3
-            C4Total = C4Total + I4
-            C5Total = C5Total + I5
-            C6Total = C6Total + I6
-            C7Total = C7Total + I7
-            C8Total = C8Total + I8
-            C9Total = C9Total + I9
-            C10Total = C10Total + I10
+            ' and Col3 is "286", the sum becomes 286.
+            C3Total = C3Total + Col3
+            C4Total = C4Total + Col4
+            C5Total = C5Total + Col5
+            C6Total = C6Total + Col6
+            C7Total = C7Total + Col7
+            C8Total = C8Total + Col8
+            C9Total = C9Total + Col9
+            C10Total = C10Total + Col10
 
             writelinetext = writelinetext & "<tr>"
             ' The numeric cells use Arial size 3 and only the name cell uses the Quran font. The
             ' cell widths repeat those of the header row.
-            writelinetext = writelinetext & "<td width=""6%"" ><p align=""center""><font face=""Arial"" size=""3"">" & I1 & "</font></td>"
-            writelinetext = writelinetext & "<td width=""22%"" ><p align=""center""><font face=""Al Qalam Quran 2"" size=""5"">" & I2 & "</font></td>"
-            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & I3 & "</font></td>"
-            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & I4 & "</font></td>"
-            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & I5 & "</font></td>"
-            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & I6 & "</font></td>"
-            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & I7 & "</font></td>"
-            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & I8 & "</font></td>"
-            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & I9 & "</font></td>"
-            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & I10 & "</font></td>"
+            writelinetext = writelinetext & "<td width=""6%"" ><p align=""center""><font face=""Arial"" size=""3"">" & Col1 & "</font></td>"
+            writelinetext = writelinetext & "<td width=""22%"" ><p align=""center""><font face=""Al Qalam Quran 2"" size=""5"">" & Col2 & "</font></td>"
+            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & Col3 & "</font></td>"
+            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & Col4 & "</font></td>"
+            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & Col5 & "</font></td>"
+            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & Col6 & "</font></td>"
+            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & Col7 & "</font></td>"
+            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & Col8 & "</font></td>"
+            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & Col9 & "</font></td>"
+            writelinetext = writelinetext & "<td width=""9%"" ><p align=""center""><font face=""Arial"" size=""3"">" & Col10 & "</font></td>"
             writelinetext = writelinetext & "</tr>"
         Next
     End Sub

@@ -156,8 +156,6 @@ Public Class SurahList
         ' pile up chapters.
         reportable.Rows.Clear()
         While Dr.Read
-            ' Each reader field comes back as Object and is converted implicitly into the typed
-            ' local.
             sNo = Dr!SuraSerialNo
             rNo = Dr!RevSerialNo
             revPlace = Dr!RevPlace
@@ -284,12 +282,12 @@ Public Class SurahList
         C15Total = 0
 
         Dim Cntr As Integer
-        Dim SubRow As Integer = 0
+        Dim FirstRow As Integer = 0
         Dim LastRow As Integer = (reportable.Rows.Count - 1)
 
         ' The display order differs from the column order in reportable. The name comes second
         ' here and the revelation serial third, which is why each value is read by column name.
-        For Cntr = SubRow To LastRow
+        For Cntr = FirstRow To LastRow
             Dim Col1 As String = reportable.Rows(Cntr)!SuraSerialNo.ToString
             Dim Col2 As String = reportable.Rows(Cntr)!ArabicName.ToString
             Dim Col3 As String = reportable.Rows(Cntr)!RevSerialNo.ToString
