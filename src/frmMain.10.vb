@@ -18,17 +18,16 @@ Partial Public Class frmMain
       bmList.Items.Clear()
       bmamlist.Items.Clear()
       Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand
-      cmd = New OleDb.OleDbCommand
       cmd.Connection = Con
       cmd.CommandText = "Select * from bookmarks"
       ' Only BName is read here; the reference for a bookmark is fetched separately each time the
       ' selection changes.
-      Dim dr2 As OleDb.OleDbDataReader = cmd.ExecuteReader
-      While dr2.Read()
-         bmList.Items.Add(dr2("BName").ToString)
-         bmamlist.Items.Add(dr2("BName").ToString)
+      Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader
+      While dr.Read()
+         bmList.Items.Add(dr("BName").ToString)
+         bmamlist.Items.Add(dr("BName").ToString)
       End While
-      dr2.Close()
+      dr.Close()
       ' Setting bmList's index raises bmList_SelectedIndexChanged, which loads the first
       ' bookmark's reference into tmpBRef and tmpbmamRef.
       bmList.SelectedIndex = 0
@@ -42,21 +41,19 @@ Partial Public Class frmMain
    Private Sub bmDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmDelete.Click
       If bmList.SelectedIndex >= 0 Then
          Dim R As String = ""
-         Dim bm_id As String = bmList.Text
-         R = MsgBox("Are you sure you want to delete " & bm_id, MsgBoxStyle.YesNo, "Question")
+         Dim bm_name As String = bmList.Text
+         R = MsgBox("Are you sure you want to delete " & bm_name, MsgBoxStyle.YesNo, "Question")
          ' Only a Yes answer goes on to the delete; any other answer leaves the table and both
          ' lists untouched.
          If R = vbYes Then
-            Dim cmd2 As OleDb.OleDbCommand = New OleDb.OleDbCommand("Delete From bookmarks Where BName=?", Con)
-            ' OLE DB binds ? placeholders by position, so the parameter name is ignored and only
-            ' the order of AddWithValue calls matters.
-            cmd2.Parameters.AddWithValue("@BName", bm_id)
+            Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand("Delete From bookmarks Where BName=?", Con)
+            cmd.Parameters.AddWithValue("@BName", bm_name)
             Try
-               cmd2.ExecuteNonQuery()
+               cmd.ExecuteNonQuery()
                ' The lists are changed only after ExecuteNonQuery returns, so a failed delete
                ' leaves them matching the table.
-               bmList.Items.Remove(bm_id)
-               bmamlist.Items.Remove(bm_id)
+               bmList.Items.Remove(bm_name)
+               bmamlist.Items.Remove(bm_name)
                ' Reselecting the first row makes the selection handler reload both reference boxes
                ' for the new current bookmark.
                bmList.SelectedIndex = 0
@@ -83,9 +80,9 @@ Partial Public Class frmMain
       Dim R As String = ""
       R = MsgBox("Are you sure you want to delete all bookmarks", MsgBoxStyle.YesNo, "Question")
       If R = vbYes Then
-         Dim cmd2 As OleDb.OleDbCommand = New OleDb.OleDbCommand("Delete * From bookmarks", Con)
+         Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand("Delete * From bookmarks", Con)
          Try
-            cmd2.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
             bmList.Items.Clear()
             bmamlist.Items.Clear()
             bmList.Focus()
@@ -113,17 +110,16 @@ Partial Public Class frmMain
    Private Sub bmList_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bmList.SelectedIndexChanged
       bmamlist.SelectedIndex = bmList.SelectedIndex
       Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand
-      Dim dr5 As OleDb.OleDbDataReader
-      cmd = New OleDb.OleDbCommand
+      Dim dr As OleDb.OleDbDataReader
       cmd.Connection = Con
       cmd.CommandText = "Select * from bookmarks where BName=?"
       cmd.Parameters.AddWithValue("@BName", bmList.Text)
-      dr5 = cmd.ExecuteReader
-      If dr5.Read() Then
-         tmpBRef.Text = dr5("BRef".ToString)
+      dr = cmd.ExecuteReader
+      If dr.Read() Then
+         tmpBRef.Text = dr("BRef")
          tmpbmamRef.Text = tmpBRef.Text
       End If
-      dr5.Close()
+      dr.Close()
       cmd.Dispose()
    End Sub
 
@@ -181,7 +177,7 @@ Partial Public Class frmMain
    ''' </summary>
    Private Sub iSkins_Popup(ByVal sender As Object, ByVal e As EventArgs) Handles iSkins.Popup
       Dim link As BarItemLink
-      For Each link In CType(iSkins, BarCustomContainerItem).ItemLinks
+      For Each link In iSkins.ItemLinks
          CType(link.Item, DevExpress.XtraBars.BarCheckItem).Checked = link.Item.Caption = _
          DefaultLookAndFeel1.LookAndFeel.ActiveSkinName
       Next link
@@ -231,7 +227,6 @@ Partial Public Class frmMain
       N_AyatNo.Properties.Items.Clear()
       Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand
       Dim dr As OleDb.OleDbDataReader
-      cmd = New OleDb.OleDbCommand
       cmd.Connection = Con
       cmd.CommandText = "Select DISTINCT AyatNo From AyatsFile where SuraSerialNo=" & SuraList.SelectedIndex + 1 & " order by AyatNo"
       dr = cmd.ExecuteReader

@@ -34,36 +34,35 @@ Partial Public Class frmMain
         ' An aggregate with no GROUP BY returns one row, so a single Read is enough; rows with
         ' AyatNo 0 are left out of the ranges.
         Dim sql As String = "Select Min(ParaNo) as MinPNO, Max(ParaNo) as MaxPNO, Min(AyatNo) as MinANo, Max(AyatNo) as MaxANO From AyatsFile where ContinueRukooNo=" & ContinueRukooNoTemp & " and not AyatNo=0"
-        cmd = New OleDbCommand()
         cmd.Connection = DataCon.Con
 
         cmd.CommandText = sql
         dr = cmd.ExecuteReader
 
-        Dim ParaNoS As String = ""
+        Dim ParaRange As String = ""
         Dim ParaNoSTemp As String = ""
         Dim ParaNoETemp As String = ""
 
-        Dim AyatNoTemp As String = ""
+        Dim AyatRange As String = ""
 
-        ' ParaNoS is the display text, while ParaNoSTemp and ParaNoETemp keep the bare minimum and
-        ' maximum for the para-name query; for paras 1 to 2 ParaNoS becomes "1 - 2", and for one
+        ' ParaRange is the display text, while ParaNoSTemp and ParaNoETemp keep the bare minimum and
+        ' maximum for the para-name query; for paras 1 to 2 ParaRange becomes "1 - 2", and for one
         ' para it stays "1".
         If dr.Read Then
-            ParaNoS = dr.Item("MinPNO").ToString
-            AyatNoTemp = dr.Item("MinANO").ToString
+            ParaRange = dr.Item("MinPNO").ToString
+            AyatRange = dr.Item("MinANO").ToString
 
             ParaNoSTemp = dr.Item("MinPNO").ToString
             ParaNoETemp = dr.Item("MaxPNO").ToString
 
             If Not (dr.Item("MinPNO") = dr.Item("MaxPNO")) Then
-                ParaNoS = ParaNoS + " - " + dr.Item("MaxPNO").ToString
+                ParaRange = ParaRange + " - " + dr.Item("MaxPNO").ToString
             End If
 
             ' Same collapsing for verses: ayat 8 through 20 gives "8 - 20", a single ayat gives
             ' just its number.
             If Not dr.Item("MinANO") = dr.Item("MaxANO") Then
-                AyatNoTemp = AyatNoTemp + " - " + dr.Item("MaxANO").ToString
+                AyatRange = AyatRange + " - " + dr.Item("MaxANO").ToString
             End If
         End If
         ' Each reader is closed before the shared command runs again, because an OLE DB connection
@@ -128,8 +127,8 @@ Partial Public Class frmMain
         retval = retval + "<td align=""center""><font size=" + UrduFontSize + " face=""" + UrduFontName + """>" & RevPlace & "</font></td>"
 
         retval = retval + "<td align=""center"" dir=""ltr""><font size=" + EnglishFontSize + " face=""" + EnglishFontName + """>" & N_RukooNo.SelectedIndex + 1 & "</font></td>"
-        retval = retval + "<td align=""center"" dir=""ltr""><font size=" + EnglishFontSize + " face=""" + EnglishFontName + """>" & AyatNoTemp & "</font></td>"
-        retval = retval + "<td align=""center"" dir=""ltr""><font size=" + EnglishFontSize + " face=""" + EnglishFontName + """>" & ParaNoS & "</font></td>"
+        retval = retval + "<td align=""center"" dir=""ltr""><font size=" + EnglishFontSize + " face=""" + EnglishFontName + """>" & AyatRange & "</font></td>"
+        retval = retval + "<td align=""center"" dir=""ltr""><font size=" + EnglishFontSize + " face=""" + EnglishFontName + """>" & ParaRange & "</font></td>"
         retval = retval + "<td align=""center""><font size=" + ArabicFontSize + " face=""" + ArabicFontName + """>" & ParahNamesList & "</font></td>"
         retval = retval + "</tr></table>"
         ' Ends with a line break after the table.

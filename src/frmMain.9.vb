@@ -21,7 +21,6 @@ Partial Public Class frmMain
 
             Dim comStat As New OleDb.OleDbCommand
             Dim ReadStat As OleDb.OleDbDataReader
-            comStat = New OleDb.OleDbCommand
             comStat.Connection = Con
 
             ' Reads the surah's Arabic name and revelation place. If no row matches, both labels
@@ -59,7 +58,6 @@ Partial Public Class frmMain
 
             Dim comStat As New OleDb.OleDbCommand
             Dim ReadStat As OleDb.OleDbDataReader
-            comStat = New OleDb.OleDbCommand
             comStat.Connection = Con
 
             ' Same pattern as the surah block, keyed on ParaNo, with only the Arabic name read
@@ -91,7 +89,6 @@ Partial Public Class frmMain
 
             Dim comStat As New OleDb.OleDbCommand
             Dim ReadStat As OleDb.OleDbDataReader
-            comStat = New OleDb.OleDbCommand
             comStat.Connection = Con
 
 
@@ -117,7 +114,6 @@ Partial Public Class frmMain
 
             Dim comStat As New OleDb.OleDbCommand
             Dim ReadStat As OleDb.OleDbDataReader
-            comStat = New OleDb.OleDbCommand
             comStat.Connection = Con
 
 
@@ -149,7 +145,6 @@ Partial Public Class frmMain
 
             Dim comStat As New OleDb.OleDbCommand
             Dim ReadStat As OleDb.OleDbDataReader
-            comStat = New OleDb.OleDbCommand
             comStat.Connection = Con
 
             comStat.CommandText = "Select sum(NoWords) as TotalWords, sum(NoLetters) as TotalLetters, sum(NoAerabs) as TotalAerabs, sum(NoTashMads) as TotalTashMads, sum(NoAlamats) as TotalAlamats, sum(NoNumbers) as TotalNumbers, sum(NoTabds) as TotalTabds From ArabCount where AyatID=?"
@@ -192,7 +187,6 @@ Partial Public Class frmMain
         If N_RevNo.Focused = True Then
             Dim comstat As New OleDb.OleDbCommand
             Dim readstat As OleDb.OleDbDataReader
-            comstat = New OleDb.OleDbCommand
             comstat.Connection = Con
             ' The revelation-order position (index + 1 = RevSerialNo) is mapped to its
             ' SuraSerialNo. The surah is then selected in SuraList and refreshed through
@@ -221,7 +215,6 @@ Partial Public Class frmMain
 
     Private Sub LastRuk_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles LastRuk.ItemClick
         BrowserTab.Focus()
-        ' Count - 1 is the last entry. For example, a list of 7 ayats selects index 6.
         SIAyatsList.SelectedIndex = SIAyatsList.Items.Count - 1
         AyatUpdate()
 
@@ -231,7 +224,6 @@ Partial Public Class frmMain
         If N_RukooNo.Focused = True Then
             Dim comstat As New OleDb.OleDbCommand
             Dim readstat As OleDb.OleDbDataReader
-            comstat = New OleDb.OleDbCommand
             comstat.Connection = Con
             ' Looks up the continuous ruku number for the chosen per-surah ruku of the current
             ' surah. Only ContinueRukooNo.SelectedIndex is set here; this handler calls no update
@@ -267,7 +259,6 @@ Partial Public Class frmMain
         If N_ManzilNo.Focused = True Then
             Dim comstat As New OleDb.OleDbCommand
             Dim readstat As OleDb.OleDbDataReader
-            comstat = New OleDb.OleDbCommand
             comstat.Connection = Con
             ' The smallest SuraSerialNo with this ManzilNo is the manzil's first surah. Selecting
             ' it moves the view to the start of the manzil. The aggregate query returns a single
@@ -292,16 +283,15 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub CallRef(ByVal t_sura As Integer, ByVal t_ayat As Integer)
         Dim com As New OleDb.OleDbCommand
-        com = New OleDb.OleDbCommand
         com.Connection = Con
         com.CommandText = "Select ID, ContinueRukooNo From AyatsFile where " & "SuraSerialNo=" & t_sura & " and AyatNo=" & t_ayat
         Dim rdr As OleDb.OleDbDataReader
         rdr = com.ExecuteReader
-        Dim t_rslt, t_ruk As Integer
-        t_rslt = -1 : t_ruk = -1
+        Dim t_ayatid, t_ruk As Integer
+        t_ayatid = -1 : t_ruk = -1
         If rdr.Read Then
             If Not IsDBNull(rdr("ID")) Then
-                t_rslt = rdr("ID")
+                t_ayatid = rdr("ID")
                 t_ruk = rdr("ContinueRukooNo")
             End If
         End If
@@ -310,7 +300,7 @@ Partial Public Class frmMain
         com.Dispose()
         ' Both values must be positive before anything on screen is changed, so a failed lookup
         ' leaves the current ruku and highlight untouched.
-        If t_rslt > 0 And t_ruk > 0 Then
+        If t_ayatid > 0 And t_ruk > 0 Then
             Dim prev_ruk As String
             ' Comparing the ruku text before and after setting the index shows whether the jump
             ' moved to a different ruku. BrowRef is called here only when it stayed in the same
@@ -322,7 +312,7 @@ Partial Public Class frmMain
             ' CurrAyNo and HLID are set before the ruku index changes, so they already hold the
             ' target when the selection changes.
             CurrAyNo = t_ayat
-            HLID.Text = t_rslt
+            HLID.Text = t_ayatid
             ContinueRukooNo.SelectedIndex = t_ruk - 1
             If prev_ruk = ContinueRukooNo.Text Then
                 BrowRef()
@@ -356,7 +346,6 @@ Partial Public Class frmMain
         Dim t_ref, t_para, t_ayat, t_sur, t_remarks As String
         Dim t_ser As Integer
         Dim fndrec As New OleDb.OleDbCommand
-        fndrec = New OleDb.OleDbCommand
         fndrec.Connection = Con
         ' The left joins keep every flagged ayat even when no surah or parah master row matches.
         fndrec.CommandText = "Select A.ID, A.SuraSerialNo, A.ParaNo, A.AyatNo, B.ArabicName as SuraName, C.ArabicName as ParaName From (AyatsFile AS A LEFT JOIN SurahMasterFile AS B ON A.SuraSerialNo = B.SuraSerialNo) LEFT JOIN ParahMasterFile AS C ON A.ParaNo = C.ParaNo where A.Sajda=" & 1
@@ -421,29 +410,29 @@ Partial Public Class frmMain
             Exit Sub
         End If
         Dim t_qsur, t_qayat As String
-        Dim t_cntr, t_n1, t_n2 As Integer
+        Dim t_part, t_nsur, t_nayat As Integer
         Dim t_inputstr As String
 
-        t_inputstr = t_qrfno : t_qsur = "" : t_qayat = "" : t_cntr = 1
+        t_inputstr = t_qrfno : t_qsur = "" : t_qayat = "" : t_part = 1
         Dim i, tot As Integer
         tot = t_inputstr.Length
         i = 1
-        t_n1 = 0 : t_n2 = 0
+        t_nsur = 0 : t_nayat = 0
         While i <= tot
-            ' i runs from 1, so the character at i - 1 is read. Any later dot just sets t_cntr to
+            ' i runs from 1, so the character at i - 1 is read. Any later dot just sets t_part to
             ' 2 again and is dropped, so "2.25.5" yields ayat "255".
-            If (CStr(t_inputstr(i - 1)) = ".") Then
-                t_cntr = 2
-            ElseIf (t_cntr = 1) Then
+            If (t_inputstr(i - 1) = ".") Then
+                t_part = 2
+            ElseIf (t_part = 1) Then
                 t_qsur = t_qsur & t_inputstr(i - 1)
             Else
                 t_qayat = t_qayat & t_inputstr(i - 1)
             End If
             i = i + 1
         End While
-        If IsNumeric(t_qsur) Then t_n1 = CInt(t_qsur)
-        If IsNumeric(t_qayat) Then t_n2 = CInt(t_qayat)
-        CallRef(t_n1, t_n2)
+        If IsNumeric(t_qsur) Then t_nsur = CInt(t_qsur)
+        If IsNumeric(t_qayat) Then t_nayat = CInt(t_qayat)
+        CallRef(t_nsur, t_nayat)
 
 
     End Sub
@@ -481,7 +470,6 @@ Partial Public Class frmMain
 
 
         Dim fndrec As New OleDb.OleDbCommand
-        fndrec = New OleDb.OleDbCommand
         fndrec.Connection = Con
         ' Duplicate detection matches on the exact name passed in, through a positional parameter.
         fndrec.CommandText = "Select * from bookmarks where BName=?"
@@ -496,9 +484,7 @@ Partial Public Class frmMain
             End If
         End If
         rdr.Close()
-        Dim instr As String
-        instr = "Insert Into Bookmarks(BName,BRef) Values(?,?)"
-        fndrec.CommandText = instr
+        fndrec.CommandText = "Insert Into Bookmarks(BName,BRef) Values(?,?)"
         ' The same command is reused for the insert. The BName parameter added for the lookup
         ' stays first and BRef is added second, matching the order of the two ? placeholders in
         ' the Values list.
