@@ -82,8 +82,8 @@ Public Class ContentsSetup
     ''' are discarded.
     ''' </summary>
     Private Sub RefreshP()
-        Dim T As String
-        T = ContentTitle.Text
+        Dim SavedTitle As String
+        SavedTitle = ContentTitle.Text
 
 
         ' Defaults to 1 when the title has no rows, because Max returns one row holding DBNull.
@@ -124,20 +124,20 @@ Public Class ContentsSetup
         Loop
         Dr.Close()
 
-        ' The title saved in T is written back after the list is rebuilt, so the title being
+        ' SavedTitle is written back after the list is rebuilt, so the title being
         ' edited stays selected. This also holds for a new title that has no rows yet.
-        ContentTitle.Text = T
+        ContentTitle.Text = SavedTitle
         EntryNo.Focus()
 
     End Sub
     Sub FillGrid()
-        Dim T As String
+        Dim SqlText As String
 
-        T = "Select EntryNo, Column1Content, Column1ShowRef, Column2Content, Column2ShowRef from ContentsSetup where ContentTitle=? order by EntryNo"
+        SqlText = "Select EntryNo, Column1Content, Column1ShowRef, Column2Content, Column2ShowRef from ContentsSetup where ContentTitle=? order by EntryNo"
 
         ' The command builder is attached to this adapter. The grid itself stays read-only, and
         ' all writes go through SaveP and DeleteP.
-        MainDAdpt = New OleDbDataAdapter(T, Con)
+        MainDAdpt = New OleDbDataAdapter(SqlText, Con)
         MainDAdpt.SelectCommand.Parameters.AddWithValue("@ContentTitle", ContentTitle.Text)
         MainComBuild = New OleDbCommandBuilder(MainDAdpt)
 
@@ -209,8 +209,8 @@ Public Class ContentsSetup
     ''' "None".
     ''' </summary>
     Private Sub SaveP()
-        Dim i As Integer
-        Dim T As String
+        Dim DisplayCols As Integer
+        Dim SqlText As String
 
 
         If ContentTitle.Text.Trim = "" Then
@@ -222,9 +222,9 @@ Public Class ContentsSetup
         Else
 
             ' DisplayColumns is 2 only when Column2 has content other than "None".
-            i = 1
+            DisplayCols = 1
             If Column2Content.Text.Trim <> "None" Then
-                i = 2
+                DisplayCols = 2
             End If
 
             Cm = New OleDbCommand
@@ -234,17 +234,17 @@ Public Class ContentsSetup
             ' be added in the same order as the ? marks. That is why the update adds ContentTitle
             ' and EntryNo last, to match its WHERE clause.
             If EntryNo.Enabled Then
-                T = "Insert Into ContentsSetup(ContentTitle,EntryNo,DisplayColumns,Column1Content,Column1ShowRef,Column2Content,Column2ShowRef) Values(?,?,?,?,?,?,?)"
+                SqlText = "Insert Into ContentsSetup(ContentTitle,EntryNo,DisplayColumns,Column1Content,Column1ShowRef,Column2Content,Column2ShowRef) Values(?,?,?,?,?,?,?)"
                 Cm.Parameters.AddWithValue("@ContentTitle", ContentTitle.Text)
                 Cm.Parameters.AddWithValue("@EntryNo", CDbl(EntryNo.Text))
-                Cm.Parameters.AddWithValue("@DisplayColumns", i)
+                Cm.Parameters.AddWithValue("@DisplayColumns", DisplayCols)
                 Cm.Parameters.AddWithValue("@Column1Content", Column1Content.Text)
                 Cm.Parameters.AddWithValue("@Column1ShowRef", Column1ShowRef.Checked)
                 Cm.Parameters.AddWithValue("@Column2Content", Column2Content.Text)
                 Cm.Parameters.AddWithValue("@Column2ShowRef", Column2ShowRef.Checked)
             Else
-                T = "Update ContentsSetup Set DisplayColumns=?,Column1Content=?,Column1ShowRef=?,Column2Content=?,Column2ShowRef=? Where ContentTitle=? and EntryNo=?"
-                Cm.Parameters.AddWithValue("@DisplayColumns", i)
+                SqlText = "Update ContentsSetup Set DisplayColumns=?,Column1Content=?,Column1ShowRef=?,Column2Content=?,Column2ShowRef=? Where ContentTitle=? and EntryNo=?"
+                Cm.Parameters.AddWithValue("@DisplayColumns", DisplayCols)
                 Cm.Parameters.AddWithValue("@Column1Content", Column1Content.Text)
                 Cm.Parameters.AddWithValue("@Column1ShowRef", Column1ShowRef.Checked)
                 Cm.Parameters.AddWithValue("@Column2Content", Column2Content.Text)
@@ -254,7 +254,7 @@ Public Class ContentsSetup
 
             End If
 
-            Cm.CommandText = T
+            Cm.CommandText = SqlText
 
             ' Any exception is reported only with a generic message. The editors keep their values
             ' so the user can try again, and RefreshP runs only on success.
@@ -273,13 +273,13 @@ Public Class ContentsSetup
     ''' message still shows.
     ''' </summary>
     Private Sub DeleteP()
-        Dim T As String = ""
+        Dim Answer As String = ""
         ' This local Cm hides the shared field, so the command built here does not replace the
         ' form's shared command.
         Dim Cm As OleDbCommand
 
-        T = MsgBox("Are You Sure you want to Delete This Record?", MsgBoxStyle.YesNo, "Question")
-        If T = vbYes Then
+        Answer = MsgBox("Are You Sure you want to Delete This Record?", MsgBoxStyle.YesNo, "Question")
+        If Answer = vbYes Then
             'Start Deleting Now on the basis of record number laoded 
             Cm = New OleDbCommand("Delete From ContentsSetup Where ContentTitle=? and EntryNo=?", Con)
             Cm.Parameters.AddWithValue("@ContentTitle", ContentTitle.Text)

@@ -183,7 +183,6 @@ Public Class StylesSetup
     ''' </summary>
     Private Sub DeleteP()
         Dim Confirmation As String
-        Confirmation = ""
         Confirmation = MsgBox("Are You Sure you want to Delete This Record?", MsgBoxStyle.YesNo, "Question")
         If Confirmation = vbYes Then
             Dim Cm As New OleDbCommand("Delete From ViewPrimery Where ViewName=?", DataCon.Con)

@@ -62,7 +62,7 @@ Public Class frmAddons
     End Sub
 
     Private Sub ShowRecordP()
-        Dim blnBindHelper As String, blnFont As String, blnFontname As String
+        Dim strLang As String, strFont As String, strFontName As String
 
         ' No book is selected, so the editors fall back to the first item of each list and an
         ' empty source.
@@ -78,22 +78,20 @@ Public Class frmAddons
         Cm = New OleDbCommand
         Cm.Connection = Con
         Cm.CommandText = "Select * From AddonBooksInfo where BookTitle=?"
-        ' OLE DB parameters are positional: only the order of AddWithValue calls matters, and the
-        ' name is ignored.
         Cm.Parameters.AddWithValue("@BookTitle", BookTitle.Text)
 
 
         Dr = Cm.ExecuteReader
         If Dr.Read Then
-            blnBindHelper = Dr("BookLang").ToString
-            blnFont = Dr("BookFont").ToString
-            blnFontname = Dr("FontName").ToString
+            strLang = Dr("BookLang").ToString
+            strFont = Dr("BookFont").ToString
+            strFontName = Dr("FontName").ToString
 
             ' Any stored language other than Arabic or Urdu maps to index 2, including an empty or
             ' unknown value.
-            If blnBindHelper = "Arabic" Then
+            If strLang = "Arabic" Then
                 BookLang.SelectedIndex = 0
-            ElseIf blnBindHelper = "Urdu" Then
+            ElseIf strLang = "Urdu" Then
                 BookLang.SelectedIndex = 1
             Else ' = "English"
                 BookLang.SelectedIndex = 2
@@ -102,11 +100,11 @@ Public Class frmAddons
             ' Any value other than System counts as Custom. Only in that case is the stored font
             ' name loaded, and the visibility of FontName follows from
             ' BookFont_SelectedIndexChanged.
-            If blnFont = "System" Then
+            If strFont = "System" Then
                 BookFont.SelectedIndex = 0
             Else
                 BookFont.SelectedIndex = 1
-                FontName.Text = blnFontname
+                FontName.Text = strFontName
             End If
 
             Source.Text = Dr("Source").ToString
@@ -273,7 +271,6 @@ Public Class frmAddons
         filestream = New System.IO.FileStream(StrInFileName, IO.FileMode.Open)
 
         Dim xmltextreader As New XmlTextReader(filestream)
-        ' With no resolver, the reader does not fetch external entities or DTDs named in the file.
         xmltextreader.XmlResolver = Nothing
 
         ' A file that is not well-formed XML is an invalid file; the file is closed either way.
@@ -361,12 +358,12 @@ Public Class frmAddons
         ' Clearing is needed because the insert has six positional parameters, while the deletes
         ' above used one.
         Cm.Parameters.Clear()
-        Cm.Parameters.AddWithValue("@BookTitle", StrHTitle.ToString)
-        Cm.Parameters.AddWithValue("@BookType", strHType.ToString)
-        Cm.Parameters.AddWithValue("@BookLang", StrHLang.ToString)
-        Cm.Parameters.AddWithValue("@BookFont", StrHFont.ToString)
-        Cm.Parameters.AddWithValue("@FontName", StrHFNam.ToString)
-        Cm.Parameters.AddWithValue("@Source", strHSource.ToString)
+        Cm.Parameters.AddWithValue("@BookTitle", StrHTitle)
+        Cm.Parameters.AddWithValue("@BookType", strHType)
+        Cm.Parameters.AddWithValue("@BookLang", StrHLang)
+        Cm.Parameters.AddWithValue("@BookFont", StrHFont)
+        Cm.Parameters.AddWithValue("@FontName", StrHFNam)
+        Cm.Parameters.AddWithValue("@Source", strHSource)
 
         Try
             Cm.ExecuteNonQuery()
@@ -380,7 +377,6 @@ Public Class frmAddons
         ' Now Insert The Heart of importing process
         Dim cmdRd As New OleDbCommand
         Dim drAyat As OleDbDataReader
-        cmdRd = New OleDbCommand()
         cmdRd.Connection = Con
 
         HTMLProgressBar.Position = 0
@@ -453,9 +449,9 @@ Public Class frmAddons
                 Cm.CommandText = "Insert Into AddonBooksText(BookTitle,AyatID,NormalText,AdvText) Values(?," & _
                             IDStr & ",?,?)"
                 Cm.Parameters.Clear()
-                Cm.Parameters.AddWithValue("@BookTitle", StrHTitle.ToString)
-                Cm.Parameters.AddWithValue("@NormalText", AyahText.ToString)
-                Cm.Parameters.AddWithValue("@AdvText", AdvText.ToString)
+                Cm.Parameters.AddWithValue("@BookTitle", StrHTitle)
+                Cm.Parameters.AddWithValue("@NormalText", AyahText)
+                Cm.Parameters.AddWithValue("@AdvText", AdvText)
 
                 Try
                     ' A failing insert stops the import with a message.
