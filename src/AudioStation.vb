@@ -26,7 +26,7 @@ Public Class AudioStation
 
     ''' <summary>
     ''' Fills the sura list in SuraSerialNo order, so list index + 1 is the sura's serial, and
-    ''' selects the sura and ayat last played here (DataCon.MemSuraNo/MemAyatNo), else the first.
+    ''' selects the sura and ayat last chosen here (DataCon.MemSuraNo/MemAyatNo), else the first.
     ''' </summary>
     Private Sub AudioStation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PlayVolume.Value = 50

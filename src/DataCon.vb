@@ -133,7 +133,6 @@ Module DataCon
     ''' </summary>
     Public Sub SysDefRetrive()
         Dim Cmd As New OleDbCommand
-        Cmd = New OleDbCommand
 
         Cmd.Connection = Con
         Cmd.CommandText = "Select * From SysDef"
@@ -574,21 +573,21 @@ NoSpace:
         FltTexOutUrd = ""
         Dim TempChar As String
         TempChar = ""
-        Dim RegUrdChar As String
-        RegUrdChar = "[abcdefghijklmnopqrstuvwxyz]"
-        Dim RegUrdCharCap As String
-        RegUrdCharCap = "[ABCDEFGHIJKLMNOPQRSTUVWXYZ]"
-        Dim RegUrdNumCapEng As String
-        RegUrdNumCapEng = "[0123456789]"
+        Dim RegEngChar As String
+        RegEngChar = "[abcdefghijklmnopqrstuvwxyz]"
+        Dim RegEngCharCap As String
+        RegEngCharCap = "[ABCDEFGHIJKLMNOPQRSTUVWXYZ]"
+        Dim RegEngNum As String
+        RegEngNum = "[0123456789]"
         Dim RegUrdNumChar As String
         RegUrdNumChar = "[۰۱۲۳۴۵۶۷۸۹]"
         Dim RegUrdAllChar As String
         RegUrdAllChar = "[ابپتٹثجچحخدڈذرڑزژسشصضطظعغفقکلمنوءہی]"
-        ' Like with a bracketed pattern tests one character against a class. Anything outside the
-        ' five classes is dropped, including spaces and the characters left unmapped above.
+        ' Anything outside the five classes is dropped, including spaces and the characters left
+        ' unmapped above.
         For Lopi As Integer = 1 To TempResult.Length
             TempChar = TempResult(Lopi - 1)
-            If (TempChar Like RegUrdChar Or TempChar Like RegUrdCharCap Or TempChar Like RegUrdNumCapEng Or TempChar Like RegUrdNumChar Or TempChar Like RegUrdAllChar) Then
+            If (TempChar Like RegEngChar Or TempChar Like RegEngCharCap Or TempChar Like RegEngNum Or TempChar Like RegUrdNumChar Or TempChar Like RegUrdAllChar) Then
                 FltTexOutUrd = FltTexOutUrd & TempChar
             End If
         Next

@@ -7,16 +7,15 @@ Module Find_VU
         Cm = New OleDbCommand
         Cm.Connection = Con
         Cm.CommandText = "Select * From ContentsMaster where ContentTitle=?"
-        ' OleDb binds by position to the ?, so the name is only a label; Nothing is sent as an
-        ' empty string.
+        ' Nothing is sent as an empty string.
         Cm.Parameters.AddWithValue("@ContentTitle", If(CheckTitle, ""))
         Dr = Cm.ExecuteReader()
 
         ' Only the first matching row is read and True returned; with no match, the shared
         ' settings keep their earlier values and False is returned.
         If Dr.Read Then
-            Mem_AlignmentOrder = CType(Dr.Item("AlignmentOrder"), String)
-            Mem_ContentLanguage = CType(Dr.Item("ContentLanguage"), String)
+            Mem_AlignmentOrder = Dr.Item("AlignmentOrder")
+            Mem_ContentLanguage = Dr.Item("ContentLanguage")
             CheckContentTitle = True
         End If
         Dr.Close()

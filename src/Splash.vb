@@ -1,6 +1,6 @@
 Imports Galvilin.DataCon
 ''' <summary>
-''' Load starts Start.mp3 through the shared csMusic player, and the click stops it by closing its
+''' Load starts Start.mp3 through its own csMusic player, and the click stops it by closing its
 ''' audio devices before showing frmMain and hiding this form.
 ''' </summary>
 Public Class Splash
@@ -19,9 +19,7 @@ Public Class Splash
         ' White matches the designer's back color, so white areas of the form become see-through.
         Me.TransparencyKey = Color.White
         csMusic.volumeLevel = 50
-        Dim strFile As String
-        strFile = CurDirPath & "\" & "Start.mp3"
-        csMusic.filename = strFile
+        csMusic.filename = CurDirPath & "\" & "Start.mp3"
         csMusic.playMusic()
 
     End Sub
