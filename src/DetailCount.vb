@@ -139,7 +139,7 @@ Public Class DetailCount
         If Dr.Read = True Then
             ' Running total reused by each section after the summary. It is overwritten, not added
             ' to, before each totals row, so each total covers only its own section's columns.
-            Dim TotBceked As Integer = 0
+            Dim SectionTotal As Integer = 0
 
             ' dir="rtl" makes the first cell the right-hand one. The 80% label cell therefore sits
             ' on the right and the 20% count cell on the left, following Urdu reading order.
@@ -359,11 +359,11 @@ Public Class DetailCount
             ' and table must also be added here. For example, talif 3 and tba 2 with every other
             ' column 0 give 5. The addition is late-bound on Object values and converted to
             ' Integer, which throws OverflowException above Integer.MaxValue.
-            TotBceked = Dr("talif") + Dr("tba") + Dr("tta") + Dr("ttha") + Dr("tjeem") + Dr("thha") + Dr("tkha") + Dr("tdal") + Dr("tdhal") + Dr("tra") + Dr("tza") + Dr("tseen") + Dr("tsheen") + Dr("tsad") + Dr("tjad") + Dr("ttua") + Dr("tzua") + Dr("taen") + Dr("tghaen") + Dr("tfa") + Dr("tqaf") + Dr("tkaf") + Dr("tlam") + Dr("tmeem") + Dr("tnoon") + Dr("twow") + Dr("tha") + Dr("thamza") + Dr("tya") + Dr("talifmqs") + Dr("tyahamzaup") + Dr("tyahamzadown") + Dr("twowhamza") + Dr("ttwlup") + Dr("ttwldown") + Dr("tgolta")
+            SectionTotal = Dr("talif") + Dr("tba") + Dr("tta") + Dr("ttha") + Dr("tjeem") + Dr("thha") + Dr("tkha") + Dr("tdal") + Dr("tdhal") + Dr("tra") + Dr("tza") + Dr("tseen") + Dr("tsheen") + Dr("tsad") + Dr("tjad") + Dr("ttua") + Dr("tzua") + Dr("taen") + Dr("tghaen") + Dr("tfa") + Dr("tqaf") + Dr("tkaf") + Dr("tlam") + Dr("tmeem") + Dr("tnoon") + Dr("twow") + Dr("tha") + Dr("thamza") + Dr("tya") + Dr("talifmqs") + Dr("tyahamzaup") + Dr("tyahamzadown") + Dr("twowhamza") + Dr("ttwlup") + Dr("ttwldown") + Dr("tgolta")
             writelinetext &= "<tr>"
             writelinetext &= "<td width=""80%"" bgcolor=""#FFFF00"" ><p align=""right""><font face=""Al Qalam Quran 2"" size=""5"">كُل حروف</font></td>"
             ' The totals row is yellow and bold to set it apart from the individual rows.
-            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & TotBceked & "</b></font></td>"
+            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & SectionTotal & "</b></font></td>"
             writelinetext &= "</tr>"
             writelinetext &= "</table>"
             writelinetext &= "<hr color=""Red"" size=""1"">"
@@ -421,10 +421,10 @@ Public Class DetailCount
             ' Total of the 11 diacritic columns above, computed here rather than read from
             ' TotalAerabs. For example, 10 zabar, 4 zer and 1 jazam with every other column 0 give
             ' 15.
-            TotBceked = Dr("tzabar") + Dr("tzer") + Dr("tpesh") + Dr("tdozabar") + Dr("tdozer") + Dr("tdopesh") + Dr("tkhzabar") + Dr("tkhzer") + Dr("tultipesh") + Dr("tjazam") + Dr("tsiferonalif")
+            SectionTotal = Dr("tzabar") + Dr("tzer") + Dr("tpesh") + Dr("tdozabar") + Dr("tdozer") + Dr("tdopesh") + Dr("tkhzabar") + Dr("tkhzer") + Dr("tultipesh") + Dr("tjazam") + Dr("tsiferonalif")
             writelinetext &= "<tr>"
             writelinetext &= "<td width=""80%"" bgcolor=""#FFFF00"" ><p align=""right""><font face=""Al Qalam Quran 2"" size=""5"">كُل اعراب</font></td>"
-            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & TotBceked & "</b></font></td>"
+            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & SectionTotal & "</b></font></td>"
             writelinetext &= "</tr>"
             writelinetext &= "</table>"
             writelinetext &= "<hr color=""Red"" size=""1"">"
@@ -448,10 +448,10 @@ Public Class DetailCount
             writelinetext &= "</tr>"
             ' Total of these three columns, independent of the TotalTashMads sum. For example, 6
             ' tashdeed, 2 large madd and 1 small madd give 9.
-            TotBceked = Dr("ttashdeed") + Dr("tbmad") + Dr("tcmad")
+            SectionTotal = Dr("ttashdeed") + Dr("tbmad") + Dr("tcmad")
             writelinetext &= "<tr>"
             writelinetext &= "<td width=""80%"" bgcolor=""#FFFF00"" ><p align=""right""><font face=""Al Qalam Quran 2"" size=""5"">كُل تشدید و مدّ</font></td>"
-            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & TotBceked & "</b></font></td>"
+            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & SectionTotal & "</b></font></td>"
             writelinetext &= "</tr>"
             writelinetext &= "</table>"
             writelinetext &= "<hr color=""Red"" size=""1"">"
@@ -537,10 +537,10 @@ Public Class DetailCount
             writelinetext &= "</tr>"
             ' Total of the 17 mark columns above, including the verse-end sign, computed here
             ' rather than read from TotalAlamats.
-            TotBceked = Dr("tayaend") + Dr("talmtfive") + Dr("talmtmeem") + Dr("talmtta") + Dr("talmtjeem") + Dr("talmtza") + Dr("talmtsad") + Dr("tamltsle") + Dr("talmtqaf") + Dr("talmtquf") + Dr("talmtsakta") + Dr("talmtwaqfa") + Dr("talmtla") + Dr("talmtmaanqa") + Dr("talmtrukoo") + Dr("talmtsajda") + Dr("talmthashia")
+            SectionTotal = Dr("tayaend") + Dr("talmtfive") + Dr("talmtmeem") + Dr("talmtta") + Dr("talmtjeem") + Dr("talmtza") + Dr("talmtsad") + Dr("tamltsle") + Dr("talmtqaf") + Dr("talmtquf") + Dr("talmtsakta") + Dr("talmtwaqfa") + Dr("talmtla") + Dr("talmtmaanqa") + Dr("talmtrukoo") + Dr("talmtsajda") + Dr("talmthashia")
             writelinetext &= "<tr>"
             writelinetext &= "<td width=""80%"" bgcolor=""#FFFF00"" ><p align=""right""><font face=""Al Qalam Quran 2"" size=""5"">كُل علامات</font></td>"
-            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & TotBceked & "</b></font></td>"
+            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & SectionTotal & "</b></font></td>"
             writelinetext &= "</tr>"
             writelinetext &= "</table>"
             writelinetext &= "<hr color=""Red"" size=""1"">"
@@ -593,10 +593,10 @@ Public Class DetailCount
             writelinetext &= "</tr>"
             ' Total of the ten digit columns, independent of TotalNumbers. For example, 3 ones and
             ' 2 sevens give 5.
-            TotBceked = Dr("tnone") + Dr("tntwo") + Dr("tnthree") + Dr("tnfour") + Dr("tnfive") + Dr("tnsix") + Dr("tnseven") + Dr("tneight") + Dr("tnnine") + Dr("tnten")
+            SectionTotal = Dr("tnone") + Dr("tntwo") + Dr("tnthree") + Dr("tnfour") + Dr("tnfive") + Dr("tnsix") + Dr("tnseven") + Dr("tneight") + Dr("tnnine") + Dr("tnten")
             writelinetext &= "<tr>"
             writelinetext &= "<td width=""80%"" bgcolor=""#FFFF00"" ><p align=""right""><font face=""Al Qalam Quran 2"" size=""5"">كُل نمبرز</font></td>"
-            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & TotBceked & "</b></font></td>"
+            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & SectionTotal & "</b></font></td>"
             writelinetext &= "</tr>"
             writelinetext &= "</table>"
             writelinetext &= "<hr color=""Red"" size=""1"">"
@@ -631,12 +631,12 @@ Public Class DetailCount
             writelinetext &= "<td width=""80%"" ><p align=""right""><font face=""Al Qalam Quran 2"" size=""5"">ے (اوپری) ﴿   ۧ ﴾</font></td>"
             writelinetext &= "<td width=""20%"" ><p align=""left""><font face=""Arial"" size=""3"">" & Dr("tbadiyaup") & "</font></td>"
             writelinetext &= "</tr>"
-            ' Until this line, TotBceked still holds the numeral total. This line replaces it with
+            ' Until this line, SectionTotal still holds the numeral total. This line replaces it with
             ' the sum of the six columns above.
-            TotBceked = Dr("toseen") + Dr("tomeemup") + Dr("tomeemdown") + Dr("tonoonup") + Dr("tonoondown") + Dr("tbadiyaup")
+            SectionTotal = Dr("toseen") + Dr("tomeemup") + Dr("tomeemdown") + Dr("tonoonup") + Dr("tonoondown") + Dr("tbadiyaup")
             writelinetext &= "<tr>"
             writelinetext &= "<td width=""80%"" bgcolor=""#FFFF00"" ><p align=""right""><font face=""Al Qalam Quran 2"" size=""5"">كُل دیگر</font></td>"
-            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & TotBceked & "</b></font></td>"
+            writelinetext &= "<td width=""20%"" bgcolor=""#FFFF00"" ><p align=""left""><font face=""Arial"" size=""3""><b>" & SectionTotal & "</b></font></td>"
             writelinetext &= "</tr>"
             writelinetext &= "</table>"
         End If

@@ -43,7 +43,7 @@ Public Class Notes
         Dr1 = Cm1.ExecuteReader
         Dim sCurrentBodyHTML As String = ""
         If Dr1.Read Then
-            sCurrentBodyHTML = CStr(Dr1("HTMLContents"))
+            sCurrentBodyHTML = Dr1("HTMLContents")
         End If
         Dr1.Close()
         ' The browser loads the stored HTML as its page.
