@@ -9,20 +9,12 @@ Partial Public Class frmMain
 
     Dim csMusic As New csMusicLibrary
 
-    ''' <summary>
-    ''' The three commands are created once with the form and reused; a new OleDbCommand has no
-    ''' connection, so one must be assigned before any of them is executed.
-    ''' </summary>
     Dim ContentCM As New OleDbCommand
     Dim Cm1 As New OleDbCommand
     Dim Cm2 As New OleDbCommand
     Dim ShowTableBorders As Boolean = True
     Dim SaperateAyatByHL As Boolean = True
     Dim ArabicFontName As String = "Al Qalam Quran 2"
-    ''' <summary>
-    ''' Font sizes are held as text rather than numbers, so any arithmetic on them needs a parse
-    ''' first.
-    ''' </summary>
     Dim ArabicFontSize As String = "5"
     Dim ArabicFontStyle As String = "Normal"
 
@@ -51,10 +43,6 @@ Partial Public Class frmMain
 
     Dim autohid As Integer = 0
 
-    ''' <summary>
-    ''' The integer 0 is implicitly converted, so these string fields start as the text "0", not an
-    ''' empty string.
-    ''' </summary>
     Dim CurrSurName As String = 0
     Dim CurrRukNo As String = 0
     Dim CurrAyNo As String = 0
@@ -78,10 +66,6 @@ Partial Public Class frmMain
 
 #End Region
 
-    ''' <summary>
-    ''' All the field initializers above have run by this point; InitializeComponent then builds the
-    ''' designer's controls.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -92,8 +76,6 @@ Partial Public Class frmMain
     ''' <param name="disposing">true if managed resources should be disposed; otherwise, false.</param>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Components is only checked for Nothing on a disposing call, and the base form is
-        ' disposed either way.
         If disposing AndAlso (components IsNot Nothing) Then
             components.Dispose()
         End If

@@ -28,7 +28,6 @@ Partial Public Class frmMain
 
         ' * Save config *
         Dim com As New OleDb.OleDbCommand
-        com = New OleDb.OleDbCommand
         com.Connection = Con
         ' OLE DB binds the ? markers by position, not by the names given to AddWithValue, so the
         ' parameters below must be added in exactly this column order. Only the row with SDNo 1 is

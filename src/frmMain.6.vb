@@ -80,10 +80,10 @@ Partial Public Class frmMain
         csMusic.volumeLevel = PlayVolume.Value * 10
 
         ' If the saved values are not numeric, the restore falls back to surah 1, ayat 0.
-        Dim MaxSuraNo As Integer = 1
-        Dim MaxAyatNo As Integer = 0
-        If IsNumeric(S_LSuraNo) Then MaxSuraNo = S_LSuraNo
-        If IsNumeric(S_LAyatNo) Then MaxAyatNo = S_LAyatNo
+        Dim LastSuraNo As Integer = 1
+        Dim LastAyatNo As Integer = 0
+        If IsNumeric(S_LSuraNo) Then LastSuraNo = S_LSuraNo
+        If IsNumeric(S_LAyatNo) Then LastAyatNo = S_LAyatNo
 
         'Setting up the Default Qiraah and Arabic fonts
         DefaQir.SelectedIndex = S_DefaQir
@@ -95,7 +95,6 @@ Partial Public Class frmMain
         ' Setting ViewName.Text afterwards does not rebuild content, because the change handler
         ' returns early when the control is not focused.
         ViewName.Properties.Items.Clear()
-        myCmd = New OleDbCommand
         myCmd.Connection = Con
         myCmd.CommandText = "Select DISTINCT ViewName From ViewPrimery"
         Dim dr As OleDbDataReader = myCmd.ExecuteReader
@@ -206,7 +205,7 @@ Partial Public Class frmMain
         ' Looks up the saved ayat. HLID gets its ID, and setting ContinueRukooNo raises the rukoo
         ' handler. Because autohid is still 0, the handler keeps this HLID instead of jumping to
         ' the rukoo's first ayat.
-        myCmd.CommandText = "Select ID, ContinueRukooNo From AyatsFile where SuraSerialNo=" & MaxSuraNo & " and AyatNo=" & MaxAyatNo
+        myCmd.CommandText = "Select ID, ContinueRukooNo From AyatsFile where SuraSerialNo=" & LastSuraNo & " and AyatNo=" & LastAyatNo
         dr = myCmd.ExecuteReader
         ' If several rows match, the last one read wins. If none match, HLID and the rukoo
         ' selection stay untouched.
@@ -240,7 +239,6 @@ Partial Public Class frmMain
         ' One aggregate row over every ayat of the rukoo gives its ID range, its ayat range, its
         ' rukoo number and the highest surah serial it touches.
         Dim mySql As String = "Select Min(ID) as MinID, Max(ID) as MaxID, Min(AyatNo) as MinANo, Max(AyatNo) as MaxANO, Max(RukooNo) as MaxRukooNo, Max(SuraSerialNo) as MaxSuraSerialNo From AyatsFile where ContinueRukooNo=" & CrRkNo
-        myCmd = New OleDbCommand
         myCmd.Connection = Con
         myCmd.CommandText = mySql
         Dim dr As OleDbDataReader = myCmd.ExecuteReader

@@ -11,7 +11,6 @@ Partial Public Class frmMain
 
 #Region "Generate HTML Report"
 
-    '----------------Global Variables for View Primary--------------------------
 
 
     ''' <summary>
@@ -23,11 +22,11 @@ Partial Public Class frmMain
     Private Sub GenContentHTML()
 
         Dim sqlString As String
-        Dim sql4 As String
+        Dim contentSql As String
         Dim DispColumns As String
         Dim ContinueRukooNumber As Integer
         Dim file_writer As StreamWriter
-        Dim topCdorn As String
+        Dim cornerImage As String
 
         ' SelectedIndex is -1 when nothing is selected, which makes the number 0 and stops the
         ' method. Otherwise it is one-based, so index 4 selects rukoo 5.
@@ -45,14 +44,12 @@ Partial Public Class frmMain
 
         ' Default side-border image, replaced at the next step by the view's CornerFileName when
         ' the view row exists.
-        topCdorn = "file:///" & CurDirPath & "\images\corners\corner1.jpg"
+        cornerImage = "file:///" & CurDirPath & "\images\corners\corner1.jpg"
 
         '----------------------View Primary Setup Informations-------------------------
 
         Cm2 = New OleDbCommand
         Cm2.Connection = Con
-        ' OLE DB binds ? placeholders by position, so the parameter name given below has no effect
-        ' on matching.
         Cm2.CommandText = "Select * From ViewPrimery where ViewName=?"
         Cm2.Parameters.AddWithValue("@ViewName", ViewName.Text)
         Dr2 = Cm2.ExecuteReader
@@ -71,7 +68,7 @@ Partial Public Class frmMain
             optAlignText = Dr2("optAlignText")
             HLSAyat = Dr2("HLSAyat")
 
-            topCdorn = "file:///" & CurDirPath & "\images\corners\" & Dr2("CornerFileName") & ".jpg"
+            cornerImage = "file:///" & CurDirPath & "\images\corners\" & Dr2("CornerFileName") & ".jpg"
         End If
         Dr2.Close()
 
@@ -85,9 +82,9 @@ Partial Public Class frmMain
             ' LEFT JOINs keep an ayat even when it has no translation, transliteration or
             ' highlight row. The missing columns come back as DBNull, and the callers read them
             ' with ToString. Ordering by ID fixes the order of the ayat in the page.
-            sql4 = "Select A.ID, A.AyatNo, A.Sajda, A.SajdaText, B.ArabicText as ArabicText, C.UrduTarjuma as UrduTarjuma, C.TKHStart as TKHStart, C.TKHEnd as TKHEnd, D.EnglishText1 as EnglishText1, E.EnglishHowTo1 as EnglishHowTo1, F.TextToHL From ((((AyatsFile AS A LEFT JOIN ArabicText AS B ON A.ID = B.AyatID) LEFT JOIN UrduTarjuma AS C ON A.ID = C.AyatID) LEFT JOIN EnglishText1 AS D ON A.ID = D.AyatID) LEFT JOIN EnglishHowTo1 AS E ON A.ID = E.AyatID) LEFT JOIN TextHiLi AS F ON A.ID = F.AyatID where A.ContinueRukooNo=" & ContinueRukooNumber & " order by A.ID"
+            contentSql = "Select A.ID, A.AyatNo, A.Sajda, A.SajdaText, B.ArabicText as ArabicText, C.UrduTarjuma as UrduTarjuma, C.TKHStart as TKHStart, C.TKHEnd as TKHEnd, D.EnglishText1 as EnglishText1, E.EnglishHowTo1 as EnglishHowTo1, F.TextToHL From ((((AyatsFile AS A LEFT JOIN ArabicText AS B ON A.ID = B.AyatID) LEFT JOIN UrduTarjuma AS C ON A.ID = C.AyatID) LEFT JOIN EnglishText1 AS D ON A.ID = D.AyatID) LEFT JOIN EnglishHowTo1 AS E ON A.ID = E.AyatID) LEFT JOIN TextHiLi AS F ON A.ID = F.AyatID where A.ContinueRukooNo=" & ContinueRukooNumber & " order by A.ID"
 
-            ContentCM.CommandText = sql4
+            ContentCM.CommandText = contentSql
             ContentDr = ContentCM.ExecuteReader
 
             Dim xNoayatbeing As Integer = 0
@@ -111,7 +108,7 @@ Partial Public Class frmMain
             ' tile the corner image. The closing markup after the loop must match whichever choice
             ' is made here.
             If ShowSideCorners = True Then
-                writelinetext = writelinetext & "<table border=""0"" cellpadding=""0"" cellspacing=""0"" style=""border-collapse: collapse"" bordercolor=""#111111"" width=""100%""><tr><td width=""20"" background=""" & topCdorn & """>&nbsp;</td><td dir=""rtl"">"
+                writelinetext = writelinetext & "<table border=""0"" cellpadding=""0"" cellspacing=""0"" style=""border-collapse: collapse"" bordercolor=""#111111"" width=""100%""><tr><td width=""20"" background=""" & cornerImage & """>&nbsp;</td><td dir=""rtl"">"
             Else
                 writelinetext = writelinetext & "<table border=""0"" cellpadding=""0"" cellspacing=""0"" style=""border-collapse: collapse"" bordercolor=""#111111"" width=""100%""><tr><td dir=""rtl"">"
             End If
@@ -141,7 +138,7 @@ Partial Public Class frmMain
             writelinetext = writelinetext & "</font>"
             writelinetext = writelinetext & "</p>"
             If ShowSideCorners = True Then
-                writelinetext = writelinetext & "</td><td width=""20"" background=""" & topCdorn & """>&nbsp;</td></tr></table>"
+                writelinetext = writelinetext & "</td><td width=""20"" background=""" & cornerImage & """>&nbsp;</td></tr></table>"
             Else
                 writelinetext = writelinetext & "</td></tr></table>"
             End If
@@ -156,9 +153,9 @@ Partial Public Class frmMain
             ContentCM = New OleDbCommand
             ContentCM.Connection = Con
 
-            sql4 = "Select A.ID, A.AyatNo, A.Sajda, A.SajdaText, B.ArabicText as ArabicText, C.UrduTarjuma as UrduTarjuma, C.TKHStart as TKHStart, C.TKHEnd as TKHEnd, D.EnglishText1 as EnglishText1, E.EnglishHowTo1 as EnglishHowTo1, F.TextToHL From ((((AyatsFile AS A LEFT JOIN ArabicText AS B ON A.ID = B.AyatID) LEFT JOIN UrduTarjuma AS C ON A.ID = C.AyatID) LEFT JOIN EnglishText1 AS D ON A.ID = D.AyatID) LEFT JOIN EnglishHowTo1 AS E ON A.ID = E.AyatID) LEFT JOIN TextHiLi AS F ON A.ID = F.AyatID where A.ContinueRukooNo=" & ContinueRukooNumber & " order by A.ID"
+            contentSql = "Select A.ID, A.AyatNo, A.Sajda, A.SajdaText, B.ArabicText as ArabicText, C.UrduTarjuma as UrduTarjuma, C.TKHStart as TKHStart, C.TKHEnd as TKHEnd, D.EnglishText1 as EnglishText1, E.EnglishHowTo1 as EnglishHowTo1, F.TextToHL From ((((AyatsFile AS A LEFT JOIN ArabicText AS B ON A.ID = B.AyatID) LEFT JOIN UrduTarjuma AS C ON A.ID = C.AyatID) LEFT JOIN EnglishText1 AS D ON A.ID = D.AyatID) LEFT JOIN EnglishHowTo1 AS E ON A.ID = E.AyatID) LEFT JOIN TextHiLi AS F ON A.ID = F.AyatID where A.ContinueRukooNo=" & ContinueRukooNumber & " order by A.ID"
 
-            ContentCM.CommandText = sql4
+            ContentCM.CommandText = contentSql
             ContentDr = ContentCM.ExecuteReader
 
             Dim XNoayatbeing As Integer = 0
@@ -171,7 +168,7 @@ Partial Public Class frmMain
             writelinetext = "<html><meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8""><body>"
 
             If ShowSideCorners = True Then
-                writelinetext = writelinetext & "<table border=""0"" cellpadding=""0"" cellspacing=""0"" style=""border-collapse: collapse"" bordercolor=""#111111"" width=""100%""><tr><td width=""20"" background=""" & topCdorn & """>&nbsp;</td><td>"
+                writelinetext = writelinetext & "<table border=""0"" cellpadding=""0"" cellspacing=""0"" style=""border-collapse: collapse"" bordercolor=""#111111"" width=""100%""><tr><td width=""20"" background=""" & cornerImage & """>&nbsp;</td><td>"
             End If
             writelinetext = writelinetext + GenerateTitle()
 
@@ -223,14 +220,14 @@ Partial Public Class frmMain
                 End If
 
                 playfileref = ContentDr("AyatNo").ToString.PadLeft(3, "0")
-                Dim nbr As Integer = 0
+                Dim tableBorder As Integer = 0
                 If ShowTableBorders = True Then
-                    nbr = 1
+                    tableBorder = 1
                 End If
 
                 ' The named anchor uses the ayat ID, so the page can be scrolled to a given ayat
                 ' by fragment. tabbgcolor is empty here, so nothing is added to the table tag.
-                writelinetext = writelinetext & "<a name=""" & ContentDr("ID") & """></a><table border=""" & nbr & """ cellpadding=""5"" cellspacing=""0"" style=""border-collapse: collapse"" bordercolor=""#111111"" width=""100%""" & tabbgcolor & ">"
+                writelinetext = writelinetext & "<a name=""" & ContentDr("ID") & """></a><table border=""" & tableBorder & """ cellpadding=""5"" cellspacing=""0"" style=""border-collapse: collapse"" bordercolor=""#111111"" width=""100%""" & tabbgcolor & ">"
 
                 If Not sajdatxt.Trim = "" Then
                     writelinetext += sajdatxt
@@ -316,7 +313,7 @@ Partial Public Class frmMain
             End While
             ContentDr.Close()
             If ShowSideCorners = True Then
-                writelinetext = writelinetext & "</td><td width=""20"" background=""" & topCdorn & """>&nbsp;</td></tr></table>"
+                writelinetext = writelinetext & "</td><td width=""20"" background=""" & cornerImage & """>&nbsp;</td></tr></table>"
             End If
             writelinetext = writelinetext & "</body></html>"
         End If
@@ -350,12 +347,12 @@ Partial Public Class frmMain
     ''' tables.
     ''' </summary>
     Private Sub WriteContentToHTML()
-        Dim tabbgcolor As String
+        Dim fontColor As String
         Dim xTDText As String
         Dim playref As String
         Dim bmaref As String
 
-        tabbgcolor = "Black"
+        fontColor = "Black"
 
         xTDText = ""
         playref = CurDirPath & "\images\play.png"
@@ -413,7 +410,7 @@ Partial Public Class frmMain
                     xTDText = ProofText
                 End If
 
-                tabbgcolor = "Black"
+                fontColor = "Black"
 
                 Dim HText As String
                 ' Every occurrence of the highlight phrase is wrapped in a light green span. An
@@ -430,13 +427,13 @@ Partial Public Class frmMain
 
             If ColumnContent = "English Translation of Kanz-ul-iman" Then
                 xTDText = ContentDr("EnglishText1").ToString
-                tabbgcolor = "Maroon"
+                fontColor = "Maroon"
 
             End If
 
             If ColumnContent = "English Transliteration" Then
                 xTDText = ContentDr("EnglishHowTo1").ToString
-                tabbgcolor = "Black"
+                fontColor = "Black"
 
                 xTDText = xTDText & "  "
 
@@ -446,33 +443,33 @@ Partial Public Class frmMain
 
             If ColumnContent = "Urdu Translation - Kanz-ul-iman" Then
                 xTDText = ContentDr("UrduTarjuma").ToString
-                tabbgcolor = "Navy"
+                fontColor = "Navy"
                 Dim i As Integer
 
                 ' Footnote markers are only coloured when both ends of the range are non-zero and
                 ' the translation is not blank.
                 If Not MTTKHStart = 0 And Not MTTKHEnd = 0 And Not xTDText.Trim = "" Then
                     For i = MTTKHStart To MTTKHEnd
-                        Dim engvals As String
+                        Dim urduNumber As String
                         Dim FoonoteRef As String
                         ' Each marker is the Urdu numeral form of i inside " (ف...) ". Replacing
                         ' it closes the cell's font opened later at the write step, inserts the
                         ' marker in red, and reopens the font in the cell colour so the rest of
                         ' the text keeps its colour. For a range of 3 to 5, markers 3, 4 and 5 are
                         ' each wrapped.
-                        engvals = EngNumToUrdu(i.ToString)
-                        FoonoteRef = " (ف" & engvals & ") "
-                        xTDText = xTDText.Replace(FoonoteRef, "</font><font size=" & TDFontSize & " color=""Red"" face=""" & TDFontName & """>" & FoonoteRef & "</font><font size=" & TDFontSize & " color=""" & tabbgcolor & """ face=""" & TDFontName & """>")
+                        urduNumber = EngNumToUrdu(i.ToString)
+                        FoonoteRef = " (ف" & urduNumber & ") "
+                        xTDText = xTDText.Replace(FoonoteRef, "</font><font size=" & TDFontSize & " color=""Red"" face=""" & TDFontName & """>" & FoonoteRef & "</font><font size=" & TDFontSize & " color=""" & fontColor & """ face=""" & TDFontName & """>")
                         ' Footnotes 50 and 425 also have two lettered variants, which are wrapped
                         ' the same way.
                         If i = 50 Or i = 425 Then
-                            Dim d1 As String
-                            d1 = " (ف" & engvals & "الف) "
-                            Dim d2 As String
-                            d2 = " (ف" & engvals & "ب) "
+                            Dim AlifRef As String
+                            AlifRef = " (ف" & urduNumber & "الف) "
+                            Dim BeRef As String
+                            BeRef = " (ف" & urduNumber & "ب) "
 
-                            xTDText = xTDText.Replace(d1, "</font><font size=" & TDFontSize & " color=""Red"" face=""" & TDFontName & """>" & d1 & "</font><font size=" & TDFontSize & " color=""" & tabbgcolor & """ face=""" & TDFontName & """>")
-                            xTDText = xTDText.Replace(d2, "</font><font size=" & TDFontSize & " color=""Red"" face=""" & TDFontName & """>" & d2 & "</font><font size=" & TDFontSize & " color=""" & tabbgcolor & """ face=""" & TDFontName & """>")
+                            xTDText = xTDText.Replace(AlifRef, "</font><font size=" & TDFontSize & " color=""Red"" face=""" & TDFontName & """>" & AlifRef & "</font><font size=" & TDFontSize & " color=""" & fontColor & """ face=""" & TDFontName & """>")
+                            xTDText = xTDText.Replace(BeRef, "</font><font size=" & TDFontSize & " color=""Red"" face=""" & TDFontName & """>" & BeRef & "</font><font size=" & TDFontSize & " color=""" & fontColor & """ face=""" & TDFontName & """>")
                         End If
                     Next
 
@@ -488,51 +485,49 @@ Partial Public Class frmMain
 
             If ColumnContent = "Tafseer Khazain-ul-Irfan" Then
                 xTDText = ContentDr("UrduTarjuma").ToString
-                tabbgcolor = "Navy"
+                fontColor = "Navy"
             End If
 
         Else
 
             Dim sCmd As OleDbCommand
             Dim sDr As OleDbDataReader
-            Dim xbt As String
-            Dim xos As String
-            Dim xla As String
-            Dim xbf As String
-            Dim xfn As String
+            Dim xBookTitle As String
+            Dim xBookType As String
+            Dim xBookLang As String
+            Dim xBookFont As String
+            Dim xFontName As String
 
             ' The text after the 9-character prefix is the book title. For example, "Add-ons: X"
             ' gives "X".
-            xbt = ColumnContent.Substring(9)
-
-            sCmd = New OleDbCommand
+            xBookTitle = ColumnContent.Substring(9)
 
             sCmd = New OleDbCommand
             sCmd.Connection = Con
             sCmd.CommandText = "Select * From AddonBooksInfo where BookTitle=?"
-            sCmd.Parameters.AddWithValue("@BookTitle", xbt)
+            sCmd.Parameters.AddWithValue("@BookTitle", xBookTitle)
             sDr = sCmd.ExecuteReader
-            xos = ""
-            xla = ""
-            xbf = ""
-            xfn = ""
+            xBookType = ""
+            xBookLang = ""
+            xBookFont = ""
+            xFontName = ""
             ' If no AddonBooksInfo row matches the title, all four values stay empty. The font
             ' name is then blank and none of the language branches below run.
             If sDr.Read() Then
-                xos = sDr("BookType")
-                xla = sDr("BookLang")
-                xbf = sDr("BookFont")
-                xfn = sDr("FontName")
+                xBookType = sDr("BookType")
+                xBookLang = sDr("BookLang")
+                xBookFont = sDr("BookFont")
+                xFontName = sDr("FontName")
 
             End If
             sDr.Close()
 
             ' The book's own font is used unless BookFont is "System", in which case the
             ' language's font from the view is used.
-            TDFontName = xfn
+            TDFontName = xFontName
 
-            If xla = "Arabic" Then
-                If xbf = "System" Then
+            If xBookLang = "Arabic" Then
+                If xBookFont = "System" Then
                     TDFontName = ArabicFontName
                 End If
 
@@ -544,8 +539,8 @@ Partial Public Class frmMain
 
             End If
 
-            If xla = "Urdu" Then
-                If xbf = "System" Then
+            If xBookLang = "Urdu" Then
+                If xBookFont = "System" Then
                     TDFontName = UrduFontName
                 End If
                 TDFontSize = UrduFontSize
@@ -554,8 +549,8 @@ Partial Public Class frmMain
 
             End If
 
-            If xla = "English" Then
-                If xbf = "System" Then
+            If xBookLang = "English" Then
+                If xBookFont = "System" Then
                     TDFontName = EnglishFontName
                 End If
                 TDFontSize = EnglishFontSize
@@ -564,7 +559,7 @@ Partial Public Class frmMain
 
             End If
 
-            tabbgcolor = "Black"
+            fontColor = "Black"
 
             ' The same command is reused, so the BookTitle value added earlier still binds to the
             ' single ? placeholder. The ayat ID is appended as a number.
@@ -578,7 +573,7 @@ Partial Public Class frmMain
 
             ' Only books of type "Al-Quran" get a play link. Every cell, of any content, gets the
             ' bookmark link below.
-            If xos = "Al-Quran" Then
+            If xBookType = "Al-Quran" Then
 
 
                 xTDText = xTDText & "  "
@@ -625,7 +620,7 @@ Partial Public Class frmMain
             writelinetext = writelinetext & "<u>"
         End If
 
-        writelinetext = writelinetext & "<font size=" & TDFontSize & " color=""" & tabbgcolor & """ face=""" & TDFontName & """>" & xTDText & "</font>"
+        writelinetext = writelinetext & "<font size=" & TDFontSize & " color=""" & fontColor & """ face=""" & TDFontName & """>" & xTDText & "</font>"
 
         If TDFontStyle = "Underline" Then
             writelinetext = writelinetext & "</u>"
@@ -643,7 +638,6 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub ContinueContentToHTML()
         Dim xTDText As String
-        xTDText = ""
         xTDText = ContentDr("ArabicText").ToString
         xTDText = xTDText.Replace("     ", "")
         xTDText = xTDText.Replace("    ", "")

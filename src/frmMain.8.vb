@@ -77,7 +77,7 @@ Partial Public Class frmMain
     End Sub
     ''' <summary>
     ''' Link URLs are expected to end in six characters: a three-letter action tag and a three-digit
-    ''' number. For example, a URL ending in "QIR007" gives FirstThree "QIR" and LastSix 7. Val
+    ''' number. For example, a URL ending in "QIR007" gives FirstThree "QIR" and LinkNumber 7. Val
     ''' gives 0 when the last three characters are not numeric.
     ''' </summary>
     Private Sub BrowserTab_Navigating(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles BrowserTab.Navigating
@@ -88,22 +88,22 @@ Partial Public Class frmMain
         Dim FirstThree As String
         Dim LastThree As String
         Dim Last6 As String
-        Dim LastSix As Integer
-        Dim LastFromLast6 As Integer
+        Dim LinkNumber As Integer
+        Dim TafseerSuraNo As Integer
 
         ElementTextLen = If(Me.BrowserTab.Document?.ActiveElement?.InnerText?.Length, 0) + 4 ' Here 4 is added due to bug
         Last6 = Microsoft.VisualBasic.Right(ActiveHref, 6)
         FirstThree = Microsoft.VisualBasic.Left(Last6, 3)
-        LastSix = Val(Microsoft.VisualBasic.Right(Last6, 3))
+        LinkNumber = Val(Microsoft.VisualBasic.Right(Last6, 3))
         ' The sura for commentary lookups comes from the CurrentSura field, not from the URL.
-        LastFromLast6 = CurrentSura
+        TafseerSuraNo = CurrentSura
 
 
         Dim FromAyatID As Integer
         Dim ToAyatID As Integer
         Dim Command1 As OleDbCommand
         Dim AyDr1 As OleDbDataReader
-        Dim Cmd1 As String
+        Dim TafseerSql As String
         Dim FromAynoo As Integer
         Dim ToAynoo As Integer
 
@@ -112,12 +112,11 @@ Partial Public Class frmMain
             e.Cancel = True
 
             Command1 = New OleDbCommand
-            Command1 = New OleDbCommand
             Command1.Connection = DataCon.Con
             ' Finds the verses whose TKHStart to TKHEnd range covers the clicked note number
             ' within the sura.
-            Cmd1 = "Select A.AyatID, B.SuraSerialNo, B.AyatNo From UrduTarjuma as A LEFT JOIN AyatsFile AS B ON A.AyatID = B.ID where A.TKHStart<=" & LastSix & " and A.TKHEnd>=" & LastSix & " and B.SuraSerialNo=" & LastFromLast6
-            Command1.CommandText = Cmd1
+            TafseerSql = "Select A.AyatID, B.SuraSerialNo, B.AyatNo From UrduTarjuma as A LEFT JOIN AyatsFile AS B ON A.AyatID = B.ID where A.TKHStart<=" & LinkNumber & " and A.TKHEnd>=" & LinkNumber & " and B.SuraSerialNo=" & TafseerSuraNo
+            Command1.CommandText = TafseerSql
             AyDr1 = Command1.ExecuteReader
 
 
@@ -140,8 +139,8 @@ Partial Public Class frmMain
             End While
             AyDr1.Close()
 
-            DataCon.TFSuraSerialNo = LastFromLast6
-            DataCon.TFKITafseerNo = LastSix
+            DataCon.TFSuraSerialNo = TafseerSuraNo
+            DataCon.TFKITafseerNo = LinkNumber
             DataCon.TFFromAyatID = FromAyatID
             DataCon.TFToAyatID = ToAyatID
             DataCon.TFFromAyatNo = FromAynoo
@@ -163,7 +162,7 @@ Partial Public Class frmMain
 
             ' The padded string is assigned back to an Integer, so AyatNo_Int is just the verse
             ' number. The three-digit text is rebuilt into AyatNo below.
-            AyatNo_Int = LastSix.ToString.PadLeft(3, "0")
+            AyatNo_Int = LinkNumber.ToString.PadLeft(3, "0")
             SuraInd = SuraSerial.ToString.PadLeft(3, "0")
 
             AyatNo = AyatNo_Int.ToString.PadLeft(3, "0")
@@ -187,24 +186,23 @@ Partial Public Class frmMain
                 filetoplay = DataCon.ABFDIR & DataCon.AudFolSap & SuraInd & ".mp3"
 
                 Dim Cmm As OleDbCommand
-                Dim Draa1 As OleDbDataReader
+                Dim Dr As OleDbDataReader
 
-                Cmm = New OleDbCommand
                 Cmm = New OleDbCommand
                 Cmm.Connection = DataCon.Con
                 ' An aggregate query without GROUP BY returns exactly one row, even when nothing
                 ' matches. In that case both values are null and both times fall back to 0.
                 Cmm.CommandText = "Select min(StartInSec) as StartInSec, max(EndInSec) as EndInSec From QIR_ABF where suraserialno=" & SuraSerial & " and AyatNo=" & AyatNo_Int
-                Draa1 = Cmm.ExecuteReader
+                Dr = Cmm.ExecuteReader
 
-                If Draa1.Read = True Then
-                    PlayTimeFrom = IIf(IsDBNull(Draa1("StartInSec")) = False, Draa1("StartInSec"), 0)
+                If Dr.Read = True Then
+                    PlayTimeFrom = IIf(IsDBNull(Dr("StartInSec")) = False, Dr("StartInSec"), 0)
                     ' One second is added to the end, so playback runs past the verse's last
                     ' recorded second.
-                    PlayTimeTo = If(IsDBNull(Draa1("EndInSec")) = False, Draa1("EndInSec") + 1, 0)
+                    PlayTimeTo = If(IsDBNull(Dr("EndInSec")) = False, Dr("EndInSec") + 1, 0)
                 End If
 
-                Draa1.Close()
+                Dr.Close()
 
                 csMusic.filename = filetoplay
                 csMusic.playMusic()
@@ -228,7 +226,7 @@ Partial Public Class frmMain
             SuraSerial = SuraList.SelectedIndex + 1
 
             Dim AyatNo As Integer
-            AyatNo = LastSix.ToString.PadLeft(3, "0")
+            AyatNo = LinkNumber.ToString.PadLeft(3, "0")
             bmPanel.Visible = True
             bmename.Text = SuraList.Text & "، آیت نمبر " & AyatNo
             bmeref.Text = SuraList.SelectedIndex + 1 & "." & AyatNo
@@ -249,7 +247,7 @@ Partial Public Class frmMain
             Dim SuraInd As String
             Dim AyatNo As String
 
-            AyatNo_Int = LastSix.ToString.PadLeft(3, "0")
+            AyatNo_Int = LinkNumber.ToString.PadLeft(3, "0")
             SuraInd = SuraSerial.ToString.PadLeft(3, "0")
 
             AyatNo = AyatNo_Int.ToString.PadLeft(3, "0")
@@ -325,18 +323,17 @@ Partial Public Class frmMain
     Sub BrowRef()
 
         Dim Cmm As OleDbCommand
-        Dim Draa1 As OleDbDataReader
+        Dim Dr As OleDbDataReader
 
 
-        Cmm = New OleDbCommand
         Cmm = New OleDbCommand
         Cmm.Connection = DataCon.Con
         Cmm.CommandText = "Select AyatNo, ParaNo From AyatsFile where ID=" & CInt(HLID.Text)
-        Draa1 = Cmm.ExecuteReader
+        Dr = Cmm.ExecuteReader
 
-        If Draa1.Read = True Then
-            CurrAyNo = Draa1("AyatNo")
-            CurrParaNo = Draa1("ParaNo")
+        If Dr.Read = True Then
+            CurrAyNo = Dr("AyatNo")
+            CurrParaNo = Dr("ParaNo")
         End If
 
         ' The verse number is used directly as the list index, so verse 5 selects index 5. Parts
@@ -345,7 +342,7 @@ Partial Public Class frmMain
         N_AyatNo.SelectedIndex = CurrAyNo
         ParaList.SelectedIndex = CurrParaNo - 1
 
-        Draa1.Close()
+        Dr.Close()
         Cmm.Dispose()
 
         QRFText.Text = (SuraList.SelectedIndex + 1) & "." & SIAyatsList.SelectedIndex
@@ -387,19 +384,18 @@ Partial Public Class frmMain
     Private Sub SuraUpdate()
 
         Dim Cmm As OleDbCommand
-        Dim Draa1 As OleDbDataReader
+        Dim Dr As OleDbDataReader
 
-        Cmm = New OleDbCommand
         Cmm = New OleDbCommand
         Cmm.Connection = DataCon.Con
         Cmm.CommandText = "Select min(ContinueRukooNo) as CRNO From AyatsFile where SuraSerialNo=" & SuraList.SelectedIndex + 1
-        Draa1 = Cmm.ExecuteReader
+        Dr = Cmm.ExecuteReader
 
-        If Draa1.Read = True Then
-            ContinueRukooNo.SelectedIndex = Draa1("CRNO") - 1
+        If Dr.Read = True Then
+            ContinueRukooNo.SelectedIndex = Dr("CRNO") - 1
         End If
 
-        Draa1.Close()
+        Dr.Close()
         Cmm.Dispose()
 
     End Sub
@@ -411,26 +407,25 @@ Partial Public Class frmMain
     Private Sub AyatUpdate()
 
         Dim Cmm As OleDbCommand
-        Dim Draa1 As OleDbDataReader
+        Dim Dr As OleDbDataReader
         Dim CurrSelRukoo As String
         Dim NewSelRukoo As String
 
 
-        Cmm = New OleDbCommand
         CurrSelRukoo = ContinueRukooNo.Text
 
         Cmm = New OleDbCommand
         Cmm.Connection = DataCon.Con
         Cmm.CommandText = "Select ID, ContinueRukooNo From AyatsFile where SuraSerialNo=" & SuraList.SelectedIndex + 1 & " and AyatNo=" & CInt(SIAyatsList.Text)
-        Draa1 = Cmm.ExecuteReader
+        Dr = Cmm.ExecuteReader
 
-        If Draa1.Read = True Then
+        If Dr.Read = True Then
             ' autohid is 0 while the section selection is changed from code, and set back to 1 at
             ' the end.
             autohid = 0
             CurrAyNo = SIAyatsList.Text
-            HLID.Text = Draa1("ID")
-            ContinueRukooNo.SelectedIndex = Draa1("ContinueRukooNo") - 1
+            HLID.Text = Dr("ID")
+            ContinueRukooNo.SelectedIndex = Dr("ContinueRukooNo") - 1
 
         End If
 
@@ -440,7 +435,7 @@ Partial Public Class frmMain
             BrowRef()
         End If
 
-        Draa1.Close()
+        Dr.Close()
         Cmm.Dispose()
         autohid = 1
 
@@ -453,23 +448,22 @@ Partial Public Class frmMain
     Private Sub ParaUpdate()
 
         Dim Cmm As OleDbCommand
-        Dim Draa1 As OleDbDataReader
+        Dim Dr As OleDbDataReader
         Dim CurrSelRukoo As String
         Dim NewSelRukoo As String
 
-        Cmm = New OleDbCommand
         CurrSelRukoo = ContinueRukooNo.Text
 
         Cmm = New OleDbCommand
         Cmm.Connection = DataCon.Con
         Cmm.CommandText = "Select min(ID) as MinID, min(ContinueRukooNo) as MinCruk, Min(AyatNo) as MinAyNo From AyatsFile where ParaNo=" & ParaList.SelectedIndex + 1
-        Draa1 = Cmm.ExecuteReader
+        Dr = Cmm.ExecuteReader
 
-        If Draa1.Read = True Then
+        If Dr.Read = True Then
             autohid = 0
-            HLID.Text = Draa1("MinID")
-            CurrAyNo = Draa1("MinAyNo")
-            ContinueRukooNo.SelectedIndex = Draa1("MinCruk") - 1
+            HLID.Text = Dr("MinID")
+            CurrAyNo = Dr("MinAyNo")
+            ContinueRukooNo.SelectedIndex = Dr("MinCruk") - 1
         End If
 
         NewSelRukoo = ContinueRukooNo.Text
@@ -478,7 +472,7 @@ Partial Public Class frmMain
             BrowRef()
         End If
 
-        Draa1.Close()
+        Dr.Close()
         Cmm.Dispose()
         autohid = 1
 

@@ -11,11 +11,6 @@ Imports System.Drawing.Image
 Partial Public Class frmMain
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    ''' <summary>
-    ''' Any component created with this container as its owner is disposed when the container is
-    ''' disposed, so non-visual parts such as timers and image collections are released in one call
-    ''' instead of one by one.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents NM_TotalAyat As DevExpress.XtraEditors.LabelControl
@@ -38,19 +33,9 @@ Partial Public Class frmMain
     Friend WithEvents N_ParaName As DevExpress.XtraEditors.LabelControl
     Friend WithEvents panelContainer2 As DevExpress.XtraBars.Docking.DockPanel
     Friend WithEvents panelContainer3 As DevExpress.XtraBars.Docking.DockPanel
-    ''' <summary>
-    ''' A ProgressBarControl's Position is shown relative to Properties.Minimum and
-    ''' Properties.Maximum. With bounds 0 and 100, a Position of 40 fills 40 percent of the bar, so
-    ''' the values assigned must be scaled to those bounds.
-    ''' </summary>
     Friend WithEvents HTMLProgressBar As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
-    ''' <summary>
-    ''' A LookUpEdit shows the DisplayMember column of its DataSource but stores the ValueMember
-    ''' column in EditValue. EditValue is Nothing or DBNull.Value until a row is picked, so both
-    ''' cases must be checked before converting it.
-    ''' </summary>
     Friend WithEvents SajdaList As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
@@ -58,10 +43,6 @@ Partial Public Class frmMain
     Friend WithEvents bmDelete As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents bmClear As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents bmList As DevExpress.XtraEditors.ListBoxControl
-    ''' <summary>
-    ''' bmPanel, like the other PanelControls, shows or hides all of its child editors and buttons
-    ''' through its own Visible property.
-    ''' </summary>
     Friend WithEvents bmPanel As DevExpress.XtraEditors.PanelControl
     Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
@@ -73,18 +54,8 @@ Partial Public Class frmMain
     Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents bmGo As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents RepositoryItemZoomTrackBar1 As DevExpress.XtraEditors.Repository.RepositoryItemZoomTrackBar
-    ''' <summary>
-    ''' A Windows Forms Timer raises Tick on the UI thread, so its handler may touch controls
-    ''' directly. It fires only while Enabled is True, once every Interval milliseconds, and a
-    ''' handler that runs longer than Interval delays the next tick rather than overlapping it.
-    ''' </summary>
     Friend WithEvents t As System.Windows.Forms.Timer
     Friend WithEvents PlayStop As DevExpress.XtraEditors.SimpleButton
-    ''' <summary>
-    ''' A ZoomTrackBarControl's Value is read against Properties.Minimum and Properties.Maximum, so
-    ''' mapping it to another scale has to use those bounds. With 0 and 100, a Value of 25 is a
-    ''' quarter of the range.
-    ''' </summary>
     Friend WithEvents PlayVolume As DevExpress.XtraEditors.ZoomTrackBarControl
     Friend WithEvents btnAbout As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RepositoryItemHyperLinkEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemHyperLinkEdit
@@ -102,10 +73,6 @@ Partial Public Class frmMain
     Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnAddOn As DevExpress.XtraBars.BarButtonItem
-    ''' <summary>
-    ''' A RibbonPage contains RibbonPageGroups, and each group shows the bar items linked into it.
-    ''' Hiding a page hides all of its groups with it.
-    ''' </summary>
     Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
@@ -125,11 +92,6 @@ Partial Public Class frmMain
     Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents btnOtherProducts As DevExpress.XtraBars.BarButtonItem
-    ''' <summary>
-    ''' A PopupMenu shows only the items linked into it and is opened from code with ShowPopup at a
-    ''' screen point. The op_ items below are plain bar buttons whose ItemClick fires from whichever
-    ''' link the user picks.
-    ''' </summary>
     Friend WithEvents pmOP As DevExpress.XtraBars.PopupMenu
     Friend WithEvents op_more As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents op_dict As DevExpress.XtraBars.BarButtonItem
@@ -150,15 +112,7 @@ Partial Public Class frmMain
     Private Dr1 As OleDbDataReader
     Private Dr2 As OleDbDataReader
 
-    ''' <summary>
-    ''' writelinetext starts as Nothing. The &amp; operator treats Nothing as an empty string, so
-    ''' appending to the field works even before it is first assigned.
-    ''' </summary>
     Private writelinetext As String
-    ''' <summary>
-    ''' Font sizes and styles here are Strings, so using one as a number needs a conversion.
-    ''' CSng("12") gives 12, while a value such as "abc" throws InvalidCastException.
-    ''' </summary>
     Private TDFontName, TDFontSize, TDFontStyle As String
     Private ayatinf As String
     Private playfileref As String
