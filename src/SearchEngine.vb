@@ -234,48 +234,48 @@ Public Class SearchEngine
             Exit Sub
         End If
 
-        Dim str1 As String = ""
-        Dim str2 As String = ""
-        Dim k1 As Integer = 0
-        Dim str3 As String = ""
-        Dim k2 As Integer = 0
+        Dim word1 As String = ""
+        Dim word2 As String = ""
+        Dim word2Moved As Integer = 0
+        Dim word3 As String = ""
+        Dim word3Moved As Integer = 0
 
         If SearchString1.Text <> "" Then
-            str1 = SearchString1.Text
+            word1 = SearchString1.Text
         ElseIf SearchString2.Text <> "" Then
-            str1 = SearchString2.Text
-            k1 = 1
+            word1 = SearchString2.Text
+            word2Moved = 1
         ElseIf SearchString3.Text <> "" Then
-            str1 = SearchString3.Text
-            k2 = 1
+            word1 = SearchString3.Text
+            word3Moved = 1
         End If
-        ' The k1 and k2 flags clear a box whose text has just moved left, so the next step does
-        ' not pick that text up a second time.
-        If k1 = 1 Then
+        ' The word2Moved and word3Moved flags clear a box whose text has just moved left, so the
+        ' next step does not pick that text up a second time.
+        If word2Moved = 1 Then
             SearchString2.Text = ""
         End If
-        If k2 = 1 Then
+        If word3Moved = 1 Then
             SearchString3.Text = ""
         End If
 
         If SearchString2.Text <> "" Then
-            str2 = SearchString2.Text
+            word2 = SearchString2.Text
         ElseIf SearchString3.Text <> "" Then
-            str2 = SearchString3.Text
-            k2 = 1
+            word2 = SearchString3.Text
+            word3Moved = 1
         End If
 
-        If k2 = 1 Then
+        If word3Moved = 1 Then
             SearchString3.Text = ""
         End If
 
         If SearchString3.Text <> "" Then
-            str3 = SearchString3.Text
+            word3 = SearchString3.Text
         End If
 
-        SearchString1.Text = str1
-        SearchString2.Text = str2
-        SearchString3.Text = str3
+        SearchString1.Text = word1
+        SearchString2.Text = word2
+        SearchString3.Text = word3
 
         ' Start Code For Advance Search...
         ArCulture = New CultureInfo("ar")
@@ -287,127 +287,127 @@ Public Class SearchEngine
         End If
         TotalResults = 0
 
-        Dim s1 As String
-        Dim s2 As String
-        Dim xx As Integer
-        Dim s3 As String
-        Dim s5 As String
-        Dim s6 As String
-        Dim s7 As String
-        Dim s8 As String
-        Dim s9 As String
+        Dim query As String
+        Dim textColumn As String
+        Dim subqueryAdded As Integer
+        Dim searchColumn As String
+        Dim searchIdSql As String
+        Dim contentIdSql As String
+        Dim bookTitleSql As String
+        Dim searchColorSql As String
+        Dim sourceTable As String
 
-        s1 = ""
-        xx = 0
+        query = ""
+        subqueryAdded = 0
 
-        s2 = ""
-        s3 = ""
-        s5 = ""
-        s6 = ""
-        s8 = ""
-        s9 = ""
+        textColumn = ""
+        searchColumn = ""
+        searchIdSql = ""
+        contentIdSql = ""
+        searchColorSql = ""
+        sourceTable = ""
 
         ' The outer select wraps a UNION ALL of one subquery per source. Every subquery exposes
         ' the same aliases, so a single WHERE on NormalText/ForSearchText applies to all sources.
-        ' xx records whether a subquery was already added and therefore whether "union all" is
-        ' needed first.
-        s1 = s1 & "select ID, SuraSerialNo, AyatNo, NormalText, ForSearchText, SearchID, ContentID, SearchColor from ("
+        ' subqueryAdded records whether a subquery was already added and therefore whether
+        ' "union all" is needed first.
+        query = query & "select ID, SuraSerialNo, AyatNo, NormalText, ForSearchText, SearchID, ContentID, SearchColor from ("
         ' Begin Query for Arabic Text
         If SearchIn.Text = "All" Or SearchIn.Text = "Arabic Text" Then
-            If xx = 1 Then
-                s1 += " union all"
+            If subqueryAdded = 1 Then
+                query += " union all"
             End If
-            s2 = "ArabicText"
-            s3 = "ArabTextSrch"
-            s5 = "'Arabic Text'"
-            s6 = "'Al-Quran Arabic'"
-            s8 = "'Black'"
-            s9 = "ArabicText"
+            textColumn = "ArabicText"
+            searchColumn = "ArabTextSrch"
+            searchIdSql = "'Arabic Text'"
+            contentIdSql = "'Al-Quran Arabic'"
+            searchColorSql = "'Black'"
+            sourceTable = "ArabicText"
             ' Each source is left-joined to AyatsFile by AyatID. It yields the display text and
             ' the search text, plus constant labels: SearchID (the source name that ProcessHTML
             ' switches on), ContentID (the content title) and SearchColor (the font color of the
             ' cell).
-            s1 += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & s2 & " as NormalText, B." & s3 & " as ForSearchText, " & s5 & " as SearchID, " & s6 & " as ContentID, " & s8 & " as SearchColor from AyatsFile as A left join " & s9 & " as B on A.ID=B.AyatID"
-            xx = 1
+            query += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & textColumn & " as NormalText, B." & searchColumn & " as ForSearchText, " & searchIdSql & " as SearchID, " & contentIdSql & " as ContentID, " & searchColorSql & " as SearchColor from AyatsFile as A left join " & sourceTable & " as B on A.ID=B.AyatID"
+            subqueryAdded = 1
         End If
         ' End Query for Arabic Text
 
         ' Begin Query for Urdu Tarjuma
         If SearchIn.Text = "All" Or SearchIn.Text = "Urdu Translation" Then
-            If xx = 1 Then
-                s1 += " union all"
+            If subqueryAdded = 1 Then
+                query += " union all"
             End If
-            s2 = "UrduTarjuma"
-            s3 = "UrduTarjSrch"
-            s5 = "'Urdu Translation'"
-            s6 = "'Urdu Translation - Kanz-ul-iman'"
-            s8 = "'Navy'"
-            s9 = "UrduTarjuma"
-            s1 += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & s2 & " as NormalText, B." & s3 & " as ForSearchText, " & s5 & " as SearchID, " & s6 & " as ContentID, " & s8 & " as SearchColor from AyatsFile as A left join " & s9 & " as B on A.ID=B.AyatID"
-            xx = 1
+            textColumn = "UrduTarjuma"
+            searchColumn = "UrduTarjSrch"
+            searchIdSql = "'Urdu Translation'"
+            contentIdSql = "'Urdu Translation - Kanz-ul-iman'"
+            searchColorSql = "'Navy'"
+            sourceTable = "UrduTarjuma"
+            query += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & textColumn & " as NormalText, B." & searchColumn & " as ForSearchText, " & searchIdSql & " as SearchID, " & contentIdSql & " as ContentID, " & searchColorSql & " as SearchColor from AyatsFile as A left join " & sourceTable & " as B on A.ID=B.AyatID"
+            subqueryAdded = 1
         End If
         ' End Query for Urdu Tarjuma
 
         ' Begin Query for Tafseer Khazain-ul-Irfan
         If SearchIn.Text = "All" Or SearchIn.Text = "Tafseer Khazain-ul-Irfan" Then
-            If xx = 1 Then
-                s1 += " union all"
+            If subqueryAdded = 1 Then
+                query += " union all"
             End If
-            s2 = "KITafseerText"
-            s3 = "KITaSrch"
-            s5 = "'Tafseer Khazain-ul-Irfan'"
-            s6 = "'Tafseer Khazain-ul-Irfan'"
-            s8 = "'Navy'"
-            s9 = "KITafseerText"
-            s1 += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & s2 & " as NormalText, B." & s3 & " as ForSearchText, " & s5 & " as SearchID, " & s6 & " as ContentID, " & s8 & " as SearchColor from AyatsFile as A left join " & s9 & " as B on A.ID=B.AyatID"
-            xx = 1
+            textColumn = "KITafseerText"
+            searchColumn = "KITaSrch"
+            searchIdSql = "'Tafseer Khazain-ul-Irfan'"
+            contentIdSql = "'Tafseer Khazain-ul-Irfan'"
+            searchColorSql = "'Navy'"
+            sourceTable = "KITafseerText"
+            query += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & textColumn & " as NormalText, B." & searchColumn & " as ForSearchText, " & searchIdSql & " as SearchID, " & contentIdSql & " as ContentID, " & searchColorSql & " as SearchColor from AyatsFile as A left join " & sourceTable & " as B on A.ID=B.AyatID"
+            subqueryAdded = 1
         End If
         ' End Query for Tafseer Khazain-ul-Irfan
 
         If SearchIn.Text = "All" Or Strings.Left(SearchIn.Text.Trim, 9) = "Add-ons: " Then  ' 9 = "Add-ons: ".Length
-            If xx = 1 Then
-                s1 += " union all"
+            If subqueryAdded = 1 Then
+                query += " union all"
             End If
             If Strings.Left(SearchIn.Text.Trim, 9) = "Add-ons: " Then  ' 9 = "Add-ons: ".Length
-                s2 = "NormalText"
-                s3 = "AdvText"
-                s5 = "'" & SearchIn.Text.Replace("'", "''") & "'"
-                s6 = "'" & SearchIn.Text.Replace("'", "''") & "'"
-                s7 = "'" & SearchIn.Text.Trim.Substring(9).Replace("'", "''") & "'"
-                s8 = "'Black'"
-                s9 = "AddonBooksText"
-                s1 += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & s2 & " as NormalText, B." & s3 & " as ForSearchText, " & s5 & " as SearchID, " & s6 & " as ContentID, " & s8 & " as SearchColor from AyatsFile as A left join " & s9 & " as B on A.ID=B.AyatID where b.BookTitle=" & s7
+                textColumn = "NormalText"
+                searchColumn = "AdvText"
+                searchIdSql = "'" & SearchIn.Text.Replace("'", "''") & "'"
+                contentIdSql = "'" & SearchIn.Text.Replace("'", "''") & "'"
+                bookTitleSql = "'" & SearchIn.Text.Trim.Substring(9).Replace("'", "''") & "'"
+                searchColorSql = "'Black'"
+                sourceTable = "AddonBooksText"
+                query += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & textColumn & " as NormalText, B." & searchColumn & " as ForSearchText, " & searchIdSql & " as SearchID, " & contentIdSql & " as ContentID, " & searchColorSql & " as SearchColor from AyatsFile as A left join " & sourceTable & " as B on A.ID=B.AyatID where b.BookTitle=" & bookTitleSql
             Else
-                s2 = "NormalText"
-                s3 = "AdvText"
-                s8 = "'Black'"
-                s9 = "AddonBooksText"
-                s1 += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & s2 & " as NormalText, B." & s3 & " as ForSearchText, 'Add-ons: '+B.BookTitle as SearchID, 'Add-ons: '+B.BookTitle as ContentID, " & s8 & " as SearchColor from AyatsFile as A left join " & s9 & " as B on A.ID=B.AyatID"
+                textColumn = "NormalText"
+                searchColumn = "AdvText"
+                searchColorSql = "'Black'"
+                sourceTable = "AddonBooksText"
+                query += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & textColumn & " as NormalText, B." & searchColumn & " as ForSearchText, 'Add-ons: '+B.BookTitle as SearchID, 'Add-ons: '+B.BookTitle as ContentID, " & searchColorSql & " as SearchColor from AyatsFile as A left join " & sourceTable & " as B on A.ID=B.AyatID"
             End If
-            xx = 1
+            subqueryAdded = 1
         End If
 
         ' Begin Query for English
         If SearchIn.Text = "All" Or SearchIn.Text = "English Translation" Then
-            If xx = 1 Then
-                s1 += " union all"
+            If subqueryAdded = 1 Then
+                query += " union all"
             End If
-            s2 = "EnglishText1"
-            s3 = "EnglTextSrch"
-            s5 = "'English Translation'"
-            s6 = "'English Translation of Kanz-ul-iman'"
-            s8 = "'Maroon'"
-            s9 = "EnglishText1"
+            textColumn = "EnglishText1"
+            searchColumn = "EnglTextSrch"
+            searchIdSql = "'English Translation'"
+            contentIdSql = "'English Translation of Kanz-ul-iman'"
+            searchColorSql = "'Maroon'"
+            sourceTable = "EnglishText1"
             ' to search for English Text
-            s1 += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & s2 & " as NormalText, B." & s3 & " as ForSearchText, " & s5 & " as SearchID, " & s6 & " as ContentID, " & s8 & " as SearchColor from AyatsFile as A left join " & s9 & " as B on A.ID=B.AyatID"
-            xx = 1
+            query += " select A.ID, A.SuraSerialNo, A.AyatNo, B." & textColumn & " as NormalText, B." & searchColumn & " as ForSearchText, " & searchIdSql & " as SearchID, " & contentIdSql & " as ContentID, " & searchColorSql & " as SearchColor from AyatsFile as A left join " & sourceTable & " as B on A.ID=B.AyatID"
+            subqueryAdded = 1
         End If
         ' End Query for English
 
-        s1 += ") "
+        query += ") "
         ' Where Part Query Start
-        Dim str As String = ""
-        Dim k As Boolean = False
+        Dim word As String = ""
+        Dim negated As Boolean = False
         Dim a As Integer
         ' Builds the WHERE clause from the three words. Normal mode matches the raw word against
         ' NormalText. Advance mode matches the GnSrSt form of the word against ForSearchText. Each
@@ -416,57 +416,57 @@ Public Class SearchEngine
             ' for Using (And...Or...And..Or)
             If a = 1 Then
                 If rbtech.SelectedIndex = 0 Then
-                    str = SearchString1.Text
+                    word = SearchString1.Text
                 Else
-                    str = DataCon.GnSrSt(SearchString1.Text)
+                    word = DataCon.GnSrSt(SearchString1.Text)
                 End If
-                k = SearchNot1.Checked
+                negated = SearchNot1.Checked
             End If
 
             If a = 2 Then
                 If rbtech.SelectedIndex = 0 Then
-                    str = SearchString2.Text
+                    word = SearchString2.Text
                 Else
-                    str = DataCon.GnSrSt(SearchString2.Text)
+                    word = DataCon.GnSrSt(SearchString2.Text)
                 End If
-                k = SearchNot2.Checked
+                negated = SearchNot2.Checked
             End If
 
             If a = 3 Then
                 If rbtech.SelectedIndex = 0 Then
-                    str = SearchString3.Text
+                    word = SearchString3.Text
                 Else
-                    str = DataCon.GnSrSt(SearchString3.Text)
+                    word = DataCon.GnSrSt(SearchString3.Text)
                 End If
-                k = SearchNot3.Checked
+                negated = SearchNot3.Checked
             End If
 
             ' Only non-empty words add a condition. Word 1 opens the WHERE clause, which relies on
             ' the left shift above having put the first word there. Later words join with "and"
             ' for match all, or "or" for match any.
-            If str <> "" Then
+            If word <> "" Then
                 ' Doubling single quotes keeps a quote inside the word from ending the SQL string
                 ' literal.
-                str = str.Replace("'", "''")
+                word = word.Replace("'", "''")
                 If a = 1 Then
-                    s1 += " where"
+                    query += " where"
                 ElseIf rbMatch.SelectedIndex = 0 Then
-                    s1 += " and"
+                    query += " and"
                 Else
-                    s1 += " or"
+                    query += " or"
                 End If
 
-                If k = True Then
+                If negated = True Then
                     If rbtech.SelectedIndex = 0 Then
-                        s1 += " NormalText not like '%" + str + "%'"
+                        query += " NormalText not like '%" + word + "%'"
                     Else
-                        s1 += " ForSearchText not like '%" + str + "%'"
+                        query += " ForSearchText not like '%" + word + "%'"
                     End If
                 Else
                     If rbtech.SelectedIndex = 0 Then
-                        s1 += " NormalText like '%" + str + "%'"
+                        query += " NormalText like '%" + word + "%'"
                     Else
-                        s1 += " ForSearchText like '%" + str + "%'"
+                        query += " ForSearchText like '%" + word + "%'"
                     End If
                 End If
             End If
@@ -474,8 +474,8 @@ Public Class SearchEngine
         Next
         ' Ordering by verse ID puts hits from different sources for the same verse next to each
         ' other.
-        s1 += " order by ID"
-        MainDAdpt = New OleDbDataAdapter(s1, DataCon.Con)
+        query += " order by ID"
+        MainDAdpt = New OleDbDataAdapter(query, DataCon.Con)
         MainDTable.Clear()
         MainDAdpt.Fill(MainDTable)
 
@@ -496,16 +496,16 @@ Public Class SearchEngine
         End If
 
         If MainDTable.Rows.Count > 0 Then
-            Dim c As Integer
-            c = CInt(MainDTable.Rows.Count / ResultPerPage)
-            If c * ResultPerPage < MainDTable.Rows.Count Then
-                c += 1
+            Dim pageCount As Integer
+            pageCount = CInt(MainDTable.Rows.Count / ResultPerPage)
+            If pageCount * ResultPerPage < MainDTable.Rows.Count Then
+                pageCount += 1
             End If
             Dim j As Integer
-            For j = 1 To c
+            For j = 1 To pageCount
                 lbResultPages.Properties.Items.Add(j)
             Next
-            lblTotalPages.Text = "/ " & c
+            lblTotalPages.Text = "/ " & pageCount
             ' The index was reset to -1 above, so selecting 0 always raises SelectedIndexChanged,
             ' which renders page 1. With no rows, nothing is selected, so the empty page is
             ' rendered directly below, showing only the header.
@@ -534,41 +534,41 @@ Public Class SearchEngine
 
     ''' <summary>
     ''' Every link in the result page is relative, such as "002007SAY", so the resolved URL ends in
-    ''' 3 digits of sura, 3 digits of ayat and a 3-letter action. Example: "...002007QIR" gives ss2
-    ''' "QIR", ss3 "002" and ss4 "007". Links with another ending, such as the page file itself,
-    ''' navigate normally.
+    ''' 3 digits of sura, 3 digits of ayat and a 3-letter action. Example: "...002007QIR" gives
+    ''' action "QIR", suraCode "002" and ayatCode "007". Links with another ending, such as the page
+    ''' file itself, navigate normally.
     ''' </summary>
     Private Sub BrowserTab_Navigating(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles BrowserTab.Navigating
-        Dim k1 As String = e.Url.ToString
+        Dim url As String = e.Url.ToString
 
         Dim k5 As Integer
         k5 = If(BrowserTab.Document?.ActiveElement?.InnerText?.Length, 0) + 4
 
-        If Strings.Right(k1, 3) = "QIR" Or Strings.Right(k1, 3) = "SAY" _
-        Or Strings.Right(k1, 3) = "KIP" Then
-            Dim ss1, ss2, ss3, ss4 As String
-            Dim i6 As String
-            Dim i7 As Integer
-            Dim v1, v2 As String
+        If Strings.Right(url, 3) = "QIR" Or Strings.Right(url, 3) = "SAY" _
+        Or Strings.Right(url, 3) = "KIP" Then
+            Dim linkCode, action, suraCode, ayatCode As String
+            Dim sura As String
+            Dim ayat As Integer
+            Dim ayatPadded, suraPadded As String
 
-            ss1 = Strings.Right(k1, 9)
-            ss2 = Strings.Right(ss1, 3)
-            ss3 = Strings.Left(ss1, 3)
-            ss1 = ss1.Remove(0, 3)
-            ss4 = Strings.Left(ss1, 3)
+            linkCode = Strings.Right(url, 9)
+            action = Strings.Right(linkCode, 3)
+            suraCode = Strings.Left(linkCode, 3)
+            linkCode = linkCode.Remove(0, 3)
+            ayatCode = Strings.Left(linkCode, 3)
 
-            ' Play recitation. e.Cancel keeps the browser on the result page. v2 and v1 become the
-            ' 3-digit sura and ayat, so 002 and 7 become "002" and "007".
-            If ss2 = "QIR" Then
+            ' Play recitation. e.Cancel keeps the browser on the result page. suraPadded and
+            ' ayatPadded become the 3-digit sura and ayat, so 002 and 7 become "002" and "007".
+            If action = "QIR" Then
                 e.Cancel = True
-                i6 = ss3
-                i7 = CInt(ss4)
-                v2 = i6.ToString.PadLeft(3, "0")
-                v1 = i7.ToString.PadLeft(3, "0")
+                sura = suraCode
+                ayat = ayatCode
+                suraPadded = sura.PadLeft(3, "0")
+                ayatPadded = ayat.ToString.PadLeft(3, "0")
                 ' Setting value 1 uses one file per verse: the sura folder, then sura and ayat
                 ' digits, for example 002 then 002007.mp3. It plays the whole file with no timer.
                 If DataCon.S_DefaQir = 1 Then
-                    filetoplay = DataCon.ASFDIR & DataCon.AudFolSap & v2 & DataCon.AudFolSap & v2 & v1 & ".mp3"
+                    filetoplay = DataCon.ASFDIR & DataCon.AudFolSap & suraPadded & DataCon.AudFolSap & suraPadded & ayatPadded & ".mp3"
                     csMusic.filename = filetoplay
                     csMusic.playMusic()
                     csMusic.volumeLevel = PlayVolume.Value * 10
@@ -578,12 +578,11 @@ Public Class SearchEngine
                 ' start is the smallest StartInSec and the end is the largest EndInSec plus one. A
                 ' null gives 0. If no row is read, both keep the previous verse's values.
                 If DataCon.S_DefaQir = 0 Then
-                    filetoplay = DataCon.ABFDIR & DataCon.AudFolSap & v2 & ".mp3"
+                    filetoplay = DataCon.ABFDIR & DataCon.AudFolSap & suraPadded & ".mp3"
 
                     Cm = New OleDbCommand()
-                    Cm = New OleDbCommand()
                     Cm.Connection = DataCon.Con
-                    Cm.CommandText = "Select min(StartInSec) as StartInSec, max(EndInSec) as EndInSec From QIR_ABF where suraserialno=" & i6 & " and AyatNo=" & i7
+                    Cm.CommandText = "Select min(StartInSec) as StartInSec, max(EndInSec) as EndInSec From QIR_ABF where suraserialno=" & sura & " and AyatNo=" & ayat
                     Dr = Cm.ExecuteReader
                     If Dr.Read Then
                         PlayTimeFrom = IIf(IsDBNull(Dr.Item("StartInSec")) = False, Dr.Item("StartInSec"), 0)
@@ -601,27 +600,27 @@ Public Class SearchEngine
 
                 End If
 
-            ElseIf ss2 = "KIP" Then
+            ElseIf action = "KIP" Then
                 ' Plays the per-verse file from the TKIDIR folder, using the same folder and file
                 ' naming as the per-verse recitation.
                 e.Cancel = True
-                i6 = ss3
-                i7 = CInt(ss4)
-                v2 = i6.ToString.PadLeft(3, "0")
-                v1 = i7.ToString.PadLeft(3, "0")
+                sura = suraCode
+                ayat = ayatCode
+                suraPadded = sura.PadLeft(3, "0")
+                ayatPadded = ayat.ToString.PadLeft(3, "0")
 
-                filetoplay = DataCon.TKIDIR & DataCon.AudFolSap & v2 & DataCon.AudFolSap & v2 & v1 & ".mp3"
+                filetoplay = DataCon.TKIDIR & DataCon.AudFolSap & suraPadded & DataCon.AudFolSap & suraPadded & ayatPadded & ".mp3"
                 csMusic.filename = filetoplay
                 csMusic.playMusic()
                 csMusic.volumeLevel = PlayVolume.Value * 10
 
-            ElseIf ss2 = "SAY" Then
+            ElseIf action = "SAY" Then
                 ' Stores the verse in DataCon's shared fields, asks the main window to find the
                 ' reference (sura and ayat joined by a dot), and brings that window to the front.
                 e.Cancel = True
-                DataCon.TFSuraSerialNo = ss3
+                DataCon.TFSuraSerialNo = suraCode
                 DataCon.TFSuraMode = 1
-                DataCon.TFAyatID = CInt(ss4)
+                DataCon.TFAyatID = ayatCode
                 frmMain.FindRef(DataCon.TFSuraSerialNo & "." & DataCon.TFAyatID)
                 frmMain.Activate()
             Else
@@ -640,7 +639,6 @@ Public Class SearchEngine
     ''' WriteHTMLLine.
     ''' </summary>
     Private Sub WriteHTMLHead()
-        Dim i5 As String
         Dim TableBorders As Integer
 
         If My.Computer.FileSystem.FileExists(procfilname) = True Then
@@ -659,9 +657,8 @@ Public Class SearchEngine
         If ShowTableBorders = True Then
             TableBorders = 1
         End If
-        i5 = ""
         ' The border width is 1 or 0 according to the view setting.
-        writelinetext = writelinetext & "<table border=""" & TableBorders & """ cellpadding=""5"" cellspacing=""0"" style=""border-collapse: collapse"" bordercolor=""#111111"" width=""100%""" & i5 & ">"
+        writelinetext = writelinetext & "<table border=""" & TableBorders & """ cellpadding=""5"" cellspacing=""0"" style=""border-collapse: collapse"" bordercolor=""#111111"" width=""100%"">"
 
         writelinetext = writelinetext & "<tr>"
         writelinetext = writelinetext & "<td dir=""ltr"" valign=""top"""
@@ -680,12 +677,12 @@ Public Class SearchEngine
         writelinetext = writelinetext & "</b></p>"
         writelinetext = writelinetext & "</td>"
 
-        If Not ShowWR.Text.ToString = "None" Then
+        If Not ShowWR.Text = "None" Then
             writelinetext = writelinetext & "<td dir=""ltr"" valign=""top"""
             writelinetext = writelinetext & "bgcolor=""#99FF66"" align=""center"">"
             writelinetext = writelinetext & "<p style=""line-height:1.5; margin-top: 0; margin-bottom: 0"""
             writelinetext = writelinetext & "><b>"
-            writelinetext = writelinetext & "<font size=" & EnglishFontSize & " color=""Black"" face=""" & UrduFontName & """>" & ShowWR.Text.ToString & "</font>"
+            writelinetext = writelinetext & "<font size=" & EnglishFontSize & " color=""Black"" face=""" & UrduFontName & """>" & ShowWR.Text & "</font>"
             writelinetext = writelinetext & "</b></p>"
             writelinetext = writelinetext & "</td>"
         End If
@@ -732,7 +729,7 @@ Public Class SearchEngine
     Private Sub WriteHTMLLine()
         writelinetext = writelinetext & "<tr>" & MFieldRef & MFieldCont
 
-        If Not ShowWR.Text.ToString = "None" Then
+        If Not ShowWR.Text = "None" Then
             writelinetext = writelinetext & t_MFieldText
         End If
 
@@ -801,19 +798,19 @@ Public Class SearchEngine
         Cm2.CommandText = "Select * From ViewPrimery where ViewName='" & ViewName.Text.Replace("'", "''") & "'"
         Dr2 = Cm2.ExecuteReader
         If Dr2.Read = True Then
-            ShowTableBorders = CBool(Dr2.Item("ShowTableBorders"))
-            SaperateAyatByHL = CBool(Dr2.Item("SaperateAyatByHL"))
-            ArabicFontName = CStr(Dr2.Item("ArabicFontName"))
-            ArabicFontSize = CStr(Dr2.Item("ArabicFontSize"))
-            ArabicFontStyle = CStr(Dr2.Item("ArabicFontStyle"))
-            UrduFontName = CStr(Dr2.Item("UrduFontName"))
-            UrduFontSize = CStr(Dr2.Item("UrduFontSize"))
-            EnglishFontName = CStr(Dr2.Item("EnglishFontName"))
-            EnglishFontSize = CStr(Dr2.Item("EnglishFontSize"))
-            ShowSideCorners = CBool(Dr2.Item("ShowSideCorners"))
-            ArabicSpace = CStr(Dr2.Item("ArabicSpace"))
-            optAlignText = CBool(Dr2.Item("optAlignText"))
-            HLSAyat = CBool(Dr2.Item("HLSAyat"))
+            ShowTableBorders = Dr2.Item("ShowTableBorders")
+            SaperateAyatByHL = Dr2.Item("SaperateAyatByHL")
+            ArabicFontName = Dr2.Item("ArabicFontName")
+            ArabicFontSize = Dr2.Item("ArabicFontSize")
+            ArabicFontStyle = Dr2.Item("ArabicFontStyle")
+            UrduFontName = Dr2.Item("UrduFontName")
+            UrduFontSize = Dr2.Item("UrduFontSize")
+            EnglishFontName = Dr2.Item("EnglishFontName")
+            EnglishFontSize = Dr2.Item("EnglishFontSize")
+            ShowSideCorners = Dr2.Item("ShowSideCorners")
+            ArabicSpace = Dr2.Item("ArabicSpace")
+            optAlignText = Dr2.Item("optAlignText")
+            HLSAyat = Dr2.Item("HLSAyat")
             BrdrPath = "file:///" & DataCon.CurDirPath & "\images\corners\" & Dr2.Item("CornerFileName") & ".jpg"
         End If
         Dr2.Close()
@@ -828,7 +825,7 @@ Public Class SearchEngine
         Call WriteHTMLHead()
 
         If MainDTable.Rows.Count > 0 Then
-            Dim p1, p2 As Integer
+            Dim highlightShift, p2 As Integer
             HTMLProgressBar.Position = 0
             ' One progress step per row on this page. The wait cursor shows until the foot has
             ' been written.
@@ -873,10 +870,10 @@ Public Class SearchEngine
                         TDFontStyle = "Normal"
                     End If
                     ' Calling Function for Content Title
-                    Dim connu As String
-                    connu = MainDTable.Rows(i)("ContentID").ToString
+                    Dim contentTitle As String
+                    contentTitle = MainDTable.Rows(i)("ContentID").ToString
 
-                    CheckContentTitle(connu)
+                    CheckContentTitle(contentTitle)
 
                 Else
                     ' A "System" font means the view's font for the book's language; otherwise the
@@ -884,7 +881,6 @@ Public Class SearchEngine
                     ' DataCon.Mem_AlignmentOrder that the main text cell reads. Books typed
                     ' "Al-Quran" get the recitation link.
                     Dim bookname As String = LineID.Substring(9)
-                    Cm = New OleDbCommand
                     Cm = New OleDbCommand
                     Cm.Connection = DataCon.Con
                     Cm.CommandText = "Select * From AddonBooksInfo where BookTitle='" & bookname.Replace("'", "''") & "'"
@@ -956,50 +952,50 @@ Public Class SearchEngine
                     End If
                     ' for Searching from 'index of' only
                     If rbtech.SelectedIndex = 1 Then
-                        p1 = 0
+                        highlightShift = 0
                         lbSearchResultIndexes.Items.Clear()
                         If Not (DataCon.GnSrSt(InputStr) = "") Then
-                            Dim ak As Integer = 0
+                            Dim matchIndex As Integer = 0
 
                             Try
-                                ak = ArCulture.CompareInfo.IndexOf(SourceStr, InputStr, CompareOpt)
+                                matchIndex = ArCulture.CompareInfo.IndexOf(SourceStr, InputStr, CompareOpt)
                             Catch ex As Exception
                             End Try
 
-                            If Not ak = -1 Then
-                                Do Until ak = -1
-                                    lbSearchResultIndexes.Items.Add(ak.ToString)
+                            If Not matchIndex = -1 Then
+                                Do Until matchIndex = -1
+                                    lbSearchResultIndexes.Items.Add(matchIndex.ToString)
                                     Try
-                                        ak = ArCulture.CompareInfo.IndexOf(SourceStr, InputStr, ak + InputStr.Length, CompareOpt)
+                                        matchIndex = ArCulture.CompareInfo.IndexOf(SourceStr, InputStr, matchIndex + InputStr.Length, CompareOpt)
                                     Catch ex As Exception
                                         Exit Do
                                     End Try
                                 Loop
                             End If
-                            ' Each inserted pair shifts later positions, and p1 accumulates that
-                            ' shift. With highstart at 40 characters and highend at 7, matches at
+                            ' Each inserted pair shifts later positions, and highlightShift accumulates
+                            ' that shift. With highstart at 40 characters and highend at 7, matches at
                             ' 4 and 20 get their opening tags at 4 and 20+47=67. Each closing tag
                             ' goes after the matched text, which takes in the marks the comparison
                             ' ignored, and the marks that follow its last letter.
                             For l As Integer = 0 To lbSearchResultIndexes.Items.Count - 1
                                 lbSearchResultIndexes.SelectedIndex = l
-                                Dim k3 As Integer
-                                k3 = CDbl(lbSearchResultIndexes.Text) + p1
-                                p1 = p1 + highstart.Length
+                                Dim matchStart As Integer
+                                matchStart = CDbl(lbSearchResultIndexes.Text) + highlightShift
+                                highlightShift = highlightShift + highstart.Length
                                 Try
                                     Dim mLen As Integer = 1
-                                    Do While k3 + mLen < SourceStr.Length AndAlso ArCulture.CompareInfo.Compare(SourceStr, k3, mLen, InputStr, 0, InputStr.Length, CompareOpt) <> 0
+                                    Do While matchStart + mLen < SourceStr.Length AndAlso ArCulture.CompareInfo.Compare(SourceStr, matchStart, mLen, InputStr, 0, InputStr.Length, CompareOpt) <> 0
                                         mLen += 1
                                     Loop
-                                    Do While k3 + mLen < SourceStr.Length AndAlso Char.GetUnicodeCategory(SourceStr(k3 + mLen)) = UnicodeCategory.NonSpacingMark
+                                    Do While matchStart + mLen < SourceStr.Length AndAlso Char.GetUnicodeCategory(SourceStr(matchStart + mLen)) = UnicodeCategory.NonSpacingMark
                                         mLen += 1
                                     Loop
-                                    SourceStr = SourceStr.Insert(k3, highstart)
-                                    SourceStr = SourceStr.Insert(k3 + highstart.Length + mLen, highend)
+                                    SourceStr = SourceStr.Insert(matchStart, highstart)
+                                    SourceStr = SourceStr.Insert(matchStart + highstart.Length + mLen, highend)
                                 Catch ex As Exception
                                     Exit For
                                 End Try
-                                p1 = p1 + highend.Length
+                                highlightShift = highlightShift + highend.Length
                             Next
                         End If
                     End If
@@ -1058,11 +1054,11 @@ Public Class SearchEngine
                 ' ShowWR, with that source's font, color and play link. For built-in sources,
                 ' alignment and language come from the ContentsMaster row for the content title.
                 ' For add-on books, they come from the book's language.
-                If Not ShowWR.Text.ToString = "None" Then
-                    t_LineID = ShowWR.Text.ToString
+                If Not ShowWR.Text = "None" Then
+                    t_LineID = ShowWR.Text
                     If Not (Strings.Left(t_LineID, 9) = "Add-ons: ") Then   ' 9 = "Add-ons: ".Length
                         ' Begin for Header of Each Arabic Line
-                        Dim connu As String = ""
+                        Dim contentTitle As String = ""
 
                         If t_LineID = "Arabic Text" Then
                             t_addqiralink = 1
@@ -1071,7 +1067,6 @@ Public Class SearchEngine
                             t_TDFontStyle = ArabicFontStyle
                             t_ContentColor = "Black"
                             Cm = New OleDbCommand
-                            Cm = New OleDbCommand
                             Cm.Connection = DataCon.Con
                             Cm.CommandText = "Select ArabicText From ArabicText where AyatID=" & mtid
                             Dr = Cm.ExecuteReader
@@ -1079,7 +1074,7 @@ Public Class SearchEngine
                             If Dr.Read Then
                                 t_ContentText = Dr.Item("ArabicText")
                             End If
-                            connu = "Al-Quran Arabic"
+                            contentTitle = "Al-Quran Arabic"
                         End If
 
                         If t_LineID = "Urdu Translation" Then
@@ -1089,7 +1084,6 @@ Public Class SearchEngine
                             t_TDFontStyle = "Normal"
                             t_ContentColor = "Navy"
                             Cm = New OleDbCommand
-                            Cm = New OleDbCommand
                             Cm.Connection = DataCon.Con
                             Cm.CommandText = "Select UrduTarjuma From UrduTarjuma where AyatID=" & mtid
                             Dr = Cm.ExecuteReader
@@ -1097,7 +1091,7 @@ Public Class SearchEngine
                             If Dr.Read Then
                                 t_ContentText = Dr.Item("UrduTarjuma")
                             End If
-                            connu = "Urdu Translation - Kanz-ul-iman"
+                            contentTitle = "Urdu Translation - Kanz-ul-iman"
                         End If
 
                         If t_LineID = "Tafseer Khazain-ul-Irfan" Then
@@ -1107,7 +1101,6 @@ Public Class SearchEngine
                             t_TDFontStyle = "Normal"
                             t_ContentColor = "Navy"
                             Cm = New OleDbCommand
-                            Cm = New OleDbCommand
                             Cm.Connection = DataCon.Con
                             Cm.CommandText = "Select KITafseerText From KITafseerText where AyatID=" & mtid
                             Dr = Cm.ExecuteReader
@@ -1115,7 +1108,7 @@ Public Class SearchEngine
                             If Dr.Read Then
                                 t_ContentText = Dr.Item("KITafseerText")
                             End If
-                            connu = "Tafseer Khazain-ul-Irfan"
+                            contentTitle = "Tafseer Khazain-ul-Irfan"
                         End If
 
                         If t_LineID = "English Translation" Then
@@ -1125,7 +1118,6 @@ Public Class SearchEngine
                             t_TDFontStyle = "Normal"
                             t_ContentColor = "Maroon"
                             Cm = New OleDbCommand
-                            Cm = New OleDbCommand
                             Cm.Connection = DataCon.Con
                             Cm.CommandText = "Select EnglishText1 From EnglishText1 where AyatID=" & mtid
                             Dr = Cm.ExecuteReader
@@ -1133,13 +1125,12 @@ Public Class SearchEngine
                             If Dr.Read Then
                                 t_ContentText = Dr.Item("EnglishText1")
                             End If
-                            connu = "English Translation of Kanz-ul-iman"
+                            contentTitle = "English Translation of Kanz-ul-iman"
                         End If
                         Dr.Close()
                         Cm = New OleDbCommand
-                        Cm = New OleDbCommand
                         Cm.Connection = DataCon.Con
-                        Cm.CommandText = "Select * From ContentsMaster where ContentTitle='" & connu & "'"
+                        Cm.CommandText = "Select * From ContentsMaster where ContentTitle='" & contentTitle & "'"
                         Dr = Cm.ExecuteReader
                         If Dr.Read Then
                             t_AlignmentOrder = Dr.Item("AlignmentOrder")
@@ -1150,7 +1141,6 @@ Public Class SearchEngine
                         Dim bookname As String = t_LineID.Substring(9)
                         t_ContentColor = "Black"
 
-                        Cm = New OleDbCommand
                         Cm = New OleDbCommand
                         Cm.Connection = DataCon.Con
                         Cm.CommandText = "Select * From AddonBooksInfo where BookTitle='" & bookname.Replace("'", "''") & "'"
@@ -1202,7 +1192,6 @@ Public Class SearchEngine
                             t_addqiralink = 3
                         End If
 
-                        Cm = New OleDbCommand
                         Cm = New OleDbCommand
                         Cm.Connection = DataCon.Con
                         ' The add-on companion text is matched on both the verse ID and the book
