@@ -447,7 +447,7 @@ Partial Class SearchEngine
         'lblResult
         '
         Me.lblResult.Appearance.Options.UseTextOptions = True
-        Me.lblResult.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Near]
+        Me.lblResult.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
         Me.lblResult.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
         Me.lblResult.Location = New System.Drawing.Point(5, 10)
         Me.lblResult.Name = "lblResult"
