@@ -541,8 +541,8 @@ Public Class SearchEngine
     Private Sub BrowserTab_Navigating(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles BrowserTab.Navigating
         Dim url As String = e.Url.ToString
 
-        Dim k5 As Integer
-        k5 = If(BrowserTab.Document?.ActiveElement?.InnerText?.Length, 0) + 4
+        Dim ElementTextLen As Integer
+        ElementTextLen = If(BrowserTab.Document?.ActiveElement?.InnerText?.Length, 0) + 4
 
         If Strings.Right(url, 3) = "QIR" Or Strings.Right(url, 3) = "SAY" _
         Or Strings.Right(url, 3) = "KIP" Then
